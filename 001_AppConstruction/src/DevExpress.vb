@@ -1,0 +1,153 @@
+Imports System.Collections.Generic
+
+Imports System.Resources
+
+Partial Public NotInheritable Class BuildingRightsForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub BuildChart()
+        ChartControl1.Series.Clear()
+        Dim table As DataTable
+        Dim query As String = "" & Program.DatabaseName & ""
+        table = Program.QueryTable(query, "")
+        Dim series1 As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series()
+        series1.Name = ""
+        series1.DataSource = table
+        series1.View = New DevExpress.XtraCharts.LineSeriesView()
+        series1.ArgumentDataMember = ""
+        series1.ArgumentScaleType = DevExpress.XtraCharts.ScaleType.Qualitative
+        Dim values1 As DevExpress.XtraCharts.ValueDataMemberCollection = series1.ValueDataMembers
+        Dim series2 As DevExpress.XtraCharts.Series
+        values1.AddRange(New String() {""})
+        series1.LabelsVisibility = DevExpress.Utils.DefaultBoolean.True
+        Dim index1 As Integer = ChartControl1.Series.Add(series1)
+        CType(ChartControl1.Diagram, DevExpress.XtraCharts.XYDiagram).AxisX.Title.Text = ""
+
+        query = "" & Program.DatabaseName & "" & Program.DatabaseName & ""
+        table = Program.QueryTable(query, "")
+        series2 = New DevExpress.XtraCharts.Series()
+        series2.Name = ""
+        series2.DataSource = table
+        series2.View = New DevExpress.XtraCharts.LineSeriesView()
+        series2.ArgumentDataMember = ""
+        Dim values2 As DevExpress.XtraCharts.ValueDataMemberCollection = series2.ValueDataMembers
+        values2.AddRange(New String() {""})
+        series2.LabelsVisibility = DevExpress.Utils.DefaultBoolean.True
+        Dim index2 As Integer = ChartControl1.Series.Add(series2)
+    End Sub
+
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim table As DataTable
+        Dim amount As Single
+        Dim rowHandle As Integer
+        Dim rowCount As Integer = GridView1.RowCount
+        rowHandle = GridView1.FocusedRowHandle
+        Dim termDate As Date
+        Dim recordCount As Integer = 0
+
+        If MsgBox("", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+            Return
+        End If
+
+        If rowHandle < rowCount - 1 And rowHandle = 0 Then
+            amount = CSng(GridView1.GetRowCellValue(rowHandle + 1, colAmount))
+            termDate = CDate(GridView1.GetRowCellValue(rowHandle + 1, colDate))
+        End If
+
+        If rowHandle < rowCount - 1 And rowHandle > 0 Then
+            amount = CSng(GridView1.GetRowCellValue(rowHandle + 1, colAmount) - GridView1.GetRowCellValue(rowHandle - 1, colAmount))
+            termDate = CDate(GridView1.GetRowCellValue(rowHandle + 1, colDate))
+        End If
+
+        recordCount = Program.QueryInt("" & GridView1.GetFocusedRowCellValue(""), "")
+        GridView1.FocusedRowHandle = rowHandle
+
+        If rowHandle < rowCount - 1 Then
+            table = Program.QueryTable("" & Program.DatabaseName & "" & amount.ToString().Replace("", "") & "" & Format(termDate, "") & "", "")
+            GridView1.SetRowCellValue(rowHandle, "", table.Rows(0)(0))
+            If Not ValidateRow(rowHandle) Then
+                Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation, "")
+                Return
+            End If
+        End If
+
+        BuildChart()
+    End Sub
+
+End Class
+
+Friend NotInheritable Class ErrorDetailsEventArgs
+    Inherits EventArgs
+    Friend ErrorData As Dictionary(Of String, String)
+    Public ReadOnly Property Details As Dictionary(Of String, String)
+        Get
+            Return ErrorData
+        End Get
+
+    End Property
+
+    Friend _error As Exception
+    Public ReadOnly Property Exception As Exception
+        Get
+            Return _error
+        End Get
+
+    End Property
+
+    Friend Sub New(ByVal details As Dictionary(Of String, String), ByVal ex As Exception)
+        ErrorData = details
+        _error = ex
+    End Sub
+
+
+End Class
+
+Friend NotInheritable Class ProcessEventArgs
+    Inherits EventArgs
+    Friend _exitedProcess As Process
+    Public ReadOnly Property ExitedProcess As Process
+        Get
+            Return _exitedProcess
+        End Get
+
+    End Property
+
+    Friend _error As Exception
+    Public ReadOnly Property Exception As Exception
+        Get
+            Return _error
+        End Get
+
+    End Property
+
+    Friend _cancel As Boolean = False
+    Public Property Cancel As Boolean
+
+        Get
+            Return _cancel
+        End Get
+
+        Set(ByVal value As Boolean)
+            _cancel = value
+        End Set
+
+    End Property
+
+    Friend Sub New(ByVal process As Process, ByVal ex As Exception)
+        _exitedProcess = process
+        _error = ex
+    End Sub
+
+
+End Class
+
+<Global.Microsoft.VisualBasic.HideModuleName(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+Friend Module SettingsAccess
+
+    <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+    Friend ReadOnly Property Settings() As My.MySettings
+        Get
+            Return My.MySettings.Default
+        End Get
+    End Property
+End Module

@@ -1,0 +1,34 @@
+Namespace App.Ui
+Partial Public NotInheritable Class GridViewForm
+    Inherits BaseDialogForm
+
+    Private Sub HandleSaveClick(sender As Object, e As EventArgs)
+        Dim Method_Name As String = ""
+        Dim fName As String = ""
+        Method_Name = ""
+        ' Any index but 0 or 1, such as -1 with no selection, leaves Method_Name empty.
+        Select Case FormatSelector.SelectedIndex
+            Case 0
+                Method_Name = StringResources.GetString(46093)
+            Case 1
+                Method_Name = StringResources.GetString(46116)
+        End Select
+        ' The same string is both the routine name passed to Run and the file path tested below.
+        fName = MacroAddressAll() & StringResources.GetString(76021) & Method_Name
+
+        ' A failed Run only shows a message, and the file check below still runs.
+        Try
+            MacroHost.Run(fName)
+        Catch ex As Exception
+            Dim MB As MsgBoxResult = MsgBox(ex.Message & StringResources.GetString(76024) & fName, CType(ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17532), MsgBoxStyle), StateHolder.SharedState)
+        End Try
+
+        If IO.File.Exists(fName) Then
+            Dim processId As Integer = Shell(ViewerPath() & StringResources.GetString(76029) & Replace(fName, StringResources.GetString(50460), StringResources.GetString(76084), ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17536), ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17540), CType(ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17544), CompareMethod)), CType(CShort(ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17548)), AppWinStyle), ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17552) <> 0, ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17556))
+        Else
+            Dim MB As MsgBoxResult = MsgBox(fName & StringResources.GetString(76087), CType(ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(17560), MsgBoxStyle), StateHolder.SharedState)
+        End If
+    End Sub
+
+End Class
+End Namespace

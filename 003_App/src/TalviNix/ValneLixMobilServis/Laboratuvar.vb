@@ -1,0 +1,49 @@
+Imports System.Runtime.Serialization
+
+Namespace TalviNix.ValneLixMobilServis
+<Serializable()>
+<DataContract(Name:="Laboratuvar", [Namespace]:="http://schemas.datacontract.org/2004/07/Entity")>
+<System.CodeDom.Compiler.GeneratedCode("System.Runtime.Serialization", "4.0.0.0")>
+<DebuggerStepThrough()>
+Public Class Laboratuvar
+    Inherits BaseSecurityEntity
+
+    <OptionalField()>
+    Private AdiField As String
+
+    <OptionalField()>
+    Private IlIdField As Long
+
+    ''' <summary>
+    ''' Serialized as "Adi". The event is raised with "Adi", not "Name", so a listener must match
+    ''' "Adi".
+    ''' </summary>
+    <DataMember(Name:="Adi")>
+    Public Property Name As String
+        Get
+            Return Me.AdiField
+        End Get
+        Set(ByVal value As String)
+            If (Me.AdiField IsNot value) Then
+                Me.AdiField = value
+                Me.RaisePropertyChanged("Adi")
+            End If
+        End Set
+    End Property
+
+    <DataMember(Name:="IlId")>
+    Public Property CityId As Long
+        Get
+            Return Me.IlIdField
+        End Get
+        Set(ByVal value As Long)
+            ' The event name is "IlId", the wire name, not the property name CityId.
+            If (Me.IlIdField.Equals(value) <> True) Then
+                Me.IlIdField = value
+                Me.RaisePropertyChanged("IlId")
+            End If
+        End Set
+    End Property
+
+End Class
+End Namespace
