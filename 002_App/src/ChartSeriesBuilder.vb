@@ -18,7 +18,7 @@ Public Class ChartSeriesBuilder
         Dim series4 As Series, series5 As Series
 
         ' Any index other than 0 or 1 leaves both view types at their default enum value.
-        Select Case ReportContext.Forms.ChartForm.ChartTypeGroup.SelectedIndex
+        Select Case ReportContext.Forms.ChartForm.ModeRadio.SelectedIndex
             Case 0
                 barViewType = ViewType.StackedBar  ' Stacked Bar
                 lineViewType = ViewType.Line
@@ -29,15 +29,15 @@ Public Class ChartSeriesBuilder
 
         ' Titles and series are cleared first so that repeated calls replace the chart instead of
         ' adding to it.
-        ReportContext.Forms.ChartForm.Chart.Titles.Clear()
+        ReportContext.Forms.ChartForm.TrendChart.Titles.Clear()
         title = New ChartTitle()
         With title
-            .Text = ReportContext.Forms.ChartForm.StartDate.DateTime & ResourceStrings.GetString(6749) & ReportContext.Forms.ChartForm.EndDate.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
+            .Text = ReportContext.Forms.ChartForm.FromDateEdit.DateTime & ResourceStrings.GetString(6749) & ReportContext.Forms.ChartForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
         End With
-        Dim titleIndex As Integer = ReportContext.Forms.ChartForm.Chart.Titles.Add(title)
-        ReportContext.Forms.ChartForm.Chart.Series.Clear()
+        Dim titleIndex As Integer = ReportContext.Forms.ChartForm.TrendChart.Titles.Add(title)
+        ReportContext.Forms.ChartForm.TrendChart.Series.Clear()
 
-        Dim firstState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5149)).CheckState
+        Dim firstState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5149)).CheckState
         If firstState = CheckState.Checked Then
             series1 = New Series(ResourceStrings.GetString(7410), barViewType)
 
@@ -54,13 +54,13 @@ Public Class ChartSeriesBuilder
             valueMembers1.AddRange(dataMembers1)
             series1.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection1 As SeriesCollection = ReportContext.Forms.ChartForm.Chart.Series
+            Dim seriesCollection1 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
             Dim newSeries1(0) As Series
             newSeries1(0) = series1
             seriesCollection1.AddRange(newSeries1)
         End If
 
-        Dim secondState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5152)).CheckState
+        Dim secondState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5152)).CheckState
         If secondState = CheckState.Checked Then
             series2 = New Series(ResourceStrings.GetString(7433), barViewType)
 
@@ -74,13 +74,13 @@ Public Class ChartSeriesBuilder
             valueMembers2.AddRange(dataMembers2)
             series2.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection2 As SeriesCollection = ReportContext.Forms.ChartForm.Chart.Series
+            Dim seriesCollection2 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
             Dim newSeries2(0) As Series
             newSeries2(0) = series2
             seriesCollection2.AddRange(newSeries2)
         End If
 
-        Dim thirdState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5235)).CheckState
+        Dim thirdState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5235)).CheckState
         If thirdState = CheckState.Checked Then
             series3 = New Series(ResourceStrings.GetString(7452), lineViewType)
 
@@ -96,13 +96,13 @@ Public Class ChartSeriesBuilder
             valueMembers3.AddRange(dataMembers3)
             series3.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection3 As SeriesCollection = ReportContext.Forms.ChartForm.Chart.Series
+            Dim seriesCollection3 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
             Dim newSeries3(0) As Series
             newSeries3(0) = series3
             seriesCollection3.AddRange(newSeries3)
         End If
 
-        Dim fourthState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5285)).CheckState
+        Dim fourthState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5285)).CheckState
         If fourthState = CheckState.Checked Then
             series4 = New Series(ResourceStrings.GetString(7497), lineViewType)
 
@@ -117,14 +117,14 @@ Public Class ChartSeriesBuilder
             valueMembers4.AddRange(dataMembers4)
             series4.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection4 As SeriesCollection = ReportContext.Forms.ChartForm.Chart.Series
+            Dim seriesCollection4 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
             Dim newSeries4(0) As Series
             newSeries4(0) = series4
             seriesCollection4.AddRange(newSeries4)
         End If
 
 
-        Dim fifthState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5331)).CheckState
+        Dim fifthState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5331)).CheckState
         If fifthState = CheckState.Checked Then
             series5 = New Series(ResourceStrings.GetString(7538), lineViewType)
 
@@ -139,7 +139,7 @@ Public Class ChartSeriesBuilder
             valueMembers5.AddRange(dataMembers5)
             series5.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection5 As SeriesCollection = ReportContext.Forms.ChartForm.Chart.Series
+            Dim seriesCollection5 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
             Dim newSeries5(0) As Series
             newSeries5(0) = series5
             seriesCollection5.AddRange(newSeries5)
@@ -151,20 +151,20 @@ Public Class ChartSeriesBuilder
         ' leaves the layout unchanged.
         Dim layoutMode As String = Program.Parameters(6)
         If layoutMode = ResourceStrings.GetString(5061) Then
-            ReportContext.Forms.ChartForm.FilterPanel.Visible = True
-            ReportContext.Forms.ChartForm.StartDate.Visible = True
-            ReportContext.Forms.ChartForm.EndDate.Visible = True
-            ReportContext.Forms.ChartForm.SeriesList.Visible = True
-            ReportContext.Forms.ChartForm.ChartTypeGroup.Visible = True
-            ReportContext.Forms.ChartForm.OptionsPanel.Visible = True
+            ReportContext.Forms.ChartForm.StatusLabel.Visible = True
+            ReportContext.Forms.ChartForm.FromDateEdit.Visible = True
+            ReportContext.Forms.ChartForm.ToDateEdit.Visible = True
+            ReportContext.Forms.ChartForm.PageList.Visible = True
+            ReportContext.Forms.ChartForm.ModeRadio.Visible = True
+            ReportContext.Forms.ChartForm.SectionList.Visible = True
             ' ShowButton sits 10 pixels below OptionsPanel, so OptionsPanel must already have its
             ' final position and size.
-            ReportContext.Forms.ChartForm.ShowButton.Top = ReportContext.Forms.ChartForm.OptionsPanel.Top + ReportContext.Forms.ChartForm.OptionsPanel.Height + 10
+            ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
         ElseIf layoutMode = ResourceStrings.GetString(5369) Then
             ' In this mode SeriesList moves up to where FilterPanel starts.
-            ReportContext.Forms.ChartForm.SeriesList.Top = ReportContext.Forms.ChartForm.FilterPanel.Top
-            ReportContext.Forms.ChartForm.OptionsPanel.Visible = True
-            ReportContext.Forms.ChartForm.ShowButton.Top = ReportContext.Forms.ChartForm.OptionsPanel.Top + ReportContext.Forms.ChartForm.OptionsPanel.Height + 10
+            ReportContext.Forms.ChartForm.PageList.Top = ReportContext.Forms.ChartForm.StatusLabel.Top
+            ReportContext.Forms.ChartForm.SectionList.Visible = True
+            ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
         End If
     End Sub
 

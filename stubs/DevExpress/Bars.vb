@@ -1,0 +1,95 @@
+' Stand-in for DevExpress: the ribbon and bar items (DevExpress.XtraBars). DevExpress is not served anywhere
+' reachable; pages, groups and items are plain components that keep what is set on them.
+Namespace DevExpress.XtraBars
+
+    Public Class BarItem
+        Inherits Component
+        Public Property Id As Integer
+        Public Property Caption As String
+        Public Property Name As String
+    End Class
+
+    Public Class BarButtonItem
+        Inherits BarItem
+    End Class
+
+    Public Class BarItemCollection
+        Inherits System.Collections.ObjectModel.Collection(Of BarItem)
+        Public Sub AddRange(items As BarItem())
+            For Each entry In items
+                Add(entry)
+            Next
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraBars.Ribbon
+
+    Public Class RibbonForm
+        Inherits DevExpress.XtraEditors.XtraForm
+        Public Property Ribbon As RibbonControl
+        Public Property StatusBar As RibbonStatusBar
+    End Class
+
+    Public Class RibbonControl
+        Inherits Control
+        Implements ISupportInitialize
+        Public Property BarAndDockingController As Object
+        Public ReadOnly Property ExpandCollapseItem As New BarButtonItem()
+        Public ReadOnly Property Items As New BarItemCollection()
+        Public Property MaxItemId As Integer
+        Public ReadOnly Property Pages As New RibbonPageCollection()
+        Public Property StatusBar As RibbonStatusBar
+
+        Public Sub New()
+            Dock = DockStyle.Top
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class RibbonPageCollection
+        Inherits System.Collections.ObjectModel.Collection(Of RibbonPage)
+        Public Sub AddRange(pages As RibbonPage())
+            For Each page In pages
+                Add(page)
+            Next
+        End Sub
+    End Class
+
+    Public Class RibbonPage
+        Inherits Component
+        Public Property Name As String
+        Public Property Text As String
+        Public ReadOnly Property Groups As New RibbonPageGroupCollection()
+    End Class
+
+    Public Class RibbonPageGroupCollection
+        Inherits System.Collections.ObjectModel.Collection(Of RibbonPageGroup)
+        Public Sub AddRange(groups As RibbonPageGroup())
+            For Each group In groups
+                Add(group)
+            Next
+        End Sub
+    End Class
+
+    Public Class RibbonPageGroup
+        Inherits Component
+        Public Property Name As String
+        Public Property Text As String
+    End Class
+
+    Public Class RibbonStatusBar
+        Inherits Control
+        Public Property Ribbon As RibbonControl
+
+        Public Sub New()
+            Dock = DockStyle.Bottom
+        End Sub
+    End Class
+
+End Namespace
