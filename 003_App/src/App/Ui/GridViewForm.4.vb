@@ -108,9 +108,9 @@ Partial Public NotInheritable Class GridViewForm
                         StringResources.GetString(90735) _
                     )
                     values(ResourceLookup.GetInt32(19236)) = StringResources.GetString(90790)
-                    table = RecordBuilder.BuildTable( _
+                    table = Database.LoadTable( _
                         ValueHolder124.InvokeStatic(values), _
-                        InstanceHolder1233.Invoke(Program.ResultMessage, StringResources.GetString(50939), StringResources.GetString(50625)), _
+                        InstanceHolder1233.Invoke(Program.ConnectionString, StringResources.GetString(50939), StringResources.GetString(50625)), _
                         StringResources.GetString(46411), _
                         ResourceLookup.GetInt32(19240) _
                     )
@@ -127,9 +127,9 @@ Partial Public NotInheritable Class GridViewForm
                         StringResources.GetString(90735) _
                     )
                     values(ResourceLookup.GetInt32(19264)) = StringResources.GetString(90790)
-                    table = RecordBuilder.BuildTable( _
+                    table = Database.LoadTable( _
                         ValueHolder124.InvokeStatic(values), _
-                        InstanceHolder1233.Invoke(Program.ResultMessage, StringResources.GetString(50939), StringResources.GetString(50625)), _
+                        InstanceHolder1233.Invoke(Program.ConnectionString, StringResources.GetString(50939), StringResources.GetString(50625)), _
                         StringResources.GetString(46411), _
                         ResourceLookup.GetInt32(19268) _
                     )

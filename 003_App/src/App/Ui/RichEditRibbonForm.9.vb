@@ -12,7 +12,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Private Sub HandleProcessClick(ByVal sender As Object, ByVal e As EventArgs)
         Dim dataMap As Dictionary(Of String, String) = SharedHolder08.Call()
         Try
-            Select Case Program.Arguments(ResourceLookup.GetInt32(15964))
+            Select Case Program.Parameters(ResourceLookup.GetInt32(15964))
 
                 Case StringResources.GetString(46088)
 

@@ -35,7 +35,7 @@ Public NotInheritable Class WorkbookUtilities
         ' an empty code, rate and dayIndex keep their zero defaults unless the optional arguments
         ' supply them.
         If StaticHolder037.Invoke(ProtectedInstanceHolder21.Execute(code), "", ResourceLookup.GetInt32(8856) <> 0) <> ResourceLookup.GetInt32(8860) Then
-            table = RecordBuilder.GetDataTable(InstanceHolder0452.Invoke(StringResources.GetString(50169), code, StringResources.GetString(46408)), ValueHolder113.Invoke(Program.ResultMessage, Program.RemainderText), StringResources.GetString(46411), ResourceLookup.GetInt32(8864))
+            table = Database.LoadTable(InstanceHolder0452.Invoke(StringResources.GetString(50169), code, StringResources.GetString(46408)), ValueHolder113.Invoke(Program.ConnectionString, Program.DataPath), StringResources.GetString(46411), ResourceLookup.GetInt32(8864))
             ' When the record check fails, a message is shown and a fixed lookup value is returned
             ' at once. The defaultRate and dayValue overrides below never run on this path, so a
             ' caller's defaultRate is not applied.
@@ -141,7 +141,7 @@ Public NotInheritable Class WorkbookUtilities
         ' last_row and last_col are fixed starting values from the lookup table, not measured from
         ' the sheet contents.
         Dim last_row As Integer = ResourceLookup.GetInt32(11844), last_col As Integer = ResourceLookup.GetInt32(11848)
-        Dim dt As DataTable = RecordBuilder.GetDataTable(InstanceHolder0452.Invoke(StringResources.GetString(52728), Program.BeforeMatch, StringResources.GetString(52829)), ValueHolder113.Invoke(Program.ResultMessage, Program.RemainderText), StringResources.GetString(46411), ResourceLookup.GetInt32(11852))
+        Dim dt As DataTable = Database.LoadTable(InstanceHolder0452.Invoke(StringResources.GetString(52728), Program.LaunchMode, StringResources.GetString(52829)), ValueHolder113.Invoke(Program.ConnectionString, Program.DataPath), StringResources.GetString(46411), ResourceLookup.GetInt32(11852))
         ValueHolder122.Execute(ValueHolder137.Execute(StaticHolder038.Execute(InstanceHolder51.Execute(InstanceHolder0563.Execute(workbook), StringResources.GetString(46160))), StringResources.GetString(52870)), StringResources.GetString(52875))
         ValueHolder122.Execute(ValueHolder137.Execute(StaticHolder038.Execute(InstanceHolder51.Execute(InstanceHolder0563.Execute(workbook), StringResources.GetString(46160))), StringResources.GetString(52908)), StringResources.GetString(52913))
         ValueHolder122.Execute(ValueHolder137.Execute(StaticHolder038.Execute(InstanceHolder51.Execute(InstanceHolder0563.Execute(workbook), StringResources.GetString(46160))), StringResources.GetString(52946)), StringResources.GetString(52951))
@@ -160,7 +160,7 @@ Public NotInheritable Class WorkbookUtilities
 
         ' The second query reads the same four field names as the first (52988 to 52997), but
         ' writes them under a different set of column prefixes.
-        Dim _dt As DataTable = RecordBuilder.GetDataTable(InstanceHolder0452.Invoke(StringResources.GetString(53016), Program.BeforeMatch, StringResources.GetString(52829)), ValueHolder113.Invoke(Program.ResultMessage, Program.RemainderText), StringResources.GetString(46411), ResourceLookup.GetInt32(11884))
+        Dim _dt As DataTable = Database.LoadTable(InstanceHolder0452.Invoke(StringResources.GetString(53016), Program.LaunchMode, StringResources.GetString(52829)), ValueHolder113.Invoke(Program.ConnectionString, Program.DataPath), StringResources.GetString(46411), ResourceLookup.GetInt32(11884))
         For i As Integer = ResourceLookup.GetInt32(11888) To InstanceHolder1124.Execute(InstanceHolder50.Execute(_dt)) - ResourceLookup.GetInt32(11892) Step ResourceLookup.GetInt32(11912)
             ValueHolder122.Execute(ValueHolder137.Execute(StaticHolder038.Execute(InstanceHolder51.Execute(InstanceHolder0563.Execute(workbook), StringResources.GetString(46160))), ValueHolder113.Invoke(StringResources.GetString(52209), SingletonHolder042.Invoke(i + ResourceLookup.GetInt32(11896)))), SharedHolder39.Invoke(InstanceHolder1292.Execute(InstanceHolder0552.Execute(InstanceHolder50.Execute(_dt), i), StringResources.GetString(52988))))
             ValueHolder122.Execute(ValueHolder137.Execute(StaticHolder038.Execute(InstanceHolder51.Execute(InstanceHolder0563.Execute(workbook), StringResources.GetString(46160))), ValueHolder113.Invoke(StringResources.GetString(52212), SingletonHolder042.Invoke(i + ResourceLookup.GetInt32(11900)))), SharedHolder39.Invoke(InstanceHolder1292.Execute(InstanceHolder0552.Execute(InstanceHolder50.Execute(_dt), i), StringResources.GetString(52991))))
