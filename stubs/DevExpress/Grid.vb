@@ -62,6 +62,14 @@ Namespace DevExpress.XtraGrid
             If view IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then view.OnGridCellChanged(e.RowIndex, e.ColumnIndex)
         End Sub
 
+        ''' <summary>A click with either button focuses the cell under the mouse.</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            Dim view = TryCast(_mainView, GridView)
+            Dim hit = HitTest(e.X, e.Y)
+            If view IsNot Nothing AndAlso hit.Type = DataGridViewHitTestType.Cell Then view.FocusCell(hit.RowIndex, hit.ColumnIndex)
+        End Sub
+
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
             MyBase.OnMouseUp(e)
             Dim view = TryCast(_mainView, GridView)
