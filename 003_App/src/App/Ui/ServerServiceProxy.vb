@@ -206,11 +206,11 @@ Namespace App.Ui
         ''' ilId selects the province. Any rule for an unknown id or an empty list is applied by the
         ''' server, not here.
         ''' </summary>
-        Public Function BetonFirmaList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValnelixMobil1015.SonucOfArrayOfBetonFirmaOF0CRfDP Implements TalviNix.ValnelixMobil1015.IServerService.BetonFirmaList
+        Public Function BetonFirmaList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValneLixMobilServis.SonucOfArrayOfBetonFirmaOF0CRfDP Implements TalviNix.ValnelixMobil1015.IServerService.BetonFirmaList
             Return MyBase.Channel.BetonFirmaList(kullaniciAdi, sifre, ilId)
         End Function
 
-        Public Function LaboratuvarList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValnelixMobil1015.SonucOfArrayOfLaboratuvarOF0CRfDP Implements TalviNix.ValnelixMobil1015.IServerService.LaboratuvarList
+        Public Function LaboratuvarList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValneLixMobilServis.SonucOfArrayOfLaboratuvarOF0CRfDP Implements TalviNix.ValnelixMobil1015.IServerService.LaboratuvarList
             Return MyBase.Channel.LaboratuvarList(kullaniciAdi, sifre, ilId)
         End Function
 
@@ -218,8 +218,8 @@ Namespace App.Ui
         ''' Overload without yetki. Each overload is bound through its own Implements clause, so
         ''' removing either one stops the class from compiling against IServerService.
         ''' </summary>
-        Public Function FirmaKullaniciKaydet(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal mobilKullaniciAdi As String) As TalviNix.ValnelixMobil1015.SonucOflong Implements TalviNix.ValnelixMobil1015.IServerService.FirmaKullaniciKaydet
-            Return MyBase.Channel.FirmaKullaniciKaydet(kullaniciAdi, sifre, mobilKullaniciAdi)
+        Public Function FirmaKullaniciKaydet(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal mobilKullaniciAdi As String) As TalviNix.ValnelixMobil1015.SonucOflong
+            Return Me.FirmaKullaniciKaydet(kullaniciAdi, sifre, mobilKullaniciAdi, Nothing)
         End Function
     End Class
 

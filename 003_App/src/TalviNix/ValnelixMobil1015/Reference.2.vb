@@ -10,7 +10,7 @@ Namespace TalviNix.ValnelixMobil1015
     Public Interface ICommonServices
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/ServerTime", ReplyAction:="http://tempuri.org/ICommonServices/ServerTimeResponse")>  _
-        Function ServerTime() As TalviNix.ValnelixMobil1015.SonucOfdateTime
+        Function ServerTime() As TalviNix.ValneLixMobilServis.SonucOfdateTime
     End Interface
     
     ''' <summary>
@@ -164,10 +164,10 @@ Namespace TalviNix.ValnelixMobil1015
         ''' value.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IServerService/BetonFirmaList", ReplyAction:="http://tempuri.org/IServerService/BetonFirmaListResponse")>  _
-        Function BetonFirmaList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValnelixMobil1015.SonucOfArrayOfBetonFirmaOF0CRfDP
+        Function BetonFirmaList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValneLixMobilServis.SonucOfArrayOfBetonFirmaOF0CRfDP
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IServerService/LaboratuvarList", ReplyAction:="http://tempuri.org/IServerService/LaboratuvarListResponse")>  _
-        Function LaboratuvarList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValnelixMobil1015.SonucOfArrayOfLaboratuvarOF0CRfDP
+        Function LaboratuvarList(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As TalviNix.ValneLixMobilServis.SonucOfArrayOfLaboratuvarOF0CRfDP
     End Interface
     
 End Namespace

@@ -13,13 +13,10 @@ Namespace TalviNix.ValnelixMobil1015
      System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOflong)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfArrayOfFirmaKullaniciOF0CRfDP)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfArrayOfImalatOF0CRfDP)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfArrayOfBetonFirmaOF0CRfDP)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfArrayOfLaboratuvarOF0CRfDP)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfArrayOfSilinenKayitOF0CRfDP)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfArrayOfImalatFotoOF0CRfDP)),  _
      System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfArrayOfSantiyeNotOF0CRfDP)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfstring)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfdateTime))>  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SonucOfstring))>  _
     Public Class Sonuc
         Inherits Object
         Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged

@@ -134,8 +134,6 @@ End Class
  System.Runtime.Serialization.KnownTypeAttribute(GetType(SantiyeTarih)), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(Santiye)), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(Hakedis)), _
- System.Runtime.Serialization.KnownTypeAttribute(GetType(Laboratuvar)), _
- System.Runtime.Serialization.KnownTypeAttribute(GetType(BetonFirma)), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(SantiyeRehber)), _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(BaseSecurityEntity))> _
@@ -258,8 +256,6 @@ End Class
 <System.Serializable(), _
  System.Runtime.Serialization.DataContractAttribute(Namespace:="http://schemas.datacontract.org/2004/07/Entity", Name:="BaseSecurityEntity"), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(FirmaKullanici)), _
- System.Runtime.Serialization.KnownTypeAttribute(GetType(Laboratuvar)), _
- System.Runtime.Serialization.KnownTypeAttribute(GetType(BetonFirma)), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(ImalatFoto)), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(SantiyeRehber)), _
  System.Runtime.Serialization.KnownTypeAttribute(GetType(Hakedis)), _
