@@ -7,10 +7,43 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Caption As String
         Public Property Name As String
+        Public Property Enabled As Boolean = True
+        Public Property Visible As Boolean = True
+        Public Property Glyph As Image
+        Public Property LargeGlyph As Image
     End Class
 
     Public Class BarButtonItem
         Inherits BarItem
+    End Class
+
+    Public Class BarStaticItem
+        Inherits BarItem
+    End Class
+
+    Public Class RibbonGalleryBarItem
+        Inherits BarItem
+    End Class
+
+    ''' <summary>An item that holds other items: a button group, or a drop-down of commands.</summary>
+    Public Class BarButtonGroup
+        Inherits BarItem
+        Public ReadOnly Property ItemLinks As New BarItemCollection()
+    End Class
+
+    Public Class BarSubItem
+        Inherits BarItem
+        Public ReadOnly Property ItemLinks As New BarItemCollection()
+    End Class
+
+    ''' <summary>An item that shows an in-place editor set up by a repository item.</summary>
+    Public Class BarEditItem
+        Inherits BarItem
+        Public Property Edit As DevExpress.XtraEditors.Repository.RepositoryItem
+    End Class
+
+    Public Class PopupControlContainer
+        Inherits Panel
     End Class
 
     Public Class BarItemCollection
@@ -40,6 +73,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Items As New BarItemCollection()
         Public Property MaxItemId As Integer
         Public ReadOnly Property Pages As New RibbonPageCollection()
+        Public ReadOnly Property PageCategories As New System.Collections.ObjectModel.Collection(Of RibbonPageCategory)()
         Public Property StatusBar As RibbonStatusBar
 
         Public Sub New()
@@ -81,6 +115,21 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits Component
         Public Property Name As String
         Public Property Text As String
+        Public ReadOnly Property ItemLinks As New BarItemCollection()
+    End Class
+
+    ''' <summary>A set of contextual pages that the ribbon shows only while Visible.</summary>
+    Public Class RibbonPageCategory
+        Inherits Component
+        Public Property Text As String
+        Public Property Visible As Boolean
+        Public ReadOnly Property Pages As New RibbonPageCollection()
+    End Class
+
+    Public Class ApplicationMenu
+        Inherits Component
+        Public Property Ribbon As RibbonControl
+        Public ReadOnly Property ItemLinks As New BarItemCollection()
     End Class
 
     Public Class RibbonStatusBar
