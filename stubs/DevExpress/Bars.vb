@@ -135,10 +135,20 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonStatusBar
         Inherits Control
         Public Property Ribbon As RibbonControl
+        Public ReadOnly Property ItemLinks As New BarItemCollection()
 
         Public Sub New()
             Dock = DockStyle.Bottom
         End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.Utils
+
+    ''' <summary>A list of images for bar items.</summary>
+    Public Class ImageCollection
+        Inherits Component
     End Class
 
 End Namespace
