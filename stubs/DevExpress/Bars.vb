@@ -118,11 +118,9 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property ItemLinks As New BarItemCollection()
     End Class
 
-    ''' <summary>A set of contextual pages that the ribbon shows only while Visible.</summary>
+    ''' <summary>A set of contextual pages of the ribbon.</summary>
     Public Class RibbonPageCategory
         Inherits Component
-        Public Property Text As String
-        Public Property Visible As Boolean
         Public ReadOnly Property Pages As New RibbonPageCollection()
     End Class
 
@@ -146,7 +144,7 @@ End Namespace
 
 Namespace DevExpress.Utils
 
-    ''' <summary>A list of images for bar items.</summary>
+    ''' <summary>The images of bar items; the stand-in keeps none.</summary>
     Public Class ImageCollection
         Inherits Component
     End Class
