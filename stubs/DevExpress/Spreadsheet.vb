@@ -12,7 +12,6 @@ Imports SS = NPOI.SS.UserModel
 Namespace DevExpress.Spreadsheet
 
     Public Enum DocumentFormat
-        Undefined
         Xlsx
         Xls
         Csv
@@ -81,10 +80,7 @@ Namespace DevExpress.Spreadsheet
                     For Each row As SS.IRow In source
                         For Each cell In row.Cells
                             Dim type = cell.CellType
-                            If type = SS.CellType.Formula Then
-                                sheet.SetFormula(cell.RowIndex, cell.ColumnIndex, "=" & cell.CellFormula)
-                                type = cell.CachedFormulaResultType
-                            End If
+                            If type = SS.CellType.Formula Then type = cell.CachedFormulaResultType
                             Dim value As Object = Nothing
                             Select Case type
                                 Case SS.CellType.Numeric
@@ -95,6 +91,7 @@ Namespace DevExpress.Spreadsheet
                                     value = cell.BooleanCellValue
                             End Select
                             If value IsNot Nothing Then sheet.SetValue(cell.RowIndex, cell.ColumnIndex, value)
+                            If cell.CellType = SS.CellType.Formula Then sheet.SetFormula(cell.RowIndex, cell.ColumnIndex, "=" & cell.CellFormula)
                         Next
                     Next
                 Next
@@ -529,9 +526,6 @@ Namespace DevExpress.Spreadsheet.Functions
             End Get
         End Property
         Public Shared Widening Operator CType(value As String) As ParameterValue
-            Return New ParameterValue(value)
-        End Operator
-        Public Shared Widening Operator CType(value As Double) As ParameterValue
             Return New ParameterValue(value)
         End Operator
     End Class
