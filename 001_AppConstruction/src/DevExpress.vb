@@ -6,10 +6,10 @@ Partial Public NotInheritable Class BuildingRightsForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub BuildChart()
-        ChartControl1.Series.Clear()
+        clChartYFMiktarDagilim.Series.Clear()
         Dim table As DataTable
-        Dim query As String = "" & Program.DatabaseName & ""
-        table = Program.QueryTable(query, "")
+        Dim query As String = "" & Program.LaunchMode & ""
+        table = Program.LoadTable(query, "")
         Dim series1 As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series()
         series1.Name = ""
         series1.DataSource = table
@@ -20,11 +20,11 @@ Partial Public NotInheritable Class BuildingRightsForm
         Dim series2 As DevExpress.XtraCharts.Series
         values1.AddRange(New String() {""})
         series1.LabelsVisibility = DevExpress.Utils.DefaultBoolean.True
-        Dim index1 As Integer = ChartControl1.Series.Add(series1)
-        CType(ChartControl1.Diagram, DevExpress.XtraCharts.XYDiagram).AxisX.Title.Text = ""
+        Dim index1 As Integer = clChartYFMiktarDagilim.Series.Add(series1)
+        CType(clChartYFMiktarDagilim.Diagram, DevExpress.XtraCharts.XYDiagram).AxisX.Title.Text = ""
 
-        query = "" & Program.DatabaseName & "" & Program.DatabaseName & ""
-        table = Program.QueryTable(query, "")
+        query = "" & Program.LaunchMode & "" & Program.LaunchMode & ""
+        table = Program.LoadTable(query, "")
         series2 = New DevExpress.XtraCharts.Series()
         series2.Name = ""
         series2.DataSource = table
@@ -33,15 +33,15 @@ Partial Public NotInheritable Class BuildingRightsForm
         Dim values2 As DevExpress.XtraCharts.ValueDataMemberCollection = series2.ValueDataMembers
         values2.AddRange(New String() {""})
         series2.LabelsVisibility = DevExpress.Utils.DefaultBoolean.True
-        Dim index2 As Integer = ChartControl1.Series.Add(series2)
+        Dim index2 As Integer = clChartYFMiktarDagilim.Series.Add(series2)
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cltoolStripParametre.Click
         Dim table As DataTable
         Dim amount As Single
         Dim rowHandle As Integer
-        Dim rowCount As Integer = GridView1.RowCount
-        rowHandle = GridView1.FocusedRowHandle
+        Dim rowCount As Integer = clGridViewYF.RowCount
+        rowHandle = clGridViewYF.FocusedRowHandle
         Dim termDate As Date
         Dim recordCount As Integer = 0
 
@@ -50,21 +50,21 @@ Partial Public NotInheritable Class BuildingRightsForm
         End If
 
         If rowHandle < rowCount - 1 And rowHandle = 0 Then
-            amount = CSng(GridView1.GetRowCellValue(rowHandle + 1, colAmount))
-            termDate = CDate(GridView1.GetRowCellValue(rowHandle + 1, colDate))
+            amount = CSng(clGridViewYF.GetRowCellValue(rowHandle + 1, clGridColYFUretimTipi))
+            termDate = CDate(clGridViewYF.GetRowCellValue(rowHandle + 1, clGridColYFSaat))
         End If
 
         If rowHandle < rowCount - 1 And rowHandle > 0 Then
-            amount = CSng(GridView1.GetRowCellValue(rowHandle + 1, colAmount) - GridView1.GetRowCellValue(rowHandle - 1, colAmount))
-            termDate = CDate(GridView1.GetRowCellValue(rowHandle + 1, colDate))
+            amount = CSng(clGridViewYF.GetRowCellValue(rowHandle + 1, clGridColYFUretimTipi) - clGridViewYF.GetRowCellValue(rowHandle - 1, clGridColYFUretimTipi))
+            termDate = CDate(clGridViewYF.GetRowCellValue(rowHandle + 1, clGridColYFSaat))
         End If
 
-        recordCount = Program.QueryInt("" & GridView1.GetFocusedRowCellValue(""), "")
-        GridView1.FocusedRowHandle = rowHandle
+        recordCount = Program.ExecuteCount("" & clGridViewYF.GetFocusedRowCellValue(""), "")
+        clGridViewYF.FocusedRowHandle = rowHandle
 
         If rowHandle < rowCount - 1 Then
-            table = Program.QueryTable("" & Program.DatabaseName & "" & amount.ToString().Replace("", "") & "" & Format(termDate, "") & "", "")
-            GridView1.SetRowCellValue(rowHandle, "", table.Rows(0)(0))
+            table = Program.LoadTable("" & Program.LaunchMode & "" & amount.ToString().Replace("", "") & "" & Format(termDate, "") & "", "")
+            clGridViewYF.SetRowCellValue(rowHandle, "", table.Rows(0)(0))
             If Not ValidateRow(rowHandle) Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation, "")
                 Return
