@@ -1,8 +1,8 @@
 ' Stand-in for DevExpress: the spreadsheet (DevExpress.Spreadsheet, DevExpress.XtraSpreadsheet and its UI
 ' namespace). DevExpress is not served anywhere reachable. A workbook holds worksheets of cells in memory;
 ' reading and writing xls/xlsx is handed to NPOI, csv is read and written here. The control shows the active
-' sheet through a DataGridView. Formulas are kept as text (no calculation). Ribbon pages, groups and command
-' items are plain components that keep what is set on them.
+' sheet through a DataGridView. Formulas are kept as text (no calculation); custom functions are kept in the
+' workbook's list. Ribbon pages, groups and command items are plain components that keep what is set on them.
 Imports System.IO
 Imports System.Text.RegularExpressions
 Imports DevExpress.XtraBars
@@ -28,7 +28,11 @@ Namespace DevExpress.Spreadsheet
         ReadOnly Property Worksheets As WorksheetCollection
         ''' <summary>Cells of the active worksheet by reference.</summary>
         ReadOnly Property Range As IRangeProvider
+        ReadOnly Property CustomFunctions As CustomFunctionCollection
     End Interface
+
+    ''' <summary>The custom functions registered with a workbook.</summary>
+    Public Class CustomFunctionCollection : Inherits System.Collections.ObjectModel.Collection(Of Functions.ICustomFunction) : End Class
 
     Public Interface IRangeProvider
         Default ReadOnly Property Item(reference As String) As CellRange
@@ -53,6 +57,8 @@ Namespace DevExpress.Spreadsheet
 
         ''' <summary>True once a cell changed after the last load or save.</summary>
         Public Property Modified As Boolean
+
+        Public ReadOnly Property CustomFunctions As New CustomFunctionCollection() Implements IWorkbook.CustomFunctions
 
         Public Sub Load(stream As Stream, format As DocumentFormat)
             Worksheets.Clear()
@@ -557,6 +563,15 @@ Namespace DevExpress.XtraSpreadsheet
     Public Class SpreadsheetControl
         Inherits DataGridView
         Private ReadOnly _book As New DevExpress.Spreadsheet.Workbook()
+
+        ''' <summary>Raised with an exception the control's own work met; unless Handled, the grid's default follows.</summary>
+        Public Event UnhandledException As EventHandler(Of SpreadsheetUnhandledExceptionEventArgs)
+
+        Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
+            Dim args As New SpreadsheetUnhandledExceptionEventArgs(e.Exception)
+            RaiseEvent UnhandledException(Me, args)
+            If Not args.Handled Then MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
+        End Sub
 
         Public Sub New()
             VirtualMode = True

@@ -2,11 +2,11 @@ Namespace App.Ui
 Partial Public Class BaseDialogForm
 
     Private Sub BaseDialogForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-
+        SaveFormPosition(Me)
     End Sub
 
     Private Sub BaseDialogForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-
+        RestoreFormPosition(Me)
     End Sub
 
     Private Sub SaveFormPosition(ByVal form As DevExpress.XtraEditors.XtraForm)

@@ -2,12 +2,12 @@ Namespace App.Ui
 Partial Public NotInheritable Class GridViewForm
     Inherits BaseDialogForm
 
-    Private Sub HandleSaveClick(sender As Object, e As EventArgs)
+    Private Sub HandleSaveClick(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Dim Method_Name As String = ""
         Dim fName As String = ""
         Method_Name = ""
         ' Any index but 0 or 1, such as -1 with no selection, leaves Method_Name empty.
-        Select Case FormatSelector.SelectedIndex
+        Select Case RadioGroup1.SelectedIndex
             Case 0
                 Method_Name = StringResources.GetString(46093)
             Case 1

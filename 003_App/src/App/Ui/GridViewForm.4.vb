@@ -10,25 +10,25 @@ Partial Public NotInheritable Class GridViewForm
     ''' Fills the year list, then preselects month, year and report kind. The year is declared
     ''' outside Try so the handler can log how far the loop got; a failure before the loop logs 0.
     ''' </summary>
-    Private Sub HandleLoad(sender As Object, e As EventArgs)
+    Private Sub HandleLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim year As Integer
         Try
             _reportTitle = BuildStatusMessage()
             ' Visual Basic evaluates the start, end and step of a For loop once, before the first
             ' pass, so the upper year bound cannot change while entries are added.
             For year = ResourceLookup.GetInt32(19164) To SingletonHolder13.InvokeStatic(ValueHolder100.InvokeStatic()) Step ResourceLookup.GetInt32(19168)
-                InstanceHolder0802.Invoke(SingletonHolder17.Invoke(ValueHolder082.Invoke(cmbYear)), year)
+                InstanceHolder0802.Invoke(SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit2)), year)
             Next
             ' The month index is the lookup value minus a fixed offset, so the list position and
             ' the month value differ by that offset.
-            InstanceHolder028.Invoke(cmbMonth, InstanceHolder1283.InvokeStatic(ValueHolder100.InvokeStatic()) - ResourceLookup.GetInt32(19172))
+            InstanceHolder028.Invoke(ComboBoxEdit1, InstanceHolder1283.InvokeStatic(ValueHolder100.InvokeStatic()) - ResourceLookup.GetInt32(19172))
             ProtectedInstanceHolder01.Invoke( _
-                cmbYear, _
+                ComboBoxEdit2, _
                 SingletonHolder042.InvokeStatic( _
                     SingletonHolder13.InvokeStatic(ValueHolder100.InvokeStatic()) _
                 ) _
             )
-            InstanceHolder0772.Invoke(reportTypeSelector, ResourceLookup.GetInt32(19176))
+            InstanceHolder0772.Invoke(RadioGroup1, ResourceLookup.GetInt32(19176))
         Catch ex As Exception
             ExceptionLogger.LogErrorWithValue(ex, Me, sender, e, year)
             ' Throw without an argument keeps the original stack trace, so callers still see the
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class GridViewForm
         End Try
     End Sub
 
-    Private Sub HandleRefresh(sender As Object, e As EventArgs)
+    Private Sub HandleRefresh(sender As Object, e As EventArgs) Handles ComboBoxEdit1.SelectedIndexChanged, ComboBoxEdit2.SelectedIndexChanged, ComboBoxEdit3.SelectedIndexChanged, ComboBoxEdit4.SelectedIndexChanged
         Try
             RunReport()
         Catch ex As Exception
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class GridViewForm
     Private Sub BuildMonthlyReport( _
         sender As Object, _
         e As EventArgs _
-    )
+    ) Handles RadioGroup1.SelectedIndexChanged
         Dim table As DataTable
         Dim startDate As Date
         Dim endDate As Date
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class GridViewForm
             Dim monthText As String = StringResources.GetString(76132)
             ' Inverse of the load step: list position plus an offset gives the month value used
             ' for the start date.
-            Dim month As Integer = StaticHolder143.Invoke(cmbMonth) + ResourceLookup.GetInt32(19180)
+            Dim month As Integer = StaticHolder143.Invoke(ComboBoxEdit1) + ResourceLookup.GetInt32(19180)
             startDate = ValueHolder088.InvokeStatic( _
                 InstanceHolder34.InvokeStatic( _
                     monthText, _
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class GridViewForm
                         ChrW(ResourceLookup.GetInt32(19188)) _
                     ), _
                     StringResources.GetString(76139), _
-                    InstanceHolder062.Invoke(cmbYear) _
+                    InstanceHolder062.Invoke(ComboBoxEdit2) _
                 ) _
             )
             ' The end date is derived only from the start date, so it always follows the chosen
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class GridViewForm
             Dim values As String()
             ' Only selections 0 and 1 build a table. The result-list steps below need the table
             ' from one of these branches.
-            Select Case InstanceHolder0782.Invoke(reportTypeSelector)
+            Select Case InstanceHolder0782.Invoke(RadioGroup1)
                 Case 0
                     ' Both layouts fill the same entries in the same slots. They differ only in
                     ' the first entry, the last BuildTable argument and the grid layout, so a
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class GridViewForm
                         StringResources.GetString(46411), _
                         ResourceLookup.GetInt32(19240) _
                     )
-                    InstanceHolder0693.Invoke(gridView, StringResources.GetString(74269))
+                    InstanceHolder0693.Invoke(GridView1, StringResources.GetString(74269))
                 Case 1
                     values = StringArrayFactory.Create(ResourceLookup.GetInt32(19244))
                     values(ResourceLookup.GetInt32(19248)) = StringResources.GetString(90819)
@@ -133,19 +133,19 @@ Partial Public NotInheritable Class GridViewForm
                         StringResources.GetString(46411), _
                         ResourceLookup.GetInt32(19268) _
                     )
-                    InstanceHolder0693.Invoke(gridView, StringResources.GetString(90999))
+                    InstanceHolder0693.Invoke(GridView1, StringResources.GetString(90999))
             End Select
-            InstanceHolder1213.Invoke(SingletonHolder17.Invoke(ValueHolder082.Invoke(cmbResults)))
+            InstanceHolder1213.Invoke(SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit4)))
             ' This fixed entry goes in before the row entries, so row entries start one position
             ' after it.
             InstanceHolder0802.Invoke( _
-                SingletonHolder17.Invoke(ValueHolder082.Invoke(cmbResults)), _
+                SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit4)), _
                 StringResources.GetString(73685) _
             )
             ' One entry per table row; the bounds are read once before the first pass.
             For rowIndex = ResourceLookup.GetInt32(19272) To InstanceHolder1124.Invoke(InstanceHolder50.Invoke(table)) - ResourceLookup.GetInt32(19276) Step ResourceLookup.GetInt32(19284)
                 InstanceHolder0802.Invoke( _
-                    SingletonHolder17.Invoke(ValueHolder082.Invoke(cmbResults)), _
+                    SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit4)), _
                     ValueHolder146.Invoke( _
                         InstanceHolder59.Invoke( _
                             InstanceHolder0552.Invoke(InstanceHolder50.Invoke(table), rowIndex), _
@@ -156,8 +156,8 @@ Partial Public NotInheritable Class GridViewForm
             Next
             ' This selection runs only after the list is filled, so the chosen position already
             ' exists.
-            InstanceHolder028.Invoke(cmbResults, ResourceLookup.GetInt32(19288))
-            InstanceHolder102.Invoke(resultGrid)
+            InstanceHolder028.Invoke(ComboBoxEdit4, ResourceLookup.GetInt32(19288))
+            InstanceHolder102.Invoke(GridControl1)
         Catch ex As Exception
             ExceptionLogger.LogErrorWithValues(ex, Me, sender, e, table, startDate, endDate, rowIndex)
             Throw
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class GridViewForm
     Private Sub HandleCellMerge( _
         sender As Object, _
         e As CellMergeEventArgs _
-    )
+    ) Handles GridView1.CellMerge
         Try
             InstanceHolder0592.Invoke(e, ResourceLookup.GetInt32(19292) <> 0)
             If (If(StaticHolder037.InvokeStatic( _
@@ -190,12 +190,12 @@ Partial Public NotInheritable Class GridViewForm
                 ' cells merge only when their rows share that key.
                 If SingletonHolder32.InvokeStatic( _
                             SingletonHolder04.Invoke( _
-                                gridView, _
+                                GridView1, _
                                 InstanceHolder034.Invoke(e), _
                                 StringResources.GetString(46482) _
                             ), _
                             SingletonHolder04.Invoke( _
-                                gridView, _
+                                GridView1, _
                                 SingletonHolder143.Invoke(e), _
                                 StringResources.GetString(46482) _
                             ), _
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class GridViewForm
         End Try
     End Sub
 
-    Private Sub HandleFormShown(sender As Object, e As EventArgs)
+    Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Try
         Catch ex As Exception
             ExceptionLogger.LogError(ex, Me, sender, e)

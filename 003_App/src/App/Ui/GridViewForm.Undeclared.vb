@@ -1,25 +1,9 @@
 Namespace App.Ui
     ''' <summary>
-    ''' Names the form's code uses that no other file declares, declared here so that it builds. Nothing assigns
-    ''' these fields yet: joining them to the controls that InitializeComponent creates is a later step.
+    ''' Members the form's code calls that no other file holds, written from their callers.
     ''' </summary>
     Partial Public NotInheritable Class GridViewForm
         Inherits BaseDialogForm
-
-        Friend WithEvents YearEdit As DevExpress.XtraEditors.ComboBoxEdit
-        Friend WithEvents MonthEdit As DevExpress.XtraEditors.ComboBoxEdit
-        Friend WithEvents ReportTypeEdit As DevExpress.XtraEditors.ComboBoxEdit
-        Friend WithEvents BranchEdit As DevExpress.XtraEditors.ComboBoxEdit
-        Friend WithEvents PeriodTypeEdit As DevExpress.XtraEditors.RadioGroup
-        Friend WithEvents ReportGridControl As DevExpress.XtraGrid.GridControl
-        Friend WithEvents ReportGridView As DevExpress.XtraGrid.Views.Grid.GridView
-        Friend WithEvents cmbYear As DevExpress.XtraEditors.ComboBoxEdit
-        Friend WithEvents cmbMonth As DevExpress.XtraEditors.ComboBoxEdit
-        Friend WithEvents cmbResults As DevExpress.XtraEditors.ComboBoxEdit
-        Friend WithEvents reportTypeSelector As DevExpress.XtraEditors.RadioGroup
-        Friend WithEvents gridView As DevExpress.XtraGrid.Views.Grid.GridView
-        Friend WithEvents resultGrid As DevExpress.XtraGrid.GridControl
-        Friend WithEvents FormatSelector As DevExpress.XtraEditors.ComboBoxEdit
 
         ''' <summary>The folder the program runs from, which holds its macro files.</summary>
         Private Function MacroAddressAll() As String

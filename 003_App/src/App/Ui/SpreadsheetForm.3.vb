@@ -7,13 +7,13 @@ Namespace App.Ui
 Partial Public NotInheritable Class SpreadsheetForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ConfirmSaveOnClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub ConfirmSaveOnClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Er is declared outside the Try so the Catch block can log it; if the failure happens
         ' before the dialog returns, it still holds its default value.
         Dim Er As DialogResult
         Try
             'Doing checks
-            If Not InstanceHolder1322.Invoke(ModifiedIndicator) Then
+            If Not InstanceHolder1322.Invoke(SpreadsheetControl1) Then
                 ' When this check fails, no prompt is shown and the handler leaves the closing
                 ' untouched.
                 Return
@@ -23,7 +23,7 @@ Partial Public NotInheritable Class SpreadsheetForm
             Er = CType(ValueHolder028.Show(StringResources.GetString(49987), CType(ResourceLookup.GetInt32(8796), MsgBoxStyle), StringResources.GetString(50110)), DialogResult)
             If CInt(Er) = ResourceLookup.GetInt32(8800) Then
                 ' The format is passed explicitly as Xls rather than taken from _filePath.
-                InstanceHolder1203.Invoke(Spreadsheet1, _filePath, DevExpress.Spreadsheet.DocumentFormat.Xls)
+                InstanceHolder1203.Invoke(SpreadsheetControl1, _filePath, DevExpress.Spreadsheet.DocumentFormat.Xls)
             ElseIf CInt(Er) = ResourceLookup.GetInt32(8804) Then
                 InstanceHolder1324.Invoke(e, ResourceLookup.GetInt32(8808) <> 0)
             End If
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class SpreadsheetForm
         End Try
     End Sub
 
-    Private Sub HandleUnhandledException(ByVal sender As Object, ByVal e As DevExpress.XtraSpreadsheet.SpreadsheetUnhandledExceptionEventArgs)
+    Private Sub HandleUnhandledException(ByVal sender As Object, ByVal e As DevExpress.XtraSpreadsheet.SpreadsheetUnhandledExceptionEventArgs) Handles SpreadsheetControl1.UnhandledException
         Try
             Dim result As MsgBoxResult = ValueHolder028.Show(InstanceHolder051.Invoke(StaticHolder054.Invoke(e)), CType(ResourceLookup.GetInt32(8812), MsgBoxStyle), StateHolder.SharedState)
             SingletonHolder064.Invoke(e, ResourceLookup.GetInt32(8816) <> 0)

@@ -9,13 +9,6 @@ Namespace App.Ui
         Inherits DevExpress.XtraEditors.XtraForm
 
         Friend WithEvents SpreadsheetControl1 As DevExpress.XtraSpreadsheet.SpreadsheetControl
-        ''' <summary>
-        ''' Other names the form's code uses for its spreadsheet; no file declares them. Declared here so that the
-        ''' form builds, they are not joined to SpreadsheetControl1 yet.
-        ''' </summary>
-        Friend WithEvents Spreadsheet As DevExpress.XtraSpreadsheet.SpreadsheetControl
-        Friend WithEvents Spreadsheet1 As DevExpress.XtraSpreadsheet.SpreadsheetControl
-        Friend WithEvents ModifiedIndicator As DevExpress.XtraSpreadsheet.SpreadsheetControl
 
         <System.Diagnostics.DebuggerStepThrough()>
         Private Sub InitializeComponent()

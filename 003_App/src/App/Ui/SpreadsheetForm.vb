@@ -8,6 +8,7 @@ Partial Public NotInheritable Class SpreadsheetForm
 
     Public Sub New(filePath As String, Optional fileExtension As String = ".xls")
         Me.InitializeComponent()
+        Workbook.CustomFunctions.Add(New NumberToTextFunction())
 
         ' When the path equals this resource string, no document is loaded, but the path is still
         ' stored below.
