@@ -33,6 +33,8 @@ Namespace DevExpress.XtraRichEdit
         Public Event StartHeaderFooterEditing As HeaderFooterEditingEventHandler
         Public Event FinishHeaderFooterEditing As HeaderFooterEditingEventHandler
         Public Event ContentChanged As EventHandler
+        ''' <summary>Raised when saving the document fails; unless a handler sets Handled, the error is thrown on.</summary>
+        Public Event UnhandledException(sender As Object, e As RichEditUnhandledExceptionEventArgs)
 
         Public Sub New()
             Document = New Document(Me)
@@ -47,8 +49,14 @@ Namespace DevExpress.XtraRichEdit
         Public Sub SaveDocument()
             Using dialog As New SaveFileDialog() With {.Filter = "Rich Text Format (*.rtf)|*.rtf"}
                 If dialog.ShowDialog() = DialogResult.OK Then
-                    SaveFile(dialog.FileName)
-                    Modified = False
+                    Try
+                        SaveFile(dialog.FileName)
+                        Modified = False
+                    Catch ex As Exception
+                        Dim args As New RichEditUnhandledExceptionEventArgs(ex)
+                        RaiseEvent UnhandledException(Me, args)
+                        If Not args.Handled Then Throw
+                    End Try
                 End If
             End Using
         End Sub

@@ -49,10 +49,10 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>BarItem.Caption = value.</summary>
+    ''' <summary>TextEdit.Text = value.</summary>
     Friend NotInheritable Class StaticHolder023
         Public Shared Sub c6df41b592b0e1dbef64d23ab8ca0f2eb(ByVal target As Object, ByVal value As String)
-            target.Caption = value
+            target.Text = value
         End Sub
     End Class
 
@@ -70,10 +70,10 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>RichEditControl.ReadOnly = value.</summary>
+    ''' <summary>Filling of the skins gallery item with the skins (SkinHelper.InitSkinGallery(item, useCustomSkins)).
+    ''' The stand-in forms have no skins, so there is nothing to fill.</summary>
     Friend NotInheritable Class ValueHolder051
         Public Shared Sub Run(ByVal target As Object, ByVal value As Boolean)
-            target.ReadOnly = value
         End Sub
     End Class
 

@@ -16,16 +16,16 @@ Partial Public NotInheritable Class RichEditRibbonForm
         End If
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, choiceComboBox.SelectedIndexChanged
         Dim firstIndex As Integer
         Dim entries As DevExpress.XtraEditors.ListBoxControl
         Dim lastIndex As Integer
         Dim index As Integer
         Dim extraIndex As Integer
-        entries = Me.EntryList
+        entries = Me.itemListBox
         ' Each category maps to a fixed inclusive key range. Any other selection leaves both
         ' bounds at 0, so only key 0 is read.
-        Select Case Me.CategoryGroup.SelectedIndex
+        Select Case Me.choiceComboBox.SelectedIndex
             Case 0
                 firstIndex = 6
                 lastIndex = 21
@@ -54,21 +54,21 @@ Partial Public NotInheritable Class RichEditRibbonForm
         For index = firstIndex To lastIndex Step 1
             ' Only the first key clears the list, so later keys append. For example, category 2
             ' reads keys 44 to 47 and shows at most four entries.
-            Me.FillListRange(index, Me.EntryList, CBool(IIf(index = firstIndex, True, False)))
+            Me.FillListRange(index, Me.itemListBox, CBool(IIf(index = firstIndex, True, False)))
         Next
         Select Case firstIndex
             Case 6
 
                 For extraIndex = 7 To 8 Step 1
-                    Me.FillListRange(extraIndex, Me.EntryList, False)
+                    Me.FillListRange(extraIndex, Me.itemListBox, False)
                 Next
 
         End Select
         ' The search box is passed as sender because RefreshEntries casts sender to a TextEdit.
-        Me.RefreshEntries(Me.SearchTextEdit, e)
+        Me.RefreshEntries(Me.textEdit, e)
     End Sub
 
-    Private Sub RefreshEntries(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshEntries(ByVal sender As Object, ByVal e As EventArgs) Handles textEdit.TextChanged
         Dim editor As DevExpress.XtraEditors.TextEdit
         Dim matches As List(Of String)
         Dim pattern As String
@@ -79,24 +79,24 @@ Partial Public NotInheritable Class RichEditRibbonForm
         ' entry.
         pattern = editor.Text.ToUpper
         matches = New List(Of String)
-        For Each entry In Me.EntryList.Items
+        For Each entry In Me.itemListBox.Items
             If entry.ToUpper.Contains(pattern) Then
                 matches.Add(entry)
             End If
 
         Next entry
 
-        Me.EntryList.DataSource = matches
+        Me.itemListBox.DataSource = matches
     End Sub
 
     Private Sub ConfirmExit(ByVal sender As Object, ByVal e As FormClosingEventArgs)
         Dim answer As DialogResult
-        If Me.DocumentEditor.Modified Then
+        If Me.richEditControl.Modified Then
 
             ' Yes saves and lets the form close, while No cancels closing.
             answer = CType(MsgBox(StringResources.GetString(49987), MsgBoxStyle.YesNo, StateHolder.SharedState), DialogResult)
             If answer = DialogResult.Yes Then
-                Me.DocumentEditor.SaveDocument()
+                Me.richEditControl.SaveDocument()
             ElseIf answer = DialogResult.No Then
                 e.Cancel = True
             End If
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         End If
     End Sub
 
-    Private Sub HandleRichEditError(ByVal sender As Object, ByVal e As DevExpress.XtraRichEdit.RichEditUnhandledExceptionEventArgs)
+    Private Sub HandleRichEditError(ByVal sender As Object, ByVal e As DevExpress.XtraRichEdit.RichEditUnhandledExceptionEventArgs) Handles richEditControl.UnhandledException
         Dim answer As MsgBoxResult
         answer = MsgBox(e.Exception.Message, MsgBoxStyle.YesNo, StateHolder.SharedState)
         e.Handled = (answer = vbYes)

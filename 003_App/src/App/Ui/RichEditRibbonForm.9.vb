@@ -16,14 +16,14 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
                 Case StringResources.GetString(46088)
 
-                    StaticHolder098.Invoke(DockPanelMain, ResourceLookup.GetInt32(15976))
+                    StaticHolder098.Invoke(dockPanel, ResourceLookup.GetInt32(15976))
 
-                    _filePath = InstanceHolder148.Invoke(RichEditControlMain)
+                    _filePath = InstanceHolder148.Invoke(richEditControl)
                 Case StringResources.GetString(46330)
 
-                    StaticHolder098.Invoke(DockPanelMain, ResourceLookup.GetInt32(15988))
+                    StaticHolder098.Invoke(dockPanel, ResourceLookup.GetInt32(15988))
 
-                    _filePath = InstanceHolder148.Invoke(RichEditControlMain)
+                    _filePath = InstanceHolder148.Invoke(richEditControl)
 
                     '== Chèn chữ vào các nội dung cần điền.
                     Dim matches() As String = Program.FindAllMatches(_filePath)
@@ -65,17 +65,17 @@ Partial Public NotInheritable Class RichEditRibbonForm
                             rowIndex = rowIndex + ResourceLookup.GetInt32(16056)
                         Loop While rowIndex <= ResourceLookup.GetInt32(16060)
 
-                        Dim foundRanges = InstanceHolder1083.Invoke(SingletonHolder113.Invoke(RichEditControlMain), pattern, ResourceLookup.GetInt32(16064))
+                        Dim foundRanges = InstanceHolder1083.Invoke(SingletonHolder113.Invoke(richEditControl), pattern, ResourceLookup.GetInt32(16064))
 
                         '== Lặp lại toàn bộ kết quả tìm
                         For Each foundRange As DocumentRange In foundRanges
-                            Dim matchProperties As CharacterProperties = InstanceHolder0893.Invoke(SingletonHolder113.Invoke(RichEditControlMain), foundRange)
+                            Dim matchProperties As CharacterProperties = InstanceHolder0893.Invoke(SingletonHolder113.Invoke(richEditControl), foundRange)
 
                             InstanceHolder1224.Invoke(matchProperties, InstanceHolder0163.Call(SingletonHolder121.Call()))
 
-                            SingletonHolder06.Invoke(SingletonHolder113.Invoke(RichEditControlMain), matchProperties)
+                            SingletonHolder06.Invoke(SingletonHolder113.Invoke(richEditControl), matchProperties)
                         Next
-                        Dim dj = StaticHolder119.Invoke(SingletonHolder113.Invoke(RichEditControlMain), pattern, replacementText, ResourceLookup.GetInt32(16076))
+                        Dim dj = StaticHolder119.Invoke(SingletonHolder113.Invoke(richEditControl), pattern, replacementText, ResourceLookup.GetInt32(16076))
 
                     Next
 
@@ -83,14 +83,14 @@ Partial Public NotInheritable Class RichEditRibbonForm
                     ' Jumping here skips the shape swap but still runs the closing call after the
                     ' Try.
                     If Not InstanceHolder0882.Call() Then GoTo sFsdf
-                    InstanceHolder013.Invoke(RichEditControlMain, ResourceLookup.GetInt32(16084) <> 0)
+                    InstanceHolder013.Invoke(richEditControl, ResourceLookup.GetInt32(16084) <> 0)
 
 
 
                     ' Every shape is counted, not only placeholders. The number expected in a
                     ' placeholder's text is its position in this enumeration.
                     Dim a_Count = 0
-                    Dim shapes = StaticHolder003.Invoke(SingletonHolder113.Invoke(RichEditControlMain), ProtectedInstanceHolder03.Invoke(SingletonHolder113.Invoke(RichEditControlMain)))
+                    Dim shapes = StaticHolder003.Invoke(SingletonHolder113.Invoke(richEditControl), ProtectedInstanceHolder03.Invoke(SingletonHolder113.Invoke(richEditControl)))
                     For Each shp As Shape In shapes
                         a_Count = a_Count + ResourceLookup.GetInt32(16088)
 
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                         ' The picture name is built from the same count.
                         If shape1 = InstanceHolder0452.Call(StringResources.GetString(74031), SingletonHolder042.Call(a_Count), StringResources.GetString(74044)) Then
                             Dim imageName = StaticHolder039.Call(InstanceHolder0452.Call(StringResources.GetString(74047), SingletonHolder042.Call(a_Count), StringResources.GetString(74072)))
-                            Dim doc As Document = SingletonHolder113.Invoke(RichEditControlMain)
+                            Dim doc As Document = SingletonHolder113.Invoke(richEditControl)
                             Dim pictureRange = InstanceHolder0453.Invoke(doc, ResourceLookup.GetInt32(16100))
                             ' insert image
                             Dim newShape As Shape = SingletonHolder38.Invoke(doc, pictureRange, imageName)
@@ -126,15 +126,15 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
 
                 Case StringResources.GetString(46317)
-                    InstanceHolder028.Invoke(OriginalContentControl, ResourceLookup.GetInt32(16128))
+                    InstanceHolder028.Invoke(choiceComboBox, ResourceLookup.GetInt32(16128))
                     If Not InstanceHolder0882.Call() Then GoTo sFsdf
 
-                    _filePath = InstanceHolder148.Invoke(RichEditControlMain)
+                    _filePath = InstanceHolder148.Invoke(richEditControl)
 
                     Dim aryChain() As String = Program.FindAllMatches(_filePath)
 
                 Case Else
-                    StaticHolder098.Invoke(DockPanelMain, ResourceLookup.GetInt32(16132))
+                    StaticHolder098.Invoke(dockPanel, ResourceLookup.GetInt32(16132))
 
             End Select
 
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
 sFsdf:
 
-        InstanceHolder013.Invoke(RichEditControlMain, ResourceLookup.GetInt32(16140) <> 0)
+        InstanceHolder013.Invoke(richEditControl, ResourceLookup.GetInt32(16140) <> 0)
 
     End Sub
 

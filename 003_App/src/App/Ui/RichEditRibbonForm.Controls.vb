@@ -2,18 +2,6 @@ Namespace App.Ui
 Partial Public NotInheritable Class RichEditRibbonForm
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    ' Names that the form's code uses and that no file declares. They are left unset here: which of the
-    ' designer's controls each one is, is for the joining of the screens to settle.
-    Friend RichEditor, RichEditControlMain, DocumentEditor As DevExpress.XtraRichEdit.RichEditControl
-    Friend DockPanelMain As DevExpress.XtraBars.Docking.DockPanel
-    Friend EntryList As DevExpress.XtraEditors.ListBoxControl
-    Friend SearchTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend CategoryGroup As DevExpress.XtraEditors.RadioGroup
-    Friend OriginalContentControl As DevExpress.XtraEditors.ComboBoxEdit
-    Friend TitleBarItem As DevExpress.XtraBars.BarStaticItem
-    Friend HeaderFooterItem, FirstContentItem, SecondContentItem As DevExpress.XtraBars.BarItem
-    Friend ReadOnlyItem, HeaderFooterTarget, HeaderFooterSource As Object
-
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeControls()

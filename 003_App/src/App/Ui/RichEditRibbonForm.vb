@@ -12,9 +12,9 @@ Partial Public NotInheritable Class RichEditRibbonForm
         SubscribeDocumentEvents()
 
         StaticHolder149.c6df41b592b0e1dbef64d23ab8ca0f2eb(SpellChecker, RichEditControl)
-        StaticHolder023.c6df41b592b0e1dbef64d23ab8ca0f2eb(TitleBarItem, c)
+        StaticHolder023.c6df41b592b0e1dbef64d23ab8ca0f2eb(textEdit, c)
         ' The flag is True only when the lookup returns a nonzero value.
-        InstanceHolder013.c6df41b592b0e1dbef64d23ab8ca0f2eb(TitleBarItem, ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(16372) <> 0)
+        InstanceHolder013.c6df41b592b0e1dbef64d23ab8ca0f2eb(textEdit, ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(16372) <> 0)
     End Sub
 
     'Form overrides dispose to clean up the component list.
