@@ -15,14 +15,19 @@ Module Program
         AddHandler shell.Shown,
             Sub()
                 Dim child As Form
-                Select Case args(0)
-                    Case "GridViewForm" : child = New GridViewForm()
-                    Case "SpreadsheetForm" : child = New SpreadsheetForm(args(1), args(2))
-                    Case "RichEditRibbonForm" : child = New RichEditRibbonForm(args(1))
-                    Case "MainForm" : child = New MainForm()
-                    Case "MainForm2" : child = New MainForm2()
-                    Case Else : Throw New ArgumentException("No such screen: " & args(0))
-                End Select
+                Try
+                    Select Case args(0)
+                        Case "GridViewForm" : child = New GridViewForm()
+                        Case "SpreadsheetForm" : child = New SpreadsheetForm(args(1), args(2))
+                        Case "RichEditRibbonForm" : child = New RichEditRibbonForm(args(1))
+                        Case "MainForm" : child = New MainForm()
+                        Case "MainForm2" : child = New MainForm2()
+                        Case Else : Throw New ArgumentException("No such screen: " & args(0))
+                    End Select
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly)
+                    Exit Sub
+                End Try
                 child.MdiParent = shell
                 child.Show()
             End Sub
