@@ -47,12 +47,7 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class BarItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of BarItem)
-        Public Sub AddRange(items As BarItem())
-            For Each entry In items
-                Add(entry)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.ItemCollection(Of BarItem)
     End Class
 
 End Namespace
@@ -87,12 +82,7 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class RibbonPageCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RibbonPage)
-        Public Sub AddRange(pages As RibbonPage())
-            For Each page In pages
-                Add(page)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.ItemCollection(Of RibbonPage)
     End Class
 
     Public Class RibbonPage
@@ -103,12 +93,7 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class RibbonPageGroupCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RibbonPageGroup)
-        Public Sub AddRange(groups As RibbonPageGroup())
-            For Each group In groups
-                Add(group)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.ItemCollection(Of RibbonPageGroup)
     End Class
 
     Public Class RibbonPageGroup

@@ -188,12 +188,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class EditorButtonCollection
-        Inherits System.Collections.ObjectModel.Collection(Of EditorButton)
-        Public Sub AddRange(buttons As EditorButton())
-            For Each b In buttons
-                Add(b)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.ItemCollection(Of EditorButton)
     End Class
 
     Public Class RadioGroupItem
@@ -209,15 +204,10 @@ Namespace DevExpress.XtraEditors.Controls
 
     ''' <summary>The items of a radio group; any change rebuilds the group's buttons.</summary>
     Public Class RadioGroupItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RadioGroupItem)
+        Inherits DevExpress.Utils.ItemCollection(Of RadioGroupItem)
         Private ReadOnly _owner As RadioGroup
         Friend Sub New(owner As RadioGroup)
             _owner = owner
-        End Sub
-        Public Sub AddRange(items As RadioGroupItem())
-            For Each entry In items
-                Add(entry)
-            Next
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
             MyBase.InsertItem(index, item)

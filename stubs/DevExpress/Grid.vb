@@ -152,12 +152,7 @@ Namespace DevExpress.XtraGrid.Columns
     End Class
 
     Public Class GridColumnCollection
-        Inherits System.Collections.ObjectModel.Collection(Of GridColumn)
-        Public Sub AddRange(columns As GridColumn())
-            For Each c In columns
-                Add(c)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.ItemCollection(Of GridColumn)
         ''' <summary>The column bound to this field, or Nothing.</summary>
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             For Each c In Me

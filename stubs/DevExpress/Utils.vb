@@ -49,6 +49,16 @@ Namespace DevExpress.Utils
         Public ReadOnly Property TextOptions As New TextOptions()
     End Class
 
+    ''' <summary>A collection that also takes an array of items at once, as the designers add them.</summary>
+    Public Class ItemCollection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+        Public Sub AddRange(items As T())
+            For Each entry In items
+                Add(entry)
+            Next
+        End Sub
+    End Class
+
     Public Class FormatInfo
         Public Property FormatString As String = ""
         Public Property FormatType As FormatType
