@@ -57,9 +57,12 @@ Public Class RichEditRibbonFormTests
         Dim onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
         AddHandler Application.ThreadException, onError
         Using shell As New App.Ui.MainRibbonForm()
-            shell.Show()
-            _form.MdiParent = shell
-            _form.Show()
+            ' Once Program.Main has run, its own handler shows the error in a box too.
+            Using boxes As New MessageBoxes()
+                shell.Show()
+                _form.MdiParent = shell
+                _form.Show()
+            End Using
             RemoveHandler Application.ThreadException, onError
             Assert.IsType(Of ArgumentException)(Assert.Single(errors))
             _form.richEditControl.Modified = True
