@@ -1,8 +1,8 @@
 Imports App.Ui
 
 ''' <summary>
-''' Starts 003's screens: runs the MDI shell and opens in it, as its child, the screen named on the command line
-''' with that screen's argument, e.g. <c>Screens.exe SpreadsheetForm /path/file.xlsx .xlsx</c>.
+''' Starts 003's screens and 001's BuildingRightsForm: runs the MDI shell and opens in it, as its child, the screen
+''' named on the command line with that screen's argument, e.g. <c>Screens.exe SpreadsheetForm /path/file.xlsx .xlsx</c>.
 ''' </summary>
 Module Program
     <STAThread>
@@ -22,6 +22,7 @@ Module Program
                         Case "RichEditRibbonForm" : child = New RichEditRibbonForm(args(1))
                         Case "MainForm" : child = New MainForm()
                         Case "MainForm2" : child = New MainForm2()
+                        Case "BuildingRightsForm" : child = New Global.App.Construction.BuildingRightsForm()
                         Case Else : Throw New ArgumentException("No such screen: " & args(0))
                     End Select
                 Catch ex As Exception

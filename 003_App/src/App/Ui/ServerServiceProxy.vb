@@ -215,8 +215,8 @@ Namespace App.Ui
         End Function
 
         ''' <summary>
-        ''' Overload without yetki. Each overload is bound through its own Implements clause, so
-        ''' removing either one stops the class from compiling against IServerService.
+        ''' Overload without yetki: it implements no operation of IServerService and calls the
+        ''' four-argument FirmaKullaniciKaydet with no yetki.
         ''' </summary>
         Public Function FirmaKullaniciKaydet(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal mobilKullaniciAdi As String) As TalviNix.ValnelixMobil1015.SonucOflong
             Return Me.FirmaKullaniciKaydet(kullaniciAdi, sifre, mobilKullaniciAdi, Nothing)
