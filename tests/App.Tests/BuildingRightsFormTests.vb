@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports App.Construction
 
 ''' <summary>
@@ -17,13 +16,8 @@ Public Class BuildingRightsFormTests
             table.Rows.Add(1, "01.01.2030", "01.01.2030", 10, "A", "S1", "Y")
             table.Rows.Add(2, "01.02.2030", "01.02.2030", 20, "A", "S2", "Y")
             form.clgridYF.DataSource = table
-            Dim grid = form.clgridYF
             For Each row In {2, 1}
-                Dim cell = grid.GetCellDisplayRectangle(1, row, False)
-                Dim click = New MouseEventArgs(MouseButtons.Right, 1, cell.X + 2, cell.Y + 2, 0)
-                For Each name In {"OnMouseDown", "OnMouseUp"}
-                    GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {click})
-                Next
+                GridMouse.RightClick(form.clgridYF, 1, row)
                 Assert.Equal(row = 1, form.clsSagMenuTool.Visible)
             Next
             Assert.Equal(1, form.clGridViewYF.FocusedRowHandle)

@@ -91,12 +91,7 @@ Public Class EntitlementFormTests
     <Fact>
     Public Sub ARightClickOnASavedRowFocusesItAndOffersTheDeleteMenu()
         MessageBoxes.ShowScreen(_form)
-        Dim grid = _form.EntitlementGrid
-        Dim cell = grid.GetCellDisplayRectangle(2, 2, False)
-        Dim click = New MouseEventArgs(MouseButtons.Right, 1, cell.X + 2, cell.Y + 2, 0)
-        For Each name In {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {click})
-        Next
+        GridMouse.RightClick(_form.EntitlementGrid, 2, 2)
         Assert.Equal(2, _form.EntitlementView.FocusedRowHandle)
         Assert.True(_form.GridContextMenu.Visible)
     End Sub
