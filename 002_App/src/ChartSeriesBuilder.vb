@@ -32,7 +32,7 @@ Public Class ChartSeriesBuilder
         ReportContext.Forms.ChartForm.TrendChart.Titles.Clear()
         title = New ChartTitle()
         With title
-            .Text = ReportContext.Forms.ChartForm.FromDateEdit.DateTime & ResourceStrings.GetString(6749) & ReportContext.Forms.ChartForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
+            .Text = ReportContext.Forms.ChartForm.FromDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6749) & ReportContext.Forms.ChartForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
         End With
         Dim titleIndex As Integer = ReportContext.Forms.ChartForm.TrendChart.Titles.Add(title)
         ReportContext.Forms.ChartForm.TrendChart.Series.Clear()
@@ -185,7 +185,7 @@ Public Class ChartSeriesBuilder
                 secondTotal += table.Rows(rowIndex)(ResourceStrings.GetString(4166))
                 table.Rows(rowIndex)(ResourceStrings.GetString(4300)) = secondTotal
             End If
-            overallTotal += table.Rows(rowIndex)(ResourceStrings.GetString(4300))
+            overallTotal += table.Rows(rowIndex)(ResourceStrings.GetString(4166))
             table.Rows(rowIndex)(ResourceStrings.GetString(4457)) = overallTotal
         Next
         Return table

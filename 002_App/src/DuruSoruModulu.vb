@@ -117,6 +117,7 @@ Public Class Program
             cevap = Database.ExecuteCount(a, sorgu, ResourceStrings.GetString(8272))
         Catch ex As Exception
             Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            cevap = -1
         End Try
 
 
@@ -149,11 +150,12 @@ Public Class Program
     End Sub
     Public Shared Sub SaveFormState(ByVal a As XtraForm)
         If a.WindowState = FormWindowState.Minimized Then Exit Sub
+        Dim normalBounds As Rectangle = If(a.WindowState = FormWindowState.Normal, a.Bounds, a.RestoreBounds)
 
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8477), CStr(a.Width))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8482), CStr(a.Height))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8487), CStr(a.Left))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8492), CStr(a.Top))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8477), CStr(normalBounds.Width))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8482), CStr(normalBounds.Height))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8487), CStr(normalBounds.Left))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8492), CStr(normalBounds.Top))
         SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8497), CStr(CInt(a.WindowState)))
     End Sub
     Public Shared Sub RestoreFormState(ByVal form As XtraForm)

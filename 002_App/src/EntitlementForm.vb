@@ -80,8 +80,8 @@ Public Class EntitlementForm
     Private Sub EntitlementView_PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs) Handles EntitlementView.PopupMenuShowing
         Dim hitInfo As GridHitInfo
         Dim view As GridView
-        If EntitlementView.IsNewItemRow(EntitlementView.FocusedRowHandle) Then Exit Sub
-        If EntitlementView.GetFocusedRowCellValue("DURUM") <> "ÖDEME İPTAL EDİLDİ" Then Exit Sub
+        If EntitlementView.IsNewItemRow(EntitlementView.CalcHitInfo(e.Point).RowHandle) Then Exit Sub
+        If EntitlementView.GetRowCellValue(EntitlementView.CalcHitInfo(e.Point).RowHandle, "DURUM") <> "ÖDEME İPTAL EDİLDİ" Then Exit Sub
         view = CType(sender, GridView)
         hitInfo = view.CalcHitInfo(e.Point)
         If hitInfo.InRow Then
@@ -151,7 +151,7 @@ Public Class EntitlementForm
             oran = Replace(CStr(EntitlementView.GetRowCellValue(rowHandle, CompletionRateColumn)), "", "")
             bedel = Replace(Replace(CStr(EntitlementView.GetRowCellValue(rowHandle, EntitlementValueColumn)), "", ""), "", "")
             notlar = Replace(CStr(EntitlementView.GetRowCellValue(rowHandle, NotesColumn)), "", "")
-            If EntitlementView.IsNewItemRow(rowHandle) Or Not IsNumeric(EntitlementView.GetFocusedRowCellValue("")) Then
+            If EntitlementView.IsNewItemRow(rowHandle) Or Not IsNumeric(EntitlementView.GetRowCellValue(rowHandle, "")) Then
                 kayitNo = Program.ExecuteCount("" & Program.LaunchMode & "" & tarih & "" & oran & "" & bedel & "" & notlar & "", "")
                 If kayitNo < 0 Then
                     MsgBox("", MsgBoxStyle.Critical, "")
@@ -221,6 +221,7 @@ Public Class EntitlementForm
             sonrakiTarih = CDate(EntitlementView.GetRowCellValue(secili_satir + 1, EntitlementDateColumn))
         End If
         silinen = Program.ExecuteCount("" & EntitlementView.GetFocusedRowCellValue(""), "")
+        If silinen < 0 Then Exit Sub
         EntitlementView.DeleteRow(secili_satir)
         If secili_satir < satir_sayisi - 2 Then
             VERITABLOSU = Program.LoadTable("" & Program.LaunchMode & "" & Replace(oran.ToString(), "", "") & "" & Format(sonrakiTarih, "") & "", "")

@@ -93,10 +93,10 @@ Public Class ReportForm
         End If
         ChartTab.Enabled = True
         ' If the index actually changes, this raises SelectedIndexChanged, which builds the chart
-        ' from the grid's table before the build below.
+        ' from a copy of the grid's table before the build below.
         ModeRadio.SelectedIndex = 0
         Call ChartSeriesBuilder.BuildChart(Tablo.Copy())
-        ReportGridView.ViewCaption = CStr(FromDateEdit.DateTime) & "" & ToDateEdit.DateTime.ToShortDateString() & ""
+        ReportGridView.ViewCaption = FromDateEdit.DateTime.ToShortDateString() & "" & ToDateEdit.DateTime.ToShortDateString() & ""
     End Sub
 
     Private Sub bGrafikGetir()
@@ -123,7 +123,7 @@ Public Class ReportForm
         End If
         ChartTab.Enabled = True
         Call ChartSeriesBuilder.BuildChart(Tablo.Copy())
-        ReportGridView.ViewCaption = CStr(FromDateEdit.DateTime) & "" & ToDateEdit.DateTime.ToShortDateString() & ""
+        ReportGridView.ViewCaption = FromDateEdit.DateTime.ToShortDateString() & "" & ToDateEdit.DateTime.ToShortDateString() & ""
     End Sub
 
     Private Sub bDetayAlGrid(sender As Object, e As EventArgs) Handles ExportButton.Click
@@ -135,8 +135,8 @@ Public Class ReportForm
     End Sub
 
     ''' <summary>
-    ''' Shared by the mode switch and page checks. It only acts in "Yıl" mode and rebuilds from the
-    ''' grid's table, so before the first run it passes Nothing.
+    ''' Shared by the mode switch and page checks. It only acts in "Yıl" mode and rebuilds from a copy
+    ''' of the grid's table, so before the first run it passes Nothing.
     ''' </summary>
     Private Sub rg_SelectType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ModeRadio.SelectedIndexChanged, PageList.ItemCheck
         Dim Chart3D As DevExpress.XtraCharts.XYDiagram3D
@@ -145,7 +145,7 @@ Public Class ReportForm
 
         Select Case Program.Parameters(6)
             Case "Yıl"
-                Call ChartSeriesBuilder.BuildChart(CType(ReportGrid.DataSource, DataTable))
+                Call ChartSeriesBuilder.BuildChart(CType(ReportGrid.DataSource, DataTable)?.Copy())
                 If ModeRadio.SelectedIndex = 1 Then
                     ' CType throws if the diagram is not 3D. The Nothing check only covers a
                     ' missing diagram.

@@ -7,9 +7,8 @@ Public Class UnhandledErrorHandler
             ErrorLog.AddDetail(ex, ResourceStrings.GetString(182), InstanceHolder035.Invoke(ResourceStrings.GetString(199), ResourceStrings.GetString(220), ResourceStrings.GetString(233), ResourceStrings.GetString(250)))
             ErrorLog.AddDetail(ex, ResourceStrings.GetString(253), RouterHolder.Invoke())
             ErrorLog.AddDetail(ex, ResourceStrings.GetString(272), SharedHolder532.Apply(SharedHolder192.Invoke()))
-            ' This needs at least two parameters. With fewer it throws, which skips the remaining
-            ' details and the publish.
-            ErrorLog.AddDetail(ex, ResourceStrings.GetString(299), Program.Parameters(1))
+            ' With fewer than two parameters this detail is left empty.
+            ErrorLog.AddDetail(ex, ResourceStrings.GetString(299), If(Program.Parameters IsNot Nothing AndAlso Program.Parameters.Length > 1, Program.Parameters(1), ""))
             ErrorLog.AddDetail(ex, ResourceStrings.GetString(318), InstanceHolder035.Invoke(ResourceStrings.GetString(199), ResourceStrings.GetString(347), ResourceStrings.GetString(354), ""))
             Dim published As Boolean = ErrorLog.Publish(ex)
         Catch handlerError As Exception

@@ -1,6 +1,5 @@
 Imports System.Windows.Forms
 Imports DevExpress.XtraGrid
-Imports Mono.Data.Sqlite
 
 ''' <summary>The progress-payment sheet's editing rules and its delete, on rows bound as the sheet binds them.</summary>
 Public Class EntitlementFormTests
@@ -62,31 +61,19 @@ Public Class EntitlementFormTests
     End Sub
 
     <Fact>
-    Public Sub DeletingTheLastRowRemovesItAndRedrawsRateOverDate()
-        Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N")) & "/"
-        Directory.CreateDirectory(folder)
-        Program.Parameters = New String() {"App.exe", "Data Source=", "data.db", folder, "", "", ""}
+    Public Sub ADeleteThatTheDatabaseRefusesKeepsTheRowAndTheChart()
+        ' The delete's SQL is hidden (empty), so the database refuses it.
+        Program.Parameters = New String() {"App.exe", "Data Source=", "data.db", Path.GetTempPath(), "", "", ""}
         Program.ConnectionString = "Data Source="
-        Program.DataPath = folder & "data.db"
-        Program.LaunchMode = "SELECT HAKTARIH, GERCEKLESME_ORANI FROM hak"
-        Using connection As New SqliteConnection(Program.ConnectionString & Program.DataPath)
-            connection.Open()
-            Using command = connection.CreateCommand()
-                command.CommandText = "CREATE TABLE hak (HAKTARIH TEXT, GERCEKLESME_ORANI REAL); INSERT INTO hak VALUES ('2030-01-10', 10), ('2030-03-01', 30);"
-                command.ExecuteNonQuery()
-            End Using
-        End Using
+        Program.DataPath = Path.GetTempPath() & Guid.NewGuid().ToString("N") & ".db"
         _form.EntitlementView.FocusedRowHandle = 2
         Using boxes As New MessageBoxes(DialogResult.Yes)
             _form.DeleteRowMenuItem.PerformClick()
+            Assert.Equal(2, boxes.Texts.Count)
         End Using
-        Assert.Equal(2, _table.Select().Length)
-        Dim rates = _form.ProgressChart.Series(0)
-        Assert.Equal("HAKTARIH", rates.ArgumentDataMember)
-        Assert.Equal("GERCEKLESME_ORANI", rates.ValueDataMembers(0))
-        Assert.Equal(2, CType(rates.DataSource, DataTable).Rows.Count)
-        SqliteConnection.ClearAllPools()
-        Directory.Delete(folder, True)
+        Assert.Equal(3, _table.Select().Length)
+        Assert.Equal(0, _form.ProgressChart.Series.Count)
+        File.Delete(Program.DataPath)
     End Sub
     <Fact>
     Public Sub ARightClickOnASavedRowFocusesItAndOffersTheDeleteMenu()

@@ -15,13 +15,13 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub AFailedQueryShowsItsErrorAndGivesAnEmptyTableOrZero()
+    Public Sub AFailedQueryShowsItsErrorAndGivesAnEmptyTableOrMinusOne()
         Program.Parameters = New String() {"App.exe", "Data Source=", "missing.db", Path.GetTempPath() & Guid.NewGuid().ToString("N") & "/", "", "", ""}
         Program.ConnectionString = Program.Parameters(1)
         Program.DataPath = Program.Parameters(3) & Program.Parameters(2)
         Using boxes As New MessageBoxes()
             Assert.Equal(0, Program.LoadTable("SELECT 1").Rows.Count)
-            Assert.Equal(0, Program.ExecuteCount("DELETE FROM nothing"))
+            Assert.Equal(-1, Program.ExecuteCount("DELETE FROM nothing"))
             Assert.Equal(2, boxes.Texts.Count)
         End Using
     End Sub
