@@ -72,7 +72,7 @@ Partial Public NotInheritable Class BuildingRightsForm
         Me.clountKontrol.Controls.Add(Me.cllblMiktar)
         Me.clountKontrol.Controls.Add(Me.cllblYFTip)
         Me.clountKontrol.Controls.Add(Me.cllblAciklama)
-        Me.clountKontrol.Controls.Add(Me.cllblToplamKayit)
+        Me.Controls.Add(Me.cllblToplamKayit)
         Me.clountKontrol.Location = New System.Drawing.Point(980, 55)
         Me.clountKontrol.Name = "clountKontrol"
         Me.clountKontrol.Size = New System.Drawing.Size(325, 200)

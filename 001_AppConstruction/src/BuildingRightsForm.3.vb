@@ -81,7 +81,7 @@ Partial Class BuildingRightsForm
             Dim sorunlu As String = TextFormatter.Invoke(ExceptionText.Invoke(Holder019.Invoke(clGridViewYF, rowHandle, clGridColYFSeriNo)), EmbeddedStringReader.ReadString(1124), "")
             Dim sonuc As Integer
 
-            If Holder020.Invoke(clGridViewYF, rowHandle) Or If(EmptyCheck.InvokeStatic(ObjectConverter.InvokeStatic(Sentinel15.Invoke(clGridViewYF, EmbeddedStringReader.ReadString(1906)))), 1, 0) = EmbeddedDataReader.ReadInt32(1240) Then
+            If Holder020.Invoke(clGridViewYF, rowHandle) Or If(EmptyCheck.InvokeStatic(ObjectConverter.InvokeStatic(Holder033.Invoke(clGridViewYF, rowHandle, EmbeddedStringReader.ReadString(1906)))), 1, 0) = EmbeddedDataReader.ReadInt32(1240) Then
                 Dim sorgu As String() = StringArrayFactory.CreateArray(EmbeddedDataReader.ReadInt32(1244))
                 sorgu(EmbeddedDataReader.ReadInt32(1248)) = EmbeddedStringReader.ReadString(3420)
                 sorgu(EmbeddedDataReader.ReadInt32(1252)) = Program.LaunchMode

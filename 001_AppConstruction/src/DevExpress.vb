@@ -60,6 +60,7 @@ Partial Public NotInheritable Class BuildingRightsForm
         End If
 
         recordCount = Program.ExecuteCount("" & clGridViewYF.GetFocusedRowCellValue(""), "")
+        If recordCount < 0 Then Return
         clGridViewYF.FocusedRowHandle = rowHandle
 
         If rowHandle < rowCount - 1 Then
