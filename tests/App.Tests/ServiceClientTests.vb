@@ -116,10 +116,17 @@ Public Class ServiceClientTests
         servers.Store.AddConcreteFirm("Beton A", 6)
         servers.Store.AddConcreteFirm("Beton B", 34)
         servers.Store.AddLaboratory("Lab A", 6)
-        Assert.Equal("Beton A", Assert.Single(Client().BetonFirmaList(User, Pass, 6).Deger).Name)
+        Dim firm = Assert.Single(Client().BetonFirmaList(User, Pass, 6).Deger)
+        Assert.Equal("Beton A", firm.Name)
         Assert.Equal("Lab A", Assert.Single(Proxy().LaboratuvarList(User, Pass, 6).Deger).Name)
         Assert.Empty(Client().LaboratuvarList(User, Pass, 34).Deger)
         Assert.False(Proxy().BetonFirmaList(User, "yanlis", 6).Basarili)
+        ' A firm's change events name the properties that a bound control reads.
+        Dim changed As New List(Of String)
+        AddHandler firm.PropertyChanged, Sub(sender, e) changed.Add(e.PropertyName)
+        firm.Name = "Beton C"
+        firm.CityId = 34
+        Assert.Equal({"Name", "CityId"}, changed)
     End Sub
 
     <Fact>

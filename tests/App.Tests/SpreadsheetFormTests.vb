@@ -56,6 +56,15 @@ Public Class SpreadsheetFormTests
     End Sub
 
     <Fact>
+    Public Sub AFileThatAnotherProgramHoldsOpenIsRead()
+        Using other As New FileStream(_path, FileMode.Open, FileAccess.Read, FileShare.Read)
+            Using form As New SpreadsheetForm(_path, ".xlsx")
+                Assert.Equal("Amount", form.SpreadsheetControl1(0, 0).Value)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AMissingFileIsNotOpened()
         Assert.Throws(Of FileNotFoundException)(Function() New SpreadsheetForm(_path & ".missing", ".xlsx"))
     End Sub

@@ -26,9 +26,9 @@ Partial Public NotInheritable Class SpreadsheetForm
                     format = DevExpress.Spreadsheet.DocumentFormat.Xls
             End Select
 
-            ' FileMode.Open throws if the file does not exist; the stream is closed as soon as
-            ' loading returns.
-            Using stream As New System.IO.FileStream(filePath, System.IO.FileMode.Open)
+            ' FileMode.Open throws if the file does not exist; the file is only read, also while
+            ' another program has it open, and the stream is closed as soon as loading returns.
+            Using stream As New System.IO.FileStream(filePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
                 Dim loaded As Boolean = Me.SpreadsheetControl1.LoadDocument(stream, format)
             End Using
         End If

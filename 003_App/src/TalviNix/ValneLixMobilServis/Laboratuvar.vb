@@ -15,8 +15,7 @@ Public Class Laboratuvar
     Private IlIdField As Long
 
     ''' <summary>
-    ''' Serialized as "Adi". The event is raised with "Adi", not "Name", so a listener must match
-    ''' "Adi".
+    ''' Serialized as "Adi"; the change event names the property, "Name".
     ''' </summary>
     <DataMember(Name:="Adi")>
     Public Property Name As String
@@ -26,7 +25,7 @@ Public Class Laboratuvar
         Set(ByVal value As String)
             If (Me.AdiField IsNot value) Then
                 Me.AdiField = value
-                Me.RaisePropertyChanged("Adi")
+                Me.RaisePropertyChanged("Name")
             End If
         End Set
     End Property
@@ -37,10 +36,9 @@ Public Class Laboratuvar
             Return Me.IlIdField
         End Get
         Set(ByVal value As Long)
-            ' The event name is "IlId", the wire name, not the property name CityId.
             If (Me.IlIdField.Equals(value) <> True) Then
                 Me.IlIdField = value
-                Me.RaisePropertyChanged("IlId")
+                Me.RaisePropertyChanged("CityId")
             End If
         End Set
     End Property
