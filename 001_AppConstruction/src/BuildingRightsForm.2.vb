@@ -79,8 +79,8 @@ Partial Public NotInheritable Class BuildingRightsForm
     End Sub
 
     Private Sub OnPopupMenuShowing(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles clGridViewYF.PopupMenuShowing
-        If clGridViewYF.IsNewItemRow(clGridViewYF.CalcHitInfo(e.Point).RowHandle) Then Exit Sub
-        If clGridViewYF.GetRowCellValue(clGridViewYF.CalcHitInfo(e.Point).RowHandle, EmbeddedStringReader.ReadString(1375)) <> EmbeddedStringReader.ReadString(1847) Then Exit Sub
+        If clGridViewYF.IsNewItemRow(e.HitInfo.RowHandle) Then Exit Sub
+        If clGridViewYF.GetRowCellValue(e.HitInfo.RowHandle, EmbeddedStringReader.ReadString(1375)) <> EmbeddedStringReader.ReadString(1847) Then Exit Sub
 
         Dim hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)

@@ -80,8 +80,8 @@ Public Class EntitlementForm
     Private Sub EntitlementView_PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs) Handles EntitlementView.PopupMenuShowing
         Dim hitInfo As GridHitInfo
         Dim view As GridView
-        If EntitlementView.IsNewItemRow(EntitlementView.CalcHitInfo(e.Point).RowHandle) Then Exit Sub
-        If EntitlementView.GetRowCellValue(EntitlementView.CalcHitInfo(e.Point).RowHandle, "DURUM") <> "ÖDEME İPTAL EDİLDİ" Then Exit Sub
+        If EntitlementView.IsNewItemRow(e.HitInfo.RowHandle) Then Exit Sub
+        If EntitlementView.GetRowCellValue(e.HitInfo.RowHandle, "DURUM") <> "ÖDEME İPTAL EDİLDİ" Then Exit Sub
         view = CType(sender, GridView)
         hitInfo = view.CalcHitInfo(e.Point)
         If hitInfo.InRow Then
