@@ -1,5 +1,5 @@
-' Stand-ins for the readers of the form's hidden strings and numbers. Their data is not in this repository and
-' is not decoded: every string reads as empty and every number as 0.
+' Stand-ins for the readers of the form's hidden strings, numbers and message-box title. Their data is not in this
+' repository and is not decoded: every string reads as empty and every number as 0.
 
 ''' <summary>Reader of the hidden strings: every string reads as empty.</summary>
 Friend NotInheritable Class EmbeddedStringReader
@@ -16,4 +16,15 @@ Friend NotInheritable Class EmbeddedDataReader
     Public Shared Function ReadDouble(ByVal id As Integer) As Double
         Return 0
     End Function
+End Class
+
+''' <summary>
+''' Stand-in for the hidden message-box title: its data is not in this repository, so it reads as empty.
+''' </summary>
+Friend NotInheritable Class MessageBoxTitle
+    Public Shared ReadOnly Property Payload As Object
+        Get
+            Return String.Empty
+        End Get
+    End Property
 End Class
