@@ -34,7 +34,7 @@ Partial Public NotInheritable Class BuildingRightsForm
         Dim index2 As Integer = clChartYFMiktarDagilim.Series.Add(series2)
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cltoolStripParametre.Click
+    Private Sub OnDeleteRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cltoolStripParametre.Click
         Dim table As DataTable
         Dim amount As Single
         Dim rowHandle As Integer
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class BuildingRightsForm
         If rowHandle < rowCount - 1 Then
             table = Program.LoadTable("" & Program.LaunchMode & "" & amount.ToString().Replace("", "") & "" & Format(termDate, "") & "", "")
             clGridViewYF.SetRowCellValue(rowHandle, "", table.Rows(0)(0))
-            If Not ValidateRow(rowHandle) Then
+            If Not SaveRow(rowHandle) Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation, "")
                 Return
             End If

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class BuildingRightsForm
 
         ' On failure the lookup value is already written, but the row is not marked and the
         ' chart is not rebuilt.
-        If Not ValidateRow(clGridViewYF.FocusedRowHandle) Then
+        If Not SaveRow(clGridViewYF.FocusedRowHandle) Then
             MsgBox(EmbeddedStringReader.ReadString(3338), CType(EmbeddedDataReader.ReadInt32(1052), MsgBoxStyle), EmbeddedStringReader.ReadString(3389))
             Exit Sub
         End If
@@ -67,14 +67,14 @@ Partial Public NotInheritable Class BuildingRightsForm
                 table = Program.LoadTable(EmbeddedStringReader.ReadString(3229) & Program.LaunchMode & EmbeddedStringReader.ReadString(3296) & difference.ToString().Replace(EmbeddedStringReader.ReadString(3301), EmbeddedStringReader.ReadString(3304)) & EmbeddedStringReader.ReadString(3307) & Format(CDate(clGridViewYF.GetRowCellValue(clGridViewYF.FocusedRowHandle + EmbeddedDataReader.ReadInt32(1092), clGridColYFSaat)), EmbeddedStringReader.ReadString(3312)) & EmbeddedStringReader.ReadString(3333), "")
                 clGridViewYF.SetRowCellValue(clGridViewYF.FocusedRowHandle + EmbeddedDataReader.ReadInt32(1100), EmbeddedStringReader.ReadString(2244), table.Rows(EmbeddedDataReader.ReadInt32(1104))(EmbeddedDataReader.ReadInt32(1108)))
 
-                If Not ValidateRow(clGridViewYF.FocusedRowHandle + EmbeddedDataReader.ReadInt32(1112)) Then
+                If Not SaveRow(clGridViewYF.FocusedRowHandle + EmbeddedDataReader.ReadInt32(1112)) Then
                     MsgBox(EmbeddedStringReader.ReadString(3338), CType(EmbeddedDataReader.ReadInt32(1116), MsgBoxStyle), EmbeddedStringReader.ReadString(3389))
                     Exit Sub
                 End If
             End If
         End If
 
-        ' Reached only when every validated row passed.
+        ' Reached only when every row was saved.
         BuildChart()
     End Sub
 

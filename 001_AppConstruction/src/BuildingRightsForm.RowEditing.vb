@@ -1,7 +1,7 @@
 Partial Class BuildingRightsForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles clGridViewYF.ShowingEditor
+    Private Sub OnShowingEditor(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles clGridViewYF.ShowingEditor
         Try
             Dim secim As String = clGridViewYF.FocusedColumn.FieldName
             If CompilerServices.Operators.CompareString(secim, EmbeddedStringReader.ReadString(2014), EmbeddedDataReader.ReadInt32(1124) <> 0) = EmbeddedDataReader.ReadInt32(1128) Then
@@ -73,9 +73,9 @@ Partial Class BuildingRightsForm
         End Try
     End Sub
 
-    Private Function ValidateRow(ByVal rowHandle As Integer) As Boolean
+    Private Function SaveRow(ByVal rowHandle As Integer) As Boolean
         Try
-            Dim UDF0039 As String = Format(CDate(clGridViewYF.GetRowCellValue(rowHandle, clGridColYFSaat)), EmbeddedStringReader.ReadString(3312))
+            Dim tarih As String = Format(CDate(clGridViewYF.GetRowCellValue(rowHandle, clGridColYFSaat)), EmbeddedStringReader.ReadString(3312))
             Dim YapilacakHareket As String = clGridViewYF.GetRowCellValue(rowHandle, clGridColYFUretimTipi).ToString().Replace(EmbeddedStringReader.ReadString(3301), EmbeddedStringReader.ReadString(3304))
             Dim rotaksiyon As String = clGridViewYF.GetRowCellValue(rowHandle, clGridColYFHareketTipi).ToString().Replace(EmbeddedStringReader.ReadString(3304), "").Replace(EmbeddedStringReader.ReadString(3301), EmbeddedStringReader.ReadString(3304))
             Dim sorunlu As String = clGridViewYF.GetRowCellValue(rowHandle, clGridColYFSeriNo).ToString().Replace(EmbeddedStringReader.ReadString(1124), "")
@@ -86,7 +86,7 @@ Partial Class BuildingRightsForm
                 sorgu(EmbeddedDataReader.ReadInt32(1248)) = EmbeddedStringReader.ReadString(3420)
                 sorgu(EmbeddedDataReader.ReadInt32(1252)) = Program.LaunchMode
                 sorgu(EmbeddedDataReader.ReadInt32(1256)) = EmbeddedStringReader.ReadString(3543)
-                sorgu(EmbeddedDataReader.ReadInt32(1260)) = UDF0039
+                sorgu(EmbeddedDataReader.ReadInt32(1260)) = tarih
                 sorgu(EmbeddedDataReader.ReadInt32(1264)) = EmbeddedStringReader.ReadString(3543)
                 sorgu(EmbeddedDataReader.ReadInt32(1268)) = YapilacakHareket
                 sorgu(EmbeddedDataReader.ReadInt32(1272)) = EmbeddedStringReader.ReadString(3543)
@@ -102,7 +102,7 @@ Partial Class BuildingRightsForm
                 End If
                 clGridViewYF.SetRowCellValue(rowHandle, EmbeddedStringReader.ReadString(1906), sonuc)
             Else
-                sonuc = Program.ExecuteCount(CStr(EmbeddedStringReader.ReadString(3606) & UDF0039 & EmbeddedStringReader.ReadString(3661) & YapilacakHareket & EmbeddedStringReader.ReadString(3680) & rotaksiyon & EmbeddedStringReader.ReadString(3699) & sorunlu & EmbeddedStringReader.ReadString(3720) & clGridViewYF.GetRowCellValue(rowHandle, EmbeddedStringReader.ReadString(1906))), "")
+                sonuc = Program.ExecuteCount(CStr(EmbeddedStringReader.ReadString(3606) & tarih & EmbeddedStringReader.ReadString(3661) & YapilacakHareket & EmbeddedStringReader.ReadString(3680) & rotaksiyon & EmbeddedStringReader.ReadString(3699) & sorunlu & EmbeddedStringReader.ReadString(3720) & clGridViewYF.GetRowCellValue(rowHandle, EmbeddedStringReader.ReadString(1906))), "")
                 If sonuc < EmbeddedDataReader.ReadInt32(1304) Then
                     Select Case MsgBox(EmbeddedStringReader.ReadString(3550), EmbeddedDataReader.ReadInt32(1308), EmbeddedStringReader.ReadString(3747))
                     End Select
