@@ -14,11 +14,10 @@ Partial Public NotInheritable Class BuildingRightsForm
         series1.View = New DevExpress.XtraCharts.LineSeriesView()
         series1.ArgumentDataMember = ""
         series1.ArgumentScaleType = DevExpress.XtraCharts.ScaleType.Qualitative
-        Dim values1 As DevExpress.XtraCharts.ValueDataMemberCollection = series1.ValueDataMembers
         Dim series2 As DevExpress.XtraCharts.Series
-        values1.AddRange(New String() {""})
+        series1.ValueDataMembers.AddRange(New String() {""})
         series1.LabelsVisibility = DevExpress.Utils.DefaultBoolean.True
-        Dim index1 As Integer = clChartYFMiktarDagilim.Series.Add(series1)
+        clChartYFMiktarDagilim.Series.Add(series1)
         CType(clChartYFMiktarDagilim.Diagram, DevExpress.XtraCharts.XYDiagram).AxisX.Title.Text = ""
 
         query = "" & Program.LaunchMode & "" & Program.LaunchMode & ""
@@ -28,10 +27,9 @@ Partial Public NotInheritable Class BuildingRightsForm
         series2.DataSource = table
         series2.View = New DevExpress.XtraCharts.LineSeriesView()
         series2.ArgumentDataMember = ""
-        Dim values2 As DevExpress.XtraCharts.ValueDataMemberCollection = series2.ValueDataMembers
-        values2.AddRange(New String() {""})
+        series2.ValueDataMembers.AddRange(New String() {""})
         series2.LabelsVisibility = DevExpress.Utils.DefaultBoolean.True
-        Dim index2 As Integer = clChartYFMiktarDagilim.Series.Add(series2)
+        clChartYFMiktarDagilim.Series.Add(series2)
     End Sub
 
     Private Sub OnDeleteRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cltoolStripParametre.Click
@@ -65,7 +63,7 @@ Partial Public NotInheritable Class BuildingRightsForm
             table = Program.LoadTable("" & Program.LaunchMode & "" & amount.ToString().Replace("", "") & "" & Format(termDate, "") & "", "")
             clGridViewYF.SetRowCellValue(rowHandle, "", table.Rows(0)(0))
             If Not SaveRow(rowHandle) Then
-                Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation, "")
+                MsgBox("", MsgBoxStyle.Exclamation, "")
                 Return
             End If
         End If

@@ -96,24 +96,21 @@ Partial Class BuildingRightsForm
                 sorgu(EmbeddedDataReader.ReadInt32(1288)) = EmbeddedStringReader.ReadString(3333)
                 sonuc = Program.ExecuteCount(String.Concat(sorgu), "")
                 If sonuc < EmbeddedDataReader.ReadInt32(1292) Then
-                    Select Case MsgBox(EmbeddedStringReader.ReadString(3550), EmbeddedDataReader.ReadInt32(1296), EmbeddedStringReader.ReadString(3575))
-                    End Select
+                    MsgBox(EmbeddedStringReader.ReadString(3550), EmbeddedDataReader.ReadInt32(1296), EmbeddedStringReader.ReadString(3575))
                     Return EmbeddedDataReader.ReadInt32(1300) <> 0
                 End If
                 clGridViewYF.SetRowCellValue(rowHandle, EmbeddedStringReader.ReadString(1906), sonuc)
             Else
                 sonuc = Program.ExecuteCount(CStr(EmbeddedStringReader.ReadString(3606) & tarih & EmbeddedStringReader.ReadString(3661) & YapilacakHareket & EmbeddedStringReader.ReadString(3680) & rotaksiyon & EmbeddedStringReader.ReadString(3699) & sorunlu & EmbeddedStringReader.ReadString(3720) & clGridViewYF.GetRowCellValue(rowHandle, EmbeddedStringReader.ReadString(1906))), "")
                 If sonuc < EmbeddedDataReader.ReadInt32(1304) Then
-                    Select Case MsgBox(EmbeddedStringReader.ReadString(3550), EmbeddedDataReader.ReadInt32(1308), EmbeddedStringReader.ReadString(3747))
-                    End Select
+                    MsgBox(EmbeddedStringReader.ReadString(3550), EmbeddedDataReader.ReadInt32(1308), EmbeddedStringReader.ReadString(3747))
                     Return EmbeddedDataReader.ReadInt32(1312) <> 0
                 End If
             End If
 
             Return EmbeddedDataReader.ReadInt32(1316) <> 0
         Catch ex As Exception
-            Select Case MsgBox(ex.Message, EmbeddedDataReader.ReadInt32(1320), MessageBoxTitle.Payload)
-            End Select
+            MsgBox(ex.Message, EmbeddedDataReader.ReadInt32(1320), MessageBoxTitle.Payload)
         End Try
     End Function
 
