@@ -37,7 +37,7 @@ Public Class Program
 
             If Not InstanceHolder119.Invoke() Then
                 Parameters = Environment.GetCommandLineArgs()
-                SaveSetting(ResourceStrings.GetString(199), ResourceStrings.GetString(7821), ResourceStrings.GetString(7830), InstanceHolder106.Invoke())
+                SaveSetting(ResourceStrings.GetString(199), ResourceStrings.GetString(7821), ResourceStrings.GetString(7830), Application.ExecutablePath)
             Else
                 Parameters = defaultParameters
             End If
@@ -85,7 +85,6 @@ Public Class Program
     Public Shared Function LoadTable(ByVal a As String, Optional b As String = "") As DataTable
         Dim cevap As DataTable = Nothing
         Dim sorgu As String = Nothing
-        Dim rd As DataTable = Nothing
         Try
 
             If b = "" Then
@@ -93,12 +92,11 @@ Public Class Program
             Else
                 sorgu = ConnectionString & b & Parameters(2)
             End If
-            rd = Database.LoadTable(a, sorgu, ResourceStrings.GetString(8267), 60)
-            cevap = InstanceHolder075.Invoke(rd)
+            cevap = Database.LoadTable(a, sorgu, ResourceStrings.GetString(8267), 60)
         Catch ex As Exception
             Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
 
-            cevap = TableHolder.Table
+            cevap = New DataTable()
         End Try
 
         Return cevap
@@ -131,7 +129,7 @@ Public Class Program
     Private Shared Sub OnThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         UnhandledErrorHandler.HandleException(e.Exception)
 
-        Dim cevap = MsgBox(ResourceStrings.GetString(8277) & InstanceHolder04.Invoke() & e.Exception.Message, MsgBoxStyle.Critical, ObjectHolder.Value)
+        Dim cevap = MsgBox(ResourceStrings.GetString(8277) & Environment.NewLine & e.Exception.Message, MsgBoxStyle.Critical, ObjectHolder.Value)
     End Sub
     ''' <summary>
     ''' Uygulamada takılan veya raporlanmayan hatalar saptamak için kullanılır
@@ -141,11 +139,11 @@ Public Class Program
     Private Shared Sub OnUnhandledException(ByVal sender As Object, ByVal e As System.UnhandledExceptionEventArgs)
         Dim ex As Exception
 
-        ex = ExceptionConverter.FromObject(e.ExceptionObject)
+        ex = TryCast(e.ExceptionObject, Exception)
         If ex IsNot Nothing Then
             UnhandledErrorHandler.HandleException(ex)
         Else
-            UnhandledErrorHandler.HandleException(SharedHolder062.Invoke(SharedHolder112.Invoke(e.ExceptionObject)))
+            UnhandledErrorHandler.HandleException(New Exception(CStr(e.ExceptionObject)))
         End If
     End Sub
     Public Shared Sub SaveFormState(ByVal a As XtraForm)

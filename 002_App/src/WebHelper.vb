@@ -4,17 +4,17 @@ Public Class UnhandledErrorHandler
 
     Public Shared Sub HandleException(ByVal ex As Exception)
         Try
-            ErrorLog.AddDetail(ex, ResourceStrings.GetString(182), InstanceHolder035.Invoke(ResourceStrings.GetString(199), ResourceStrings.GetString(220), ResourceStrings.GetString(233), ResourceStrings.GetString(250)))
-            ErrorLog.AddDetail(ex, ResourceStrings.GetString(253), RouterHolder.Invoke())
-            ErrorLog.AddDetail(ex, ResourceStrings.GetString(272), SharedHolder532.Apply(SharedHolder192.Invoke()))
+            ErrorLog.AddDetail(ex, ResourceStrings.GetString(182), GetSetting(ResourceStrings.GetString(199), ResourceStrings.GetString(220), ResourceStrings.GetString(233), ResourceStrings.GetString(250)))
+            ErrorLog.AddDetail(ex, ResourceStrings.GetString(253), Environment.MachineName)
+            ErrorLog.AddDetail(ex, ResourceStrings.GetString(272), CStr(Now))
             ' With fewer than two parameters this detail is left empty.
             ErrorLog.AddDetail(ex, ResourceStrings.GetString(299), If(Program.Parameters IsNot Nothing AndAlso Program.Parameters.Length > 1, Program.Parameters(1), ""))
-            ErrorLog.AddDetail(ex, ResourceStrings.GetString(318), InstanceHolder035.Invoke(ResourceStrings.GetString(199), ResourceStrings.GetString(347), ResourceStrings.GetString(354), ""))
+            ErrorLog.AddDetail(ex, ResourceStrings.GetString(318), GetSetting(ResourceStrings.GetString(199), ResourceStrings.GetString(347), ResourceStrings.GetString(354), ""))
             Dim published As Boolean = ErrorLog.Publish(ex)
         Catch handlerError As Exception
             ' Any failure while recording details or publishing lands here. The handler's own
             ' error, not the original one, is shown in an OK-only message box.
-            Dim result As MsgBoxResult = EncoderHolder.Invoke(InstanceHolder012.Apply(handlerError), MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            Dim result As MsgBoxResult = MsgBox(handlerError.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
         End Try
     End Sub
 
