@@ -1,4 +1,4 @@
 ''' <summary>
-''' Friend as well; any status handler must take FailureEventArgs2 as its second argument.
+''' Friend as well; any status handler must take UnhandledErrorEventArgs as its second argument.
 ''' </summary>
-Friend Delegate Sub StatusChangedHandler(sender As Object, e As FailureEventArgs2)
+Friend Delegate Sub StatusChangedHandler(sender As Object, e As UnhandledErrorEventArgs)

@@ -23,7 +23,7 @@ End Class
 ''' <summary>
 ''' Carries the error and whether it ends the application, both set in the constructor.
 ''' </summary>
-Friend Class FailureEventArgs2
+Friend Class UnhandledErrorEventArgs
     Inherits EventArgs
 
     Friend IsTerminating As Boolean
