@@ -18,7 +18,7 @@ Public Class ChartSeriesBuilder
         Dim series4 As Series, series5 As Series
 
         ' Any index other than 0 or 1 leaves both view types at their default enum value.
-        Select Case ReportContext.Forms.ChartForm.ModeRadio.SelectedIndex
+        Select Case ReportContext.Forms.ChartForm.ChartTypeRadio.SelectedIndex
             Case 0
                 barViewType = ViewType.StackedBar  ' Stacked Bar
                 lineViewType = ViewType.Line
@@ -37,7 +37,7 @@ Public Class ChartSeriesBuilder
         Dim titleIndex As Integer = ReportContext.Forms.ChartForm.TrendChart.Titles.Add(title)
         ReportContext.Forms.ChartForm.TrendChart.Series.Clear()
 
-        Dim firstState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5149)).CheckState
+        Dim firstState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5149)).CheckState
         If firstState = CheckState.Checked Then
             series1 = New Series(ResourceStrings.GetString(7410), barViewType)
 
@@ -60,7 +60,7 @@ Public Class ChartSeriesBuilder
             seriesCollection1.AddRange(newSeries1)
         End If
 
-        Dim secondState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5152)).CheckState
+        Dim secondState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5152)).CheckState
         If secondState = CheckState.Checked Then
             series2 = New Series(ResourceStrings.GetString(7433), barViewType)
 
@@ -80,7 +80,7 @@ Public Class ChartSeriesBuilder
             seriesCollection2.AddRange(newSeries2)
         End If
 
-        Dim thirdState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5235)).CheckState
+        Dim thirdState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5235)).CheckState
         If thirdState = CheckState.Checked Then
             series3 = New Series(ResourceStrings.GetString(7452), lineViewType)
 
@@ -102,7 +102,7 @@ Public Class ChartSeriesBuilder
             seriesCollection3.AddRange(newSeries3)
         End If
 
-        Dim fourthState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5285)).CheckState
+        Dim fourthState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5285)).CheckState
         If fourthState = CheckState.Checked Then
             series4 = New Series(ResourceStrings.GetString(7497), lineViewType)
 
@@ -124,7 +124,7 @@ Public Class ChartSeriesBuilder
         End If
 
 
-        Dim fifthState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5331)).CheckState
+        Dim fifthState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5331)).CheckState
         If fifthState = CheckState.Checked Then
             series5 = New Series(ResourceStrings.GetString(7538), lineViewType)
 
@@ -151,18 +151,18 @@ Public Class ChartSeriesBuilder
         ' leaves the layout unchanged.
         Dim layoutMode As String = Program.Parameters(6)
         If layoutMode = ResourceStrings.GetString(5061) Then
-            ReportContext.Forms.ChartForm.StatusLabel.Visible = True
+            ReportContext.Forms.ChartForm.DateRangeLabel.Visible = True
             ReportContext.Forms.ChartForm.FromDateEdit.Visible = True
             ReportContext.Forms.ChartForm.ToDateEdit.Visible = True
-            ReportContext.Forms.ChartForm.PageList.Visible = True
-            ReportContext.Forms.ChartForm.ModeRadio.Visible = True
+            ReportContext.Forms.ChartForm.SeriesList.Visible = True
+            ReportContext.Forms.ChartForm.ChartTypeRadio.Visible = True
             ReportContext.Forms.ChartForm.SectionList.Visible = True
-            ' ShowButton sits 10 pixels below OptionsPanel, so OptionsPanel must already have its
+            ' RunButton sits 10 pixels below SectionList, so SectionList must already have its
             ' final position and size.
             ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
         ElseIf layoutMode = ResourceStrings.GetString(5369) Then
-            ' In this mode SeriesList moves up to where FilterPanel starts.
-            ReportContext.Forms.ChartForm.PageList.Top = ReportContext.Forms.ChartForm.StatusLabel.Top
+            ' In this mode SeriesList moves up to where DateRangeLabel starts.
+            ReportContext.Forms.ChartForm.SeriesList.Top = ReportContext.Forms.ChartForm.DateRangeLabel.Top
             ReportContext.Forms.ChartForm.SectionList.Visible = True
             ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
         End If

@@ -29,28 +29,28 @@ Partial Class ReportForm
         Dim Series2 As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series()
         Dim StackedBar3DSeriesView2 As DevExpress.XtraCharts.StackedBar3DSeriesView = New DevExpress.XtraCharts.StackedBar3DSeriesView()
         Dim StackedBar3DSeriesView3 As DevExpress.XtraCharts.StackedBar3DSeriesView = New DevExpress.XtraCharts.StackedBar3DSeriesView()
-        Me.DateColumn = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.MeterNoColumn = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.FilterGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ToDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.SectionList = New DevExpress.XtraEditors.CheckedListBoxControl()
         Me.FromDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.RunButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.DateRangeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ReportGrid = New DevExpress.XtraGrid.GridControl()
         Me.ReportGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.PageColumn = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.NameColumn = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.MeterTypeColumn = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.SectionColumn = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.CountColumn = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.ValueColumn = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.TotalColumn = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.SupplyDateColumn = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.LifetimeColumn = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.ResultTabs = New DevExpress.XtraTab.XtraTabControl()
-        Me.PagesTab = New DevExpress.XtraTab.XtraTabPage()
+        Me.GridTab = New DevExpress.XtraTab.XtraTabPage()
         Me.ExportButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ChartTab = New DevExpress.XtraTab.XtraTabPage()
         Me.OptionsGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.PageList = New DevExpress.XtraEditors.CheckedListBoxControl()
-        Me.ModeRadio = New DevExpress.XtraEditors.RadioGroup()
-        Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.SeriesList = New DevExpress.XtraEditors.CheckedListBoxControl()
+        Me.ChartTypeRadio = New DevExpress.XtraEditors.RadioGroup()
+        Me.ChartExportButton = New DevExpress.XtraEditors.SimpleButton()
         Me.TrendChart = New DevExpress.XtraCharts.ChartControl()
         CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FilterGroup.SuspendLayout()
@@ -63,12 +63,12 @@ Partial Class ReportForm
         CType(Me.ReportGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ResultTabs, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ResultTabs.SuspendLayout()
-        Me.PagesTab.SuspendLayout()
+        Me.GridTab.SuspendLayout()
         Me.ChartTab.SuspendLayout()
         CType(Me.OptionsGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.OptionsGroup.SuspendLayout()
-        CType(Me.PageList, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ModeRadio.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SeriesList, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ChartTypeRadio.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TrendChart, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(XyDiagram3D1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Series1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -79,12 +79,12 @@ Partial Class ReportForm
         CType(StackedBar3DSeriesView3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'DateColumn
+        'MeterNoColumn
         '
-        Me.DateColumn.Caption = "Sayaç Tipi"
-        Me.DateColumn.FieldName = "SAYAC_NO"
-        Me.DateColumn.Name = "DateColumn"
-        Me.DateColumn.OptionsColumn.ShowInCustomizationForm = False
+        Me.MeterNoColumn.Caption = "Sayaç Tipi"
+        Me.MeterNoColumn.FieldName = "SAYAC_NO"
+        Me.MeterNoColumn.Name = "MeterNoColumn"
+        Me.MeterNoColumn.OptionsColumn.ShowInCustomizationForm = False
         '
         'FilterGroup
         '
@@ -95,7 +95,7 @@ Partial Class ReportForm
         Me.FilterGroup.Controls.Add(Me.SectionList)
         Me.FilterGroup.Controls.Add(Me.FromDateEdit)
         Me.FilterGroup.Controls.Add(Me.RunButton)
-        Me.FilterGroup.Controls.Add(Me.StatusLabel)
+        Me.FilterGroup.Controls.Add(Me.DateRangeLabel)
         Me.FilterGroup.Location = New System.Drawing.Point(7, 12)
         Me.FilterGroup.Name = "FilterGroup"
         Me.FilterGroup.Size = New System.Drawing.Size(192, 503)
@@ -144,14 +144,14 @@ Partial Class ReportForm
         Me.RunButton.TabIndex = 2
         Me.RunButton.Text = "Sayaçları Getir"
         '
-        'StatusLabel
+        'DateRangeLabel
         '
-        Me.StatusLabel.Location = New System.Drawing.Point(15, 39)
-        Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.Size = New System.Drawing.Size(56, 13)
-        Me.StatusLabel.TabIndex = 0
-        Me.StatusLabel.Text = ""
-        Me.StatusLabel.Visible = False
+        Me.DateRangeLabel.Location = New System.Drawing.Point(15, 39)
+        Me.DateRangeLabel.Name = "DateRangeLabel"
+        Me.DateRangeLabel.Size = New System.Drawing.Size(56, 13)
+        Me.DateRangeLabel.TabIndex = 0
+        Me.DateRangeLabel.Text = ""
+        Me.DateRangeLabel.Visible = False
         '
         'ReportGrid
         '
@@ -168,11 +168,11 @@ Partial Class ReportForm
         '
         'ReportGridView
         '
-        Me.ReportGridView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.PageColumn, Me.DateColumn, Me.NameColumn, Me.CountColumn, Me.ValueColumn, Me.TotalColumn})
+        Me.ReportGridView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.MeterTypeColumn, Me.MeterNoColumn, Me.SectionColumn, Me.CountColumn, Me.SupplyDateColumn, Me.LifetimeColumn})
         StyleFormatCondition1.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         StyleFormatCondition1.Appearance.Options.UseBackColor = True
         StyleFormatCondition1.ApplyToRow = True
-        StyleFormatCondition1.Column = Me.DateColumn
+        StyleFormatCondition1.Column = Me.MeterNoColumn
         StyleFormatCondition1.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
         StyleFormatCondition1.Value1 = "5"
         Me.ReportGridView.FormatConditions.AddRange(New DevExpress.XtraGrid.StyleFormatCondition() {StyleFormatCondition1})
@@ -184,23 +184,23 @@ Partial Class ReportForm
         Me.ReportGridView.OptionsView.ShowViewCaption = True
         Me.ReportGridView.ViewCaption = ""
         '
-        'PageColumn
+        'MeterTypeColumn
         '
-        Me.PageColumn.Caption = "Sayaç Tipi"
-        Me.PageColumn.FieldName = "PageColumn"
-        Me.PageColumn.Name = "PageColumn"
-        Me.PageColumn.UnboundExpression = ""
-        Me.PageColumn.UnboundType = DevExpress.Data.UnboundColumnType.[String]
-        Me.PageColumn.Visible = True
-        Me.PageColumn.VisibleIndex = 0
+        Me.MeterTypeColumn.Caption = "Sayaç Tipi"
+        Me.MeterTypeColumn.FieldName = "PageColumn"
+        Me.MeterTypeColumn.Name = "MeterTypeColumn"
+        Me.MeterTypeColumn.UnboundExpression = ""
+        Me.MeterTypeColumn.UnboundType = DevExpress.Data.UnboundColumnType.[String]
+        Me.MeterTypeColumn.Visible = True
+        Me.MeterTypeColumn.VisibleIndex = 0
         '
-        'NameColumn
+        'SectionColumn
         '
-        Me.NameColumn.Caption = "Kısım"
-        Me.NameColumn.FieldName = "KISIM_NAME"
-        Me.NameColumn.Name = "NameColumn"
-        Me.NameColumn.Visible = True
-        Me.NameColumn.VisibleIndex = 1
+        Me.SectionColumn.Caption = "Kısım"
+        Me.SectionColumn.FieldName = "KISIM_NAME"
+        Me.SectionColumn.Name = "SectionColumn"
+        Me.SectionColumn.Visible = True
+        Me.SectionColumn.VisibleIndex = 1
         '
         'CountColumn
         '
@@ -213,25 +213,25 @@ Partial Class ReportForm
         Me.CountColumn.Visible = True
         Me.CountColumn.VisibleIndex = 2
         '
-        'ValueColumn
+        'SupplyDateColumn
         '
-        Me.ValueColumn.Caption = "Tedarik Tarihi"
-        Me.ValueColumn.DisplayFormat.FormatString = ""
-        Me.ValueColumn.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.ValueColumn.FieldName = "SAYAC_TEDARIK_TARIH"
-        Me.ValueColumn.Name = "ValueColumn"
-        Me.ValueColumn.Visible = True
-        Me.ValueColumn.VisibleIndex = 3
+        Me.SupplyDateColumn.Caption = "Tedarik Tarihi"
+        Me.SupplyDateColumn.DisplayFormat.FormatString = ""
+        Me.SupplyDateColumn.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.SupplyDateColumn.FieldName = "SAYAC_TEDARIK_TARIH"
+        Me.SupplyDateColumn.Name = "SupplyDateColumn"
+        Me.SupplyDateColumn.Visible = True
+        Me.SupplyDateColumn.VisibleIndex = 3
         '
-        'TotalColumn
+        'LifetimeColumn
         '
-        Me.TotalColumn.Caption = "Ömür"
-        Me.TotalColumn.DisplayFormat.FormatString = ""
-        Me.TotalColumn.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.TotalColumn.FieldName = "OMUR_YIL"
-        Me.TotalColumn.Name = "TotalColumn"
-        Me.TotalColumn.Visible = True
-        Me.TotalColumn.VisibleIndex = 4
+        Me.LifetimeColumn.Caption = "Ömür"
+        Me.LifetimeColumn.DisplayFormat.FormatString = ""
+        Me.LifetimeColumn.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.LifetimeColumn.FieldName = "OMUR_YIL"
+        Me.LifetimeColumn.Name = "LifetimeColumn"
+        Me.LifetimeColumn.Visible = True
+        Me.LifetimeColumn.VisibleIndex = 4
         '
         'ResultTabs
         '
@@ -242,20 +242,20 @@ Partial Class ReportForm
         Me.ResultTabs.Appearance.Options.UseBackColor = True
         Me.ResultTabs.Location = New System.Drawing.Point(205, 6)
         Me.ResultTabs.Name = "ResultTabs"
-        Me.ResultTabs.SelectedTabPage = Me.PagesTab
+        Me.ResultTabs.SelectedTabPage = Me.GridTab
         Me.ResultTabs.Size = New System.Drawing.Size(691, 474)
         Me.ResultTabs.TabIndex = 2
-        Me.ResultTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.PagesTab, Me.ChartTab})
+        Me.ResultTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GridTab, Me.ChartTab})
         '
-        'PagesTab
+        'GridTab
         '
-        Me.PagesTab.Appearance.PageClient.BackColor = System.Drawing.Color.Empty
-        Me.PagesTab.Appearance.PageClient.Options.UseBackColor = True
-        Me.PagesTab.Controls.Add(Me.ExportButton)
-        Me.PagesTab.Controls.Add(Me.ReportGrid)
-        Me.PagesTab.Name = "PagesTab"
-        Me.PagesTab.Size = New System.Drawing.Size(685, 446)
-        Me.PagesTab.Text = "Grid"
+        Me.GridTab.Appearance.PageClient.BackColor = System.Drawing.Color.Empty
+        Me.GridTab.Appearance.PageClient.Options.UseBackColor = True
+        Me.GridTab.Controls.Add(Me.ExportButton)
+        Me.GridTab.Controls.Add(Me.ReportGrid)
+        Me.GridTab.Name = "GridTab"
+        Me.GridTab.Size = New System.Drawing.Size(685, 446)
+        Me.GridTab.Text = "Grid"
         '
         'ExportButton
         '
@@ -280,42 +280,42 @@ Partial Class ReportForm
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.OptionsGroup.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.OptionsGroup.Appearance.Options.UseBackColor = True
-        Me.OptionsGroup.Controls.Add(Me.PageList)
-        Me.OptionsGroup.Controls.Add(Me.ModeRadio)
-        Me.OptionsGroup.Controls.Add(Me.CloseButton)
+        Me.OptionsGroup.Controls.Add(Me.SeriesList)
+        Me.OptionsGroup.Controls.Add(Me.ChartTypeRadio)
+        Me.OptionsGroup.Controls.Add(Me.ChartExportButton)
         Me.OptionsGroup.Location = New System.Drawing.Point(14, 26)
         Me.OptionsGroup.Name = "OptionsGroup"
         Me.OptionsGroup.Size = New System.Drawing.Size(163, 412)
         Me.OptionsGroup.TabIndex = 1
         Me.OptionsGroup.Text = ""
         '
-        'PageList
+        'SeriesList
         '
-        Me.PageList.CheckOnClick = True
-        Me.PageList.Location = New System.Drawing.Point(5, 91)
-        Me.PageList.Name = "PageList"
-        Me.PageList.Size = New System.Drawing.Size(153, 116)
-        Me.PageList.TabIndex = 2
-        Me.PageList.Visible = False
+        Me.SeriesList.CheckOnClick = True
+        Me.SeriesList.Location = New System.Drawing.Point(5, 91)
+        Me.SeriesList.Name = "SeriesList"
+        Me.SeriesList.Size = New System.Drawing.Size(153, 116)
+        Me.SeriesList.TabIndex = 2
+        Me.SeriesList.Visible = False
         '
-        'ModeRadio
+        'ChartTypeRadio
         '
-        Me.ModeRadio.Location = New System.Drawing.Point(5, 35)
-        Me.ModeRadio.Name = "ModeRadio"
-        Me.ModeRadio.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
-        Me.ModeRadio.Properties.Appearance.Options.UseBackColor = True
-        Me.ModeRadio.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("Yıl", "Yıl"), New DevExpress.XtraEditors.Controls.RadioGroupItem("Ay", "Ay")})
-        Me.ModeRadio.Size = New System.Drawing.Size(153, 50)
-        Me.ModeRadio.TabIndex = 1
+        Me.ChartTypeRadio.Location = New System.Drawing.Point(5, 35)
+        Me.ChartTypeRadio.Name = "ChartTypeRadio"
+        Me.ChartTypeRadio.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.ChartTypeRadio.Properties.Appearance.Options.UseBackColor = True
+        Me.ChartTypeRadio.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("Yıl", "Yıl"), New DevExpress.XtraEditors.Controls.RadioGroupItem("Ay", "Ay")})
+        Me.ChartTypeRadio.Size = New System.Drawing.Size(153, 50)
+        Me.ChartTypeRadio.TabIndex = 1
         '
-        'CloseButton
+        'ChartExportButton
         '
-        Me.CloseButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.CloseButton.Location = New System.Drawing.Point(26, 372)
-        Me.CloseButton.Name = "CloseButton"
-        Me.CloseButton.Size = New System.Drawing.Size(99, 25)
-        Me.CloseButton.TabIndex = 0
-        Me.CloseButton.Text = "Excele Aktar"
+        Me.ChartExportButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ChartExportButton.Location = New System.Drawing.Point(26, 372)
+        Me.ChartExportButton.Name = "ChartExportButton"
+        Me.ChartExportButton.Size = New System.Drawing.Size(99, 25)
+        Me.ChartExportButton.TabIndex = 0
+        Me.ChartExportButton.Text = "Excele Aktar"
         '
         'TrendChart
         '
@@ -361,12 +361,12 @@ Partial Class ReportForm
         CType(Me.ReportGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ResultTabs, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResultTabs.ResumeLayout(False)
-        Me.PagesTab.ResumeLayout(False)
+        Me.GridTab.ResumeLayout(False)
         Me.ChartTab.ResumeLayout(False)
         CType(Me.OptionsGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.OptionsGroup.ResumeLayout(False)
-        CType(Me.PageList, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ModeRadio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SeriesList, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ChartTypeRadio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(XyDiagram3D1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(StackedBar3DSeriesLabel1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(StackedBar3DSeriesView1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -380,26 +380,26 @@ Partial Class ReportForm
 
     End Sub
     Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateRangeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents RunButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ReportGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents ReportGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents FromDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents ResultTabs As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents PagesTab As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GridTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ChartTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TrendChart As DevExpress.XtraCharts.ChartControl
-    Friend WithEvents DateColumn As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents NameColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents MeterNoColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SectionColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents CountColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents ToDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents ValueColumn As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents TotalColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SupplyDateColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LifetimeColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ModeRadio As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents PageList As DevExpress.XtraEditors.CheckedListBoxControl
-    Friend WithEvents PageColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ChartExportButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ChartTypeRadio As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents SeriesList As DevExpress.XtraEditors.CheckedListBoxControl
+    Friend WithEvents MeterTypeColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents SectionList As DevExpress.XtraEditors.CheckedListBoxControl
 End Class

@@ -7,13 +7,13 @@ Public Class ReportForm
         InitializeComponent()
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ReportForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Tablo As DataTable
         Dim i As Integer
 
         Call ChartSeriesBuilder.ApplyLayoutSettings()
-        PageList.Items.Clear()
-        ModeRadio.Properties.Items.Clear()
+        SeriesList.Items.Clear()
+        ChartTypeRadio.Properties.Items.Clear()
         ' The round trip through ToShortDateString drops the time, giving today at midnight. The
         ' end date below keeps the current time.
         FromDateEdit.EditValue = CDate(DateTime.Now.ToShortDateString())
@@ -21,13 +21,13 @@ Public Class ReportForm
         Select Case Program.Parameters(6)
             Case "Yıl"
                 Me.Text = ""
-                ModeRadio.Properties.Items.Add(New RadioGroupItem("", "Yıl"))
-                ModeRadio.Properties.Items.Add(New RadioGroupItem("", ""))
-                PageList.Items.Add("Seri", "Seri", CheckState.Checked, True)
-                PageList.Items.Add("Bobin", "Bobin", CheckState.Checked, True)
-                PageList.Items.Add("Akım Trafosu", "Akım Trafosu", CheckState.Checked, True)
-                PageList.Items.Add("Gerilim Trafosu", "Gerilim Trafosu", CheckState.Checked, True)
-                PageList.Items.Add("Röle", "Röle", CheckState.Checked, True)
+                ChartTypeRadio.Properties.Items.Add(New RadioGroupItem("", "Yıl"))
+                ChartTypeRadio.Properties.Items.Add(New RadioGroupItem("", ""))
+                SeriesList.Items.Add("Seri", "Seri", CheckState.Checked, True)
+                SeriesList.Items.Add("Bobin", "Bobin", CheckState.Checked, True)
+                SeriesList.Items.Add("Akım Trafosu", "Akım Trafosu", CheckState.Checked, True)
+                SeriesList.Items.Add("Gerilim Trafosu", "Gerilim Trafosu", CheckState.Checked, True)
+                SeriesList.Items.Add("Röle", "Röle", CheckState.Checked, True)
                 SectionList.Items.Add("Üretim (OG)", "Üretim (OG)", CheckState.Checked, True)
                 SectionList.Items.Add("Tedarik (OG)", "Tedarik (OG)", CheckState.Checked, True)
             Case "Ay"
@@ -41,7 +41,7 @@ Public Class ReportForm
         End Select
     End Sub
 
-    Private Sub bGrafikController_1(sender As Object, e As EventArgs) Handles RunButton.Click
+    Private Sub RunButton_Click(sender As Object, e As EventArgs) Handles RunButton.Click
         Call bRaporGetir()
     End Sub
 
@@ -94,7 +94,7 @@ Public Class ReportForm
         ChartTab.Enabled = True
         ' If the index actually changes, this raises SelectedIndexChanged, which builds the chart
         ' from a copy of the grid's table before the build below.
-        ModeRadio.SelectedIndex = 0
+        ChartTypeRadio.SelectedIndex = 0
         Call ChartSeriesBuilder.BuildChart(Tablo.Copy())
         ReportGridView.ViewCaption = FromDateEdit.DateTime.ToShortDateString() & "" & ToDateEdit.DateTime.ToShortDateString() & ""
     End Sub
@@ -130,15 +130,15 @@ Public Class ReportForm
         ReportGrid.ShowPrintPreview()
     End Sub
 
-    Private Sub bDetayAlChart(sender As Object, e As EventArgs) Handles CloseButton.Click
+    Private Sub bDetayAlChart(sender As Object, e As EventArgs) Handles ChartExportButton.Click
         TrendChart.ShowPrintPreview()
     End Sub
 
     ''' <summary>
-    ''' Shared by the mode switch and page checks. It only acts in "Yıl" mode and rebuilds from a copy
+    ''' Shared by the chart type switch and series checks. It only acts in "Yıl" mode and rebuilds from a copy
     ''' of the grid's table, so before the first run it passes Nothing.
     ''' </summary>
-    Private Sub rg_SelectType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ModeRadio.SelectedIndexChanged, PageList.ItemCheck
+    Private Sub ChartTypeRadio_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ChartTypeRadio.SelectedIndexChanged, SeriesList.ItemCheck
         Dim Chart3D As DevExpress.XtraCharts.XYDiagram3D
         Dim Chart As DevExpress.XtraCharts.XYDiagram
         Dim Chart3DAlt As DevExpress.XtraCharts.XYDiagram3D
@@ -146,7 +146,7 @@ Public Class ReportForm
         Select Case Program.Parameters(6)
             Case "Yıl"
                 Call ChartSeriesBuilder.BuildChart(CType(ReportGrid.DataSource, DataTable)?.Copy())
-                If ModeRadio.SelectedIndex = 1 Then
+                If ChartTypeRadio.SelectedIndex = 1 Then
                     ' CType throws if the diagram is not 3D. The Nothing check only covers a
                     ' missing diagram.
                     Chart3D = CType(TrendChart.Diagram, XYDiagram3D)
@@ -177,7 +177,7 @@ Public Class ReportForm
     ''' <summary>
     ''' Every section check change reruns the whole report.
     ''' </summary>
-    Private Sub bGrafikController(sender As Object, e As DevExpress.XtraEditors.Controls.ItemCheckEventArgs) Handles SectionList.ItemCheck
+    Private Sub SectionList_ItemCheck(sender As Object, e As DevExpress.XtraEditors.Controls.ItemCheckEventArgs) Handles SectionList.ItemCheck
         Call bRaporGetir()
     End Sub
 

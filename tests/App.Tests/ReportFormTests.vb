@@ -16,15 +16,15 @@ Public Class ReportFormTests
         MessageBoxes.ShowScreen(form)
         ChartSeriesBuilder.ApplyLayoutSettings()
         Assert.Same(ReportContext.Forms.MainScreen, form)
-        Assert.True(form.StatusLabel.Visible AndAlso form.FromDateEdit.Visible AndAlso form.ToDateEdit.Visible AndAlso form.SectionList.Visible)
+        Assert.True(form.DateRangeLabel.Visible AndAlso form.FromDateEdit.Visible AndAlso form.ToDateEdit.Visible AndAlso form.SectionList.Visible)
         Assert.Equal(form.SectionList.Bottom + 10, form.RunButton.Top)
     End Sub
 
     <Fact>
-    Public Sub TheSecondModeTurnsTheYearChartTo3D()
+    Public Sub TheSecondChartTypeTurnsTheYearChartTo3D()
         Program.Parameters = New String() {"App.exe", "", "", "", "", "", "Yıl"}
         Dim form = ReportContext.Forms.MainScreen
-        form.ModeRadio.SelectedIndex = 1
+        form.ChartTypeRadio.SelectedIndex = 1
         Dim diagram = CType(form.TrendChart.Diagram, XYDiagram3D)
         Assert.True(diagram.RuntimeRotation)
         Assert.Equal(150, diagram.ZoomPercent)
