@@ -82,17 +82,17 @@ Public Class Program
         End Try
     End Sub
 
-    Public Shared Function LoadTable(ByVal a As String, Optional b As String = "") As DataTable
+    Public Shared Function LoadTable(ByVal sql As String, Optional dataFolder As String = "") As DataTable
         Dim cevap As DataTable = Nothing
         Dim sorgu As String = Nothing
         Try
 
-            If b = "" Then
+            If dataFolder = "" Then
                 sorgu = ConnectionString & DataPath
             Else
-                sorgu = ConnectionString & b & Parameters(2)
+                sorgu = ConnectionString & dataFolder & Parameters(2)
             End If
-            cevap = Database.LoadTable(a, sorgu, ResourceStrings.GetString(8267), 60)
+            cevap = Database.LoadTable(sql, sorgu, ResourceStrings.GetString(8267), 60)
         Catch ex As Exception
             Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
 
@@ -101,18 +101,18 @@ Public Class Program
 
         Return cevap
     End Function
-    Public Shared Function ExecuteCount(ByVal a As String, Optional b As String = "") As Integer
+    Public Shared Function ExecuteCount(ByVal sql As String, Optional dataFolder As String = "") As Integer
 
         Dim cevap As Integer
         Dim sorgu As String = Nothing
         Try
 
-            If b = "" Then
+            If dataFolder = "" Then
                 sorgu = ConnectionString & DataPath
             Else
-                sorgu = ConnectionString & b & Parameters(2)
+                sorgu = ConnectionString & dataFolder & Parameters(2)
             End If
-            cevap = Database.ExecuteCount(a, sorgu, ResourceStrings.GetString(8272))
+            cevap = Database.ExecuteCount(sql, sorgu, ResourceStrings.GetString(8272))
         Catch ex As Exception
             Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
             cevap = -1
@@ -146,15 +146,15 @@ Public Class Program
             UnhandledErrorHandler.HandleException(New Exception(CStr(e.ExceptionObject)))
         End If
     End Sub
-    Public Shared Sub SaveFormState(ByVal a As XtraForm)
-        If a.WindowState = FormWindowState.Minimized Then Exit Sub
-        Dim normalBounds As Rectangle = If(a.WindowState = FormWindowState.Normal, a.Bounds, a.RestoreBounds)
+    Public Shared Sub SaveFormState(ByVal form As XtraForm)
+        If form.WindowState = FormWindowState.Minimized Then Exit Sub
+        Dim normalBounds As Rectangle = If(form.WindowState = FormWindowState.Normal, form.Bounds, form.RestoreBounds)
 
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8477), CStr(normalBounds.Width))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8482), CStr(normalBounds.Height))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8487), CStr(normalBounds.Left))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8492), CStr(normalBounds.Top))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8497), CStr(CInt(a.WindowState)))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8477), CStr(normalBounds.Width))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8482), CStr(normalBounds.Height))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8487), CStr(normalBounds.Left))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8492), CStr(normalBounds.Top))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8497), CStr(CInt(form.WindowState)))
     End Sub
     Public Shared Sub RestoreFormState(ByVal form As XtraForm)
         form.Width = CInt(GetSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8477), CStr(form.Width)))
