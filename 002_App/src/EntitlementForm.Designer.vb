@@ -26,12 +26,12 @@ Partial Class EntitlementForm
         Dim StyleFormatCondition2 As DevExpress.XtraGrid.StyleFormatCondition = CType(New DevExpress.XtraGrid.StyleFormatCondition(), DevExpress.XtraGrid.StyleFormatCondition)
         Dim Pie3DSeriesView1 As DevExpress.XtraCharts.Pie3DSeriesView = CType(New DevExpress.XtraCharts.Pie3DSeriesView(), DevExpress.XtraCharts.Pie3DSeriesView)
         Me.StatusColumn = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.SummaryLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ParcelCaptionLabel = New DevExpress.XtraEditors.LabelControl()
         Me.DetailsGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.DateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.AmountLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.NoteLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.OwnerCaptionLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AddressCaptionLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.BuildingNoCaptionLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ContractorCaptionLabel = New DevExpress.XtraEditors.LabelControl()
         Me.AddressLabel = New DevExpress.XtraEditors.LabelControl()
         Me.BuildingNoLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ContractorLabel = New DevExpress.XtraEditors.LabelControl()
@@ -69,70 +69,70 @@ Partial Class EntitlementForm
         Me.StatusColumn.Name = "StatusColumn"
         Me.StatusColumn.OptionsColumn.AllowEdit = False
         '
-        'SummaryLabel
+        'ParcelCaptionLabel
         '
-        Me.SummaryLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.SummaryLabel.Location = New System.Drawing.Point(23, 34)
-        Me.SummaryLabel.Name = "SummaryLabel"
-        Me.SummaryLabel.Size = New System.Drawing.Size(99, 13)
-        Me.SummaryLabel.TabIndex = 0
-        Me.SummaryLabel.Text = "150-GÜN ŞARTI NO"
+        Me.ParcelCaptionLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.ParcelCaptionLabel.Location = New System.Drawing.Point(23, 34)
+        Me.ParcelCaptionLabel.Name = "ParcelCaptionLabel"
+        Me.ParcelCaptionLabel.Size = New System.Drawing.Size(99, 13)
+        Me.ParcelCaptionLabel.TabIndex = 0
+        Me.ParcelCaptionLabel.Text = "150-GÜN ŞARTI NO"
         '
         'DetailsGroup
         '
         Me.DetailsGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.DetailsGroup.Controls.Add(Me.StatusLabel)
-        Me.DetailsGroup.Controls.Add(Me.DateLabel)
-        Me.DetailsGroup.Controls.Add(Me.AmountLabel)
-        Me.DetailsGroup.Controls.Add(Me.NoteLabel)
+        Me.DetailsGroup.Controls.Add(Me.OwnerCaptionLabel)
+        Me.DetailsGroup.Controls.Add(Me.AddressCaptionLabel)
+        Me.DetailsGroup.Controls.Add(Me.BuildingNoCaptionLabel)
+        Me.DetailsGroup.Controls.Add(Me.ContractorCaptionLabel)
         Me.DetailsGroup.Controls.Add(Me.AddressLabel)
         Me.DetailsGroup.Controls.Add(Me.BuildingNoLabel)
         Me.DetailsGroup.Controls.Add(Me.ContractorLabel)
         Me.DetailsGroup.Controls.Add(Me.OwnerLabel)
         Me.DetailsGroup.Controls.Add(Me.ParcelLabel)
-        Me.DetailsGroup.Controls.Add(Me.SummaryLabel)
+        Me.DetailsGroup.Controls.Add(Me.ParcelCaptionLabel)
         Me.DetailsGroup.Location = New System.Drawing.Point(12, 12)
         Me.DetailsGroup.Name = "DetailsGroup"
         Me.DetailsGroup.Size = New System.Drawing.Size(874, 137)
         Me.DetailsGroup.TabIndex = 1
         Me.DetailsGroup.Text = "YAPI TANIM BİLGİLERİ"
         '
-        'StatusLabel
+        'OwnerCaptionLabel
         '
-        Me.StatusLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.StatusLabel.Location = New System.Drawing.Point(23, 62)
-        Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.Size = New System.Drawing.Size(61, 13)
-        Me.StatusLabel.TabIndex = 0
-        Me.StatusLabel.Text = ""
+        Me.OwnerCaptionLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.OwnerCaptionLabel.Location = New System.Drawing.Point(23, 62)
+        Me.OwnerCaptionLabel.Name = "OwnerCaptionLabel"
+        Me.OwnerCaptionLabel.Size = New System.Drawing.Size(61, 13)
+        Me.OwnerCaptionLabel.TabIndex = 0
+        Me.OwnerCaptionLabel.Text = ""
         '
-        'DateLabel
+        'AddressCaptionLabel
         '
-        Me.DateLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.DateLabel.Location = New System.Drawing.Point(490, 62)
-        Me.DateLabel.Name = "DateLabel"
-        Me.DateLabel.Size = New System.Drawing.Size(33, 13)
-        Me.DateLabel.TabIndex = 0
-        Me.DateLabel.Text = ""
+        Me.AddressCaptionLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.AddressCaptionLabel.Location = New System.Drawing.Point(490, 62)
+        Me.AddressCaptionLabel.Name = "AddressCaptionLabel"
+        Me.AddressCaptionLabel.Size = New System.Drawing.Size(33, 13)
+        Me.AddressCaptionLabel.TabIndex = 0
+        Me.AddressCaptionLabel.Text = ""
         '
-        'AmountLabel
+        'BuildingNoCaptionLabel
         '
-        Me.AmountLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.AmountLabel.Location = New System.Drawing.Point(490, 34)
-        Me.AmountLabel.Name = "AmountLabel"
-        Me.AmountLabel.Size = New System.Drawing.Size(42, 13)
-        Me.AmountLabel.TabIndex = 0
-        Me.AmountLabel.Text = ""
+        Me.BuildingNoCaptionLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.BuildingNoCaptionLabel.Location = New System.Drawing.Point(490, 34)
+        Me.BuildingNoCaptionLabel.Name = "BuildingNoCaptionLabel"
+        Me.BuildingNoCaptionLabel.Size = New System.Drawing.Size(42, 13)
+        Me.BuildingNoCaptionLabel.TabIndex = 0
+        Me.BuildingNoCaptionLabel.Text = ""
         '
-        'NoteLabel
+        'ContractorCaptionLabel
         '
-        Me.NoteLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.NoteLabel.Location = New System.Drawing.Point(23, 91)
-        Me.NoteLabel.Name = "NoteLabel"
-        Me.NoteLabel.Size = New System.Drawing.Size(58, 13)
-        Me.NoteLabel.TabIndex = 0
-        Me.NoteLabel.Text = ""
+        Me.ContractorCaptionLabel.Appearance.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.ContractorCaptionLabel.Location = New System.Drawing.Point(23, 91)
+        Me.ContractorCaptionLabel.Name = "ContractorCaptionLabel"
+        Me.ContractorCaptionLabel.Size = New System.Drawing.Size(58, 13)
+        Me.ContractorCaptionLabel.TabIndex = 0
+        Me.ContractorCaptionLabel.Text = ""
         '
         'AddressLabel
         '
@@ -332,12 +332,12 @@ Partial Class EntitlementForm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents SummaryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ParcelCaptionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DetailsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents AmountLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents OwnerCaptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents AddressCaptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BuildingNoCaptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ContractorCaptionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents EntitlementGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents EntitlementView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents AddressLabel As DevExpress.XtraEditors.LabelControl
