@@ -48,16 +48,10 @@ Public Class ChartSeriesBuilder
             series1.DataSource = table.DefaultView.ToTable()
 
             series1.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers1 As ValueDataMemberCollection = series1.ValueDataMembers
-            Dim dataMembers1(0) As String
-            dataMembers1(0) = ResourceStrings.GetString(4166)
-            valueMembers1.AddRange(dataMembers1)
+            series1.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4166)})
             series1.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection1 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries1(0) As Series
-            newSeries1(0) = series1
-            seriesCollection1.AddRange(newSeries1)
+            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series1})
         End If
 
         Dim secondState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5152)).CheckState
@@ -68,16 +62,10 @@ Public Class ChartSeriesBuilder
             series2.DataSource = table.DefaultView.ToTable()
 
             series2.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers2 As ValueDataMemberCollection = series2.ValueDataMembers
-            Dim dataMembers2(0) As String
-            dataMembers2(0) = ResourceStrings.GetString(4166)
-            valueMembers2.AddRange(dataMembers2)
+            series2.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4166)})
             series2.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection2 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries2(0) As Series
-            newSeries2(0) = series2
-            seriesCollection2.AddRange(newSeries2)
+            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series2})
         End If
 
         Dim thirdState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5235)).CheckState
@@ -90,16 +78,10 @@ Public Class ChartSeriesBuilder
             series3.DataSource = table.DefaultView.ToTable()
 
             series3.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers3 As ValueDataMemberCollection = series3.ValueDataMembers
-            Dim dataMembers3(0) As String
-            dataMembers3(0) = ResourceStrings.GetString(4300)
-            valueMembers3.AddRange(dataMembers3)
+            series3.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4300)})
             series3.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection3 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries3(0) As Series
-            newSeries3(0) = series3
-            seriesCollection3.AddRange(newSeries3)
+            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series3})
         End If
 
         Dim fourthState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5285)).CheckState
@@ -111,16 +93,10 @@ Public Class ChartSeriesBuilder
             series4.DataSource = table.DefaultView.ToTable()
 
             series4.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers4 As ValueDataMemberCollection = series4.ValueDataMembers
-            Dim dataMembers4(0) As String
-            dataMembers4(0) = ResourceStrings.GetString(4300)
-            valueMembers4.AddRange(dataMembers4)
+            series4.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4300)})
             series4.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection4 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries4(0) As Series
-            newSeries4(0) = series4
-            seriesCollection4.AddRange(newSeries4)
+            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series4})
         End If
 
 
@@ -133,16 +109,10 @@ Public Class ChartSeriesBuilder
             table.DefaultView.RowFilter = ""
             series5.DataSource = table.DefaultView.ToTable()
             series5.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers5 As ValueDataMemberCollection = series5.ValueDataMembers
-            Dim dataMembers5(0) As String
-            dataMembers5(0) = ResourceStrings.GetString(4457)
-            valueMembers5.AddRange(dataMembers5)
+            series5.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4457)})
             series5.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection5 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries5(0) As Series
-            newSeries5(0) = series5
-            seriesCollection5.AddRange(newSeries5)
+            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series5})
         End If
     End Sub
 
