@@ -34,7 +34,7 @@ Public Class ChartSeriesBuilder
         With title
             .Text = ReportContext.Forms.ChartForm.FromDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6749) & ReportContext.Forms.ChartForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
         End With
-        Dim titleIndex As Integer = ReportContext.Forms.ChartForm.TrendChart.Titles.Add(title)
+        ReportContext.Forms.ChartForm.TrendChart.Titles.Add(title)
         ReportContext.Forms.ChartForm.TrendChart.Series.Clear()
 
         Dim firstState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5149)).CheckState

@@ -67,16 +67,16 @@ Public Class Program
             Dim asıl As String = Parameters(6)
 
             If asıl = ResourceStrings.GetString(5061) Then
-                Dim d As DialogResult = ReportContext.Forms.MainScreen.ShowDialog()
+                ReportContext.Forms.MainScreen.ShowDialog()
             ElseIf asıl = ResourceStrings.GetString(8258) Then
-                Dim d As DialogResult = ReportContext.Forms.AlternateScreen.ShowDialog()
+                ReportContext.Forms.AlternateScreen.ShowDialog()
             ElseIf asıl = ResourceStrings.GetString(5369) Then
-                Dim d As DialogResult = ReportContext.Forms.MainScreen.ShowDialog()
+                ReportContext.Forms.MainScreen.ShowDialog()
             End If
 
 
         Catch ex As Exception
-            Dim cevap = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
 
             UnhandledErrorHandler.HandleException(ex)
         End Try
@@ -94,7 +94,7 @@ Public Class Program
             End If
             cevap = Database.LoadTable(sql, sorgu, ResourceStrings.GetString(8267), 60)
         Catch ex As Exception
-            Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
 
             cevap = New DataTable()
         End Try
@@ -114,7 +114,7 @@ Public Class Program
             End If
             cevap = Database.ExecuteCount(sql, sorgu, ResourceStrings.GetString(8272))
         Catch ex As Exception
-            Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
             cevap = -1
         End Try
 
@@ -129,7 +129,7 @@ Public Class Program
     Private Shared Sub OnThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         UnhandledErrorHandler.HandleException(e.Exception)
 
-        Dim cevap = MsgBox(ResourceStrings.GetString(8277) & Environment.NewLine & e.Exception.Message, MsgBoxStyle.Critical, ObjectHolder.Value)
+        MsgBox(ResourceStrings.GetString(8277) & Environment.NewLine & e.Exception.Message, MsgBoxStyle.Critical, ObjectHolder.Value)
     End Sub
     ''' <summary>
     ''' Uygulamada takılan veya raporlanmayan hatalar saptamak için kullanılır

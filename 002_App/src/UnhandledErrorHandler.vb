@@ -10,11 +10,11 @@ Public Class UnhandledErrorHandler
             ' With fewer than two parameters this detail is left empty.
             ErrorLog.AddDetail(ex, ResourceStrings.GetString(299), If(Program.Parameters IsNot Nothing AndAlso Program.Parameters.Length > 1, Program.Parameters(1), ""))
             ErrorLog.AddDetail(ex, ResourceStrings.GetString(318), GetSetting(ResourceStrings.GetString(199), ResourceStrings.GetString(347), ResourceStrings.GetString(354), ""))
-            Dim published As Boolean = ErrorLog.Publish(ex)
+            ErrorLog.Publish(ex)
         Catch handlerError As Exception
             ' Any failure while recording details or publishing lands here. The handler's own
             ' error, not the original one, is shown in an OK-only message box.
-            Dim result As MsgBoxResult = MsgBox(handlerError.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(handlerError.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
         End Try
     End Sub
 
