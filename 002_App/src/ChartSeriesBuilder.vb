@@ -18,7 +18,7 @@ Public Class ChartSeriesBuilder
         Dim series4 As Series, series5 As Series
 
         ' Any index other than 0 or 1 leaves both view types at their default enum value.
-        Select Case ReportContext.Forms.ChartForm.ChartTypeRadio.SelectedIndex
+        Select Case My.Forms.ReportForm.ChartTypeRadio.SelectedIndex
             Case 0
                 barViewType = ViewType.StackedBar  ' Stacked Bar
                 lineViewType = ViewType.Line
@@ -29,15 +29,15 @@ Public Class ChartSeriesBuilder
 
         ' Titles and series are cleared first so that repeated calls replace the chart instead of
         ' adding to it.
-        ReportContext.Forms.ChartForm.TrendChart.Titles.Clear()
+        My.Forms.ReportForm.TrendChart.Titles.Clear()
         title = New ChartTitle()
         With title
-            .Text = ReportContext.Forms.ChartForm.FromDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6749) & ReportContext.Forms.ChartForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
+            .Text = My.Forms.ReportForm.FromDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6749) & My.Forms.ReportForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
         End With
-        ReportContext.Forms.ChartForm.TrendChart.Titles.Add(title)
-        ReportContext.Forms.ChartForm.TrendChart.Series.Clear()
+        My.Forms.ReportForm.TrendChart.Titles.Add(title)
+        My.Forms.ReportForm.TrendChart.Series.Clear()
 
-        Dim firstState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5149)).CheckState
+        Dim firstState As CheckState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5149)).CheckState
         If firstState = CheckState.Checked Then
             series1 = New Series(ResourceStrings.GetString(7410), barViewType)
 
@@ -51,10 +51,10 @@ Public Class ChartSeriesBuilder
             series1.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4166)})
             series1.LabelsVisibility = DefaultBoolean.True
 
-            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series1})
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series1})
         End If
 
-        Dim secondState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5152)).CheckState
+        Dim secondState As CheckState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5152)).CheckState
         If secondState = CheckState.Checked Then
             series2 = New Series(ResourceStrings.GetString(7433), barViewType)
 
@@ -65,10 +65,10 @@ Public Class ChartSeriesBuilder
             series2.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4166)})
             series2.LabelsVisibility = DefaultBoolean.True
 
-            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series2})
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series2})
         End If
 
-        Dim thirdState As CheckState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5235)).CheckState
+        Dim thirdState As CheckState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5235)).CheckState
         If thirdState = CheckState.Checked Then
             series3 = New Series(ResourceStrings.GetString(7452), lineViewType)
 
@@ -81,10 +81,10 @@ Public Class ChartSeriesBuilder
             series3.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4300)})
             series3.LabelsVisibility = DefaultBoolean.True
 
-            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series3})
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series3})
         End If
 
-        Dim fourthState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5285)).CheckState
+        Dim fourthState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5285)).CheckState
         If fourthState = CheckState.Checked Then
             series4 = New Series(ResourceStrings.GetString(7497), lineViewType)
 
@@ -96,11 +96,11 @@ Public Class ChartSeriesBuilder
             series4.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4300)})
             series4.LabelsVisibility = DefaultBoolean.True
 
-            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series4})
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series4})
         End If
 
 
-        Dim fifthState = ReportContext.Forms.ChartForm.SeriesList.Items(ResourceStrings.GetString(5331)).CheckState
+        Dim fifthState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5331)).CheckState
         If fifthState = CheckState.Checked Then
             series5 = New Series(ResourceStrings.GetString(7538), lineViewType)
 
@@ -112,7 +112,7 @@ Public Class ChartSeriesBuilder
             series5.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4457)})
             series5.LabelsVisibility = DefaultBoolean.True
 
-            ReportContext.Forms.ChartForm.TrendChart.Series.AddRange(New Series() {series5})
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series5})
         End If
     End Sub
 
@@ -121,20 +121,20 @@ Public Class ChartSeriesBuilder
         ' leaves the layout unchanged.
         Dim layoutMode As String = Program.Parameters(6)
         If layoutMode = ResourceStrings.GetString(5061) Then
-            ReportContext.Forms.ChartForm.DateRangeLabel.Visible = True
-            ReportContext.Forms.ChartForm.FromDateEdit.Visible = True
-            ReportContext.Forms.ChartForm.ToDateEdit.Visible = True
-            ReportContext.Forms.ChartForm.SeriesList.Visible = True
-            ReportContext.Forms.ChartForm.ChartTypeRadio.Visible = True
-            ReportContext.Forms.ChartForm.SectionList.Visible = True
+            My.Forms.ReportForm.DateRangeLabel.Visible = True
+            My.Forms.ReportForm.FromDateEdit.Visible = True
+            My.Forms.ReportForm.ToDateEdit.Visible = True
+            My.Forms.ReportForm.SeriesList.Visible = True
+            My.Forms.ReportForm.ChartTypeRadio.Visible = True
+            My.Forms.ReportForm.SectionList.Visible = True
             ' RunButton sits 10 pixels below SectionList, so SectionList must already have its
             ' final position and size.
-            ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
+            My.Forms.ReportForm.RunButton.Top = My.Forms.ReportForm.SectionList.Top + My.Forms.ReportForm.SectionList.Height + 10
         ElseIf layoutMode = ResourceStrings.GetString(5369) Then
             ' In this mode SeriesList moves up to where DateRangeLabel starts.
-            ReportContext.Forms.ChartForm.SeriesList.Top = ReportContext.Forms.ChartForm.DateRangeLabel.Top
-            ReportContext.Forms.ChartForm.SectionList.Visible = True
-            ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
+            My.Forms.ReportForm.SeriesList.Top = My.Forms.ReportForm.DateRangeLabel.Top
+            My.Forms.ReportForm.SectionList.Visible = True
+            My.Forms.ReportForm.RunButton.Top = My.Forms.ReportForm.SectionList.Top + My.Forms.ReportForm.SectionList.Height + 10
         End If
     End Sub
 

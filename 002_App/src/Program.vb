@@ -67,11 +67,11 @@ Public Class Program
             Dim asıl As String = Parameters(6)
 
             If asıl = ResourceStrings.GetString(5061) Then
-                ReportContext.Forms.MainScreen.ShowDialog()
+                My.Forms.ReportForm.ShowDialog()
             ElseIf asıl = ResourceStrings.GetString(8258) Then
-                ReportContext.Forms.AlternateScreen.ShowDialog()
+                My.Forms.EntitlementForm.ShowDialog()
             ElseIf asıl = ResourceStrings.GetString(5369) Then
-                ReportContext.Forms.MainScreen.ShowDialog()
+                My.Forms.ReportForm.ShowDialog()
             End If
 
 

@@ -5,17 +5,17 @@ Public Class ReportFormTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ReportContext.Forms.MainScreen.Dispose()
+        App.My.MyProject.Forms.ReportForm.Dispose()
     End Sub
 
     <Fact>
     Public Sub TheLayoutShowsTheFiltersWithTheRunButtonBelowTheSections()
         ' The hidden mode names read as empty, so an empty sixth argument takes the first layout.
         Program.Parameters = New String() {"App.exe", "", "", "", "", "", ""}
-        Dim form = ReportContext.Forms.ChartForm
+        Dim form = App.My.MyProject.Forms.ReportForm
         MessageBoxes.ShowScreen(form)
         ChartSeriesBuilder.ApplyLayoutSettings()
-        Assert.Same(ReportContext.Forms.MainScreen, form)
+        Assert.Same(App.My.MyProject.Forms.ReportForm, form)
         Assert.True(form.DateRangeLabel.Visible AndAlso form.FromDateEdit.Visible AndAlso form.ToDateEdit.Visible AndAlso form.SectionList.Visible)
         Assert.Equal(form.SectionList.Bottom + 10, form.RunButton.Top)
     End Sub
@@ -23,7 +23,7 @@ Public Class ReportFormTests
     <Fact>
     Public Sub TheSecondChartTypeTurnsTheYearChartTo3D()
         Program.Parameters = New String() {"App.exe", "", "", "", "", "", "Yıl"}
-        Dim form = ReportContext.Forms.MainScreen
+        Dim form = App.My.MyProject.Forms.ReportForm
         form.ChartTypeRadio.SelectedIndex = 1
         Dim diagram = CType(form.TrendChart.Diagram, XYDiagram3D)
         Assert.True(diagram.RuntimeRotation)
