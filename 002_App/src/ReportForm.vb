@@ -139,9 +139,9 @@ Public Class ReportForm
     ''' of the grid's table, so before the first run it passes Nothing.
     ''' </summary>
     Private Sub ChartTypeRadio_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ChartTypeRadio.SelectedIndexChanged, SeriesList.ItemCheck
-        Dim Chart3D As DevExpress.XtraCharts.XYDiagram3D
-        Dim Chart As DevExpress.XtraCharts.XYDiagram
-        Dim Chart3DAlt As DevExpress.XtraCharts.XYDiagram3D
+        Dim Diagram3D As DevExpress.XtraCharts.XYDiagram3D
+        Dim Diagram2D As DevExpress.XtraCharts.XYDiagram
+        Dim FallbackDiagram3D As DevExpress.XtraCharts.XYDiagram3D
 
         Select Case Program.Parameters(6)
             Case "Yıl"
@@ -149,25 +149,25 @@ Public Class ReportForm
                 If ChartTypeRadio.SelectedIndex = 1 Then
                     ' CType throws if the diagram is not 3D. The Nothing check only covers a
                     ' missing diagram.
-                    Chart3D = CType(TrendChart.Diagram, XYDiagram3D)
-                    If Chart3D Is Nothing Then
+                    Diagram3D = CType(TrendChart.Diagram, XYDiagram3D)
+                    If Diagram3D Is Nothing Then
                         Exit Sub
                     End If
-                    Chart3D.AxisX.DateTimeScaleOptions.MeasureUnit = DateTimeMeasureUnit.Month
-                    Chart3D.RuntimeRotation = True
-                    Chart3D.RuntimeZooming = True
-                    Chart3D.AxisY.Interlaced = True
-                    Chart3D.ZoomPercent = 150
-                    Chart3D.PerspectiveAngle = 0
+                    Diagram3D.AxisX.DateTimeScaleOptions.MeasureUnit = DateTimeMeasureUnit.Month
+                    Diagram3D.RuntimeRotation = True
+                    Diagram3D.RuntimeZooming = True
+                    Diagram3D.AxisY.Interlaced = True
+                    Diagram3D.ZoomPercent = 150
+                    Diagram3D.PerspectiveAngle = 0
                 Else
                     ' Tries the 2D diagram first and falls back to the 3D one.
-                    Chart = TryCast(TrendChart.Diagram, XYDiagram)
-                    If Chart IsNot Nothing Then
-                        Chart.AxisX.DateTimeScaleOptions.MeasureUnit = DateTimeMeasureUnit.Month
+                    Diagram2D = TryCast(TrendChart.Diagram, XYDiagram)
+                    If Diagram2D IsNot Nothing Then
+                        Diagram2D.AxisX.DateTimeScaleOptions.MeasureUnit = DateTimeMeasureUnit.Month
                     Else
-                        Chart3DAlt = CType(TrendChart.Diagram, XYDiagram3D)
-                        If Chart3DAlt IsNot Nothing Then
-                            Chart3DAlt.AxisX.DateTimeScaleOptions.MeasureUnit = DateTimeMeasureUnit.Month
+                        FallbackDiagram3D = CType(TrendChart.Diagram, XYDiagram3D)
+                        If FallbackDiagram3D IsNot Nothing Then
+                            FallbackDiagram3D.AxisX.DateTimeScaleOptions.MeasureUnit = DateTimeMeasureUnit.Month
                         End If
                     End If
                 End If
