@@ -18,7 +18,7 @@ Public Class ChartSeriesBuilder
         Dim series4 As Series, series5 As Series
 
         ' Any index other than 0 or 1 leaves both view types at their default enum value.
-        Select Case ReportContext.Forms.ChartForm.ModeRadio.SelectedIndex
+        Select Case My.Forms.ReportForm.ChartTypeRadio.SelectedIndex
             Case 0
                 barViewType = ViewType.StackedBar  ' Stacked Bar
                 lineViewType = ViewType.Line
@@ -29,15 +29,15 @@ Public Class ChartSeriesBuilder
 
         ' Titles and series are cleared first so that repeated calls replace the chart instead of
         ' adding to it.
-        ReportContext.Forms.ChartForm.TrendChart.Titles.Clear()
+        My.Forms.ReportForm.TrendChart.Titles.Clear()
         title = New ChartTitle()
         With title
-            .Text = ReportContext.Forms.ChartForm.FromDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6749) & ReportContext.Forms.ChartForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
+            .Text = My.Forms.ReportForm.FromDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6749) & My.Forms.ReportForm.ToDateEdit.DateTime.ToShortDateString() & ResourceStrings.GetString(6756)
         End With
-        Dim titleIndex As Integer = ReportContext.Forms.ChartForm.TrendChart.Titles.Add(title)
-        ReportContext.Forms.ChartForm.TrendChart.Series.Clear()
+        My.Forms.ReportForm.TrendChart.Titles.Add(title)
+        My.Forms.ReportForm.TrendChart.Series.Clear()
 
-        Dim firstState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5149)).CheckState
+        Dim firstState As CheckState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5149)).CheckState
         If firstState = CheckState.Checked Then
             series1 = New Series(ResourceStrings.GetString(7410), barViewType)
 
@@ -48,19 +48,13 @@ Public Class ChartSeriesBuilder
             series1.DataSource = table.DefaultView.ToTable()
 
             series1.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers1 As ValueDataMemberCollection = series1.ValueDataMembers
-            Dim dataMembers1(0) As String
-            dataMembers1(0) = ResourceStrings.GetString(4166)
-            valueMembers1.AddRange(dataMembers1)
+            series1.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4166)})
             series1.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection1 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries1(0) As Series
-            newSeries1(0) = series1
-            seriesCollection1.AddRange(newSeries1)
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series1})
         End If
 
-        Dim secondState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5152)).CheckState
+        Dim secondState As CheckState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5152)).CheckState
         If secondState = CheckState.Checked Then
             series2 = New Series(ResourceStrings.GetString(7433), barViewType)
 
@@ -68,19 +62,13 @@ Public Class ChartSeriesBuilder
             series2.DataSource = table.DefaultView.ToTable()
 
             series2.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers2 As ValueDataMemberCollection = series2.ValueDataMembers
-            Dim dataMembers2(0) As String
-            dataMembers2(0) = ResourceStrings.GetString(4166)
-            valueMembers2.AddRange(dataMembers2)
+            series2.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4166)})
             series2.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection2 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries2(0) As Series
-            newSeries2(0) = series2
-            seriesCollection2.AddRange(newSeries2)
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series2})
         End If
 
-        Dim thirdState As CheckState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5235)).CheckState
+        Dim thirdState As CheckState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5235)).CheckState
         If thirdState = CheckState.Checked Then
             series3 = New Series(ResourceStrings.GetString(7452), lineViewType)
 
@@ -90,19 +78,13 @@ Public Class ChartSeriesBuilder
             series3.DataSource = table.DefaultView.ToTable()
 
             series3.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers3 As ValueDataMemberCollection = series3.ValueDataMembers
-            Dim dataMembers3(0) As String
-            dataMembers3(0) = ResourceStrings.GetString(4300)
-            valueMembers3.AddRange(dataMembers3)
+            series3.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4300)})
             series3.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection3 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries3(0) As Series
-            newSeries3(0) = series3
-            seriesCollection3.AddRange(newSeries3)
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series3})
         End If
 
-        Dim fourthState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5285)).CheckState
+        Dim fourthState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5285)).CheckState
         If fourthState = CheckState.Checked Then
             series4 = New Series(ResourceStrings.GetString(7497), lineViewType)
 
@@ -111,20 +93,14 @@ Public Class ChartSeriesBuilder
             series4.DataSource = table.DefaultView.ToTable()
 
             series4.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers4 As ValueDataMemberCollection = series4.ValueDataMembers
-            Dim dataMembers4(0) As String
-            dataMembers4(0) = ResourceStrings.GetString(4300)
-            valueMembers4.AddRange(dataMembers4)
+            series4.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4300)})
             series4.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection4 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries4(0) As Series
-            newSeries4(0) = series4
-            seriesCollection4.AddRange(newSeries4)
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series4})
         End If
 
 
-        Dim fifthState = ReportContext.Forms.ChartForm.PageList.Items(ResourceStrings.GetString(5331)).CheckState
+        Dim fifthState = My.Forms.ReportForm.SeriesList.Items(ResourceStrings.GetString(5331)).CheckState
         If fifthState = CheckState.Checked Then
             series5 = New Series(ResourceStrings.GetString(7538), lineViewType)
 
@@ -133,16 +109,10 @@ Public Class ChartSeriesBuilder
             table.DefaultView.RowFilter = ""
             series5.DataSource = table.DefaultView.ToTable()
             series5.ArgumentDataMember = ResourceStrings.GetString(4104)
-            Dim valueMembers5 As ValueDataMemberCollection = series5.ValueDataMembers
-            Dim dataMembers5(0) As String
-            dataMembers5(0) = ResourceStrings.GetString(4457)
-            valueMembers5.AddRange(dataMembers5)
+            series5.ValueDataMembers.AddRange(New String() {ResourceStrings.GetString(4457)})
             series5.LabelsVisibility = DefaultBoolean.True
 
-            Dim seriesCollection5 As SeriesCollection = ReportContext.Forms.ChartForm.TrendChart.Series
-            Dim newSeries5(0) As Series
-            newSeries5(0) = series5
-            seriesCollection5.AddRange(newSeries5)
+            My.Forms.ReportForm.TrendChart.Series.AddRange(New Series() {series5})
         End If
     End Sub
 
@@ -151,20 +121,20 @@ Public Class ChartSeriesBuilder
         ' leaves the layout unchanged.
         Dim layoutMode As String = Program.Parameters(6)
         If layoutMode = ResourceStrings.GetString(5061) Then
-            ReportContext.Forms.ChartForm.StatusLabel.Visible = True
-            ReportContext.Forms.ChartForm.FromDateEdit.Visible = True
-            ReportContext.Forms.ChartForm.ToDateEdit.Visible = True
-            ReportContext.Forms.ChartForm.PageList.Visible = True
-            ReportContext.Forms.ChartForm.ModeRadio.Visible = True
-            ReportContext.Forms.ChartForm.SectionList.Visible = True
-            ' ShowButton sits 10 pixels below OptionsPanel, so OptionsPanel must already have its
+            My.Forms.ReportForm.DateRangeLabel.Visible = True
+            My.Forms.ReportForm.FromDateEdit.Visible = True
+            My.Forms.ReportForm.ToDateEdit.Visible = True
+            My.Forms.ReportForm.SeriesList.Visible = True
+            My.Forms.ReportForm.ChartTypeRadio.Visible = True
+            My.Forms.ReportForm.SectionList.Visible = True
+            ' RunButton sits 10 pixels below SectionList, so SectionList must already have its
             ' final position and size.
-            ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
+            My.Forms.ReportForm.RunButton.Top = My.Forms.ReportForm.SectionList.Top + My.Forms.ReportForm.SectionList.Height + 10
         ElseIf layoutMode = ResourceStrings.GetString(5369) Then
-            ' In this mode SeriesList moves up to where FilterPanel starts.
-            ReportContext.Forms.ChartForm.PageList.Top = ReportContext.Forms.ChartForm.StatusLabel.Top
-            ReportContext.Forms.ChartForm.SectionList.Visible = True
-            ReportContext.Forms.ChartForm.RunButton.Top = ReportContext.Forms.ChartForm.SectionList.Top + ReportContext.Forms.ChartForm.SectionList.Height + 10
+            ' In this mode SeriesList moves up to where DateRangeLabel starts.
+            My.Forms.ReportForm.SeriesList.Top = My.Forms.ReportForm.DateRangeLabel.Top
+            My.Forms.ReportForm.SectionList.Visible = True
+            My.Forms.ReportForm.RunButton.Top = My.Forms.ReportForm.SectionList.Top + My.Forms.ReportForm.SectionList.Height + 10
         End If
     End Sub
 

@@ -37,7 +37,7 @@ Public Class Program
 
             If Not InstanceHolder119.Invoke() Then
                 Parameters = Environment.GetCommandLineArgs()
-                SaveSetting(ResourceStrings.GetString(199), ResourceStrings.GetString(7821), ResourceStrings.GetString(7830), InstanceHolder106.Invoke())
+                SaveSetting(ResourceStrings.GetString(199), ResourceStrings.GetString(7821), ResourceStrings.GetString(7830), Application.ExecutablePath)
             Else
                 Parameters = defaultParameters
             End If
@@ -67,56 +67,54 @@ Public Class Program
             Dim asıl As String = Parameters(6)
 
             If asıl = ResourceStrings.GetString(5061) Then
-                Dim d As DialogResult = ReportContext.Forms.MainScreen.ShowDialog()
+                My.Forms.ReportForm.ShowDialog()
             ElseIf asıl = ResourceStrings.GetString(8258) Then
-                Dim d As DialogResult = ReportContext.Forms.AlternateScreen.ShowDialog()
+                My.Forms.EntitlementForm.ShowDialog()
             ElseIf asıl = ResourceStrings.GetString(5369) Then
-                Dim d As DialogResult = ReportContext.Forms.MainScreen.ShowDialog()
+                My.Forms.ReportForm.ShowDialog()
             End If
 
 
         Catch ex As Exception
-            Dim cevap = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
 
             UnhandledErrorHandler.HandleException(ex)
         End Try
     End Sub
 
-    Public Shared Function LoadTable(ByVal a As String, Optional b As String = "") As DataTable
+    Public Shared Function LoadTable(ByVal sql As String, Optional dataFolder As String = "") As DataTable
         Dim cevap As DataTable = Nothing
         Dim sorgu As String = Nothing
-        Dim rd As DataTable = Nothing
         Try
 
-            If b = "" Then
+            If dataFolder = "" Then
                 sorgu = ConnectionString & DataPath
             Else
-                sorgu = ConnectionString & b & Parameters(2)
+                sorgu = ConnectionString & dataFolder & Parameters(2)
             End If
-            rd = Database.LoadTable(a, sorgu, ResourceStrings.GetString(8267), 60)
-            cevap = InstanceHolder075.Invoke(rd)
+            cevap = Database.LoadTable(sql, sorgu, ResourceStrings.GetString(8267), 60)
         Catch ex As Exception
-            Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
 
-            cevap = TableHolder.Table
+            cevap = New DataTable()
         End Try
 
         Return cevap
     End Function
-    Public Shared Function ExecuteCount(ByVal a As String, Optional b As String = "") As Integer
+    Public Shared Function ExecuteCount(ByVal sql As String, Optional dataFolder As String = "") As Integer
 
         Dim cevap As Integer
         Dim sorgu As String = Nothing
         Try
 
-            If b = "" Then
+            If dataFolder = "" Then
                 sorgu = ConnectionString & DataPath
             Else
-                sorgu = ConnectionString & b & Parameters(2)
+                sorgu = ConnectionString & dataFolder & Parameters(2)
             End If
-            cevap = Database.ExecuteCount(a, sorgu, ResourceStrings.GetString(8272))
+            cevap = Database.ExecuteCount(sql, sorgu, ResourceStrings.GetString(8272))
         Catch ex As Exception
-            Dim cevap2 = MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
             cevap = -1
         End Try
 
@@ -131,7 +129,7 @@ Public Class Program
     Private Shared Sub OnThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         UnhandledErrorHandler.HandleException(e.Exception)
 
-        Dim cevap = MsgBox(ResourceStrings.GetString(8277) & InstanceHolder04.Invoke() & e.Exception.Message, MsgBoxStyle.Critical, ObjectHolder.Value)
+        MsgBox(ResourceStrings.GetString(8277) & Environment.NewLine & e.Exception.Message, MsgBoxStyle.Critical, ObjectHolder.Value)
     End Sub
     ''' <summary>
     ''' Uygulamada takılan veya raporlanmayan hatalar saptamak için kullanılır
@@ -141,22 +139,22 @@ Public Class Program
     Private Shared Sub OnUnhandledException(ByVal sender As Object, ByVal e As System.UnhandledExceptionEventArgs)
         Dim ex As Exception
 
-        ex = ExceptionConverter.FromObject(e.ExceptionObject)
+        ex = TryCast(e.ExceptionObject, Exception)
         If ex IsNot Nothing Then
             UnhandledErrorHandler.HandleException(ex)
         Else
-            UnhandledErrorHandler.HandleException(SharedHolder062.Invoke(SharedHolder112.Invoke(e.ExceptionObject)))
+            UnhandledErrorHandler.HandleException(New Exception(CStr(e.ExceptionObject)))
         End If
     End Sub
-    Public Shared Sub SaveFormState(ByVal a As XtraForm)
-        If a.WindowState = FormWindowState.Minimized Then Exit Sub
-        Dim normalBounds As Rectangle = If(a.WindowState = FormWindowState.Normal, a.Bounds, a.RestoreBounds)
+    Public Shared Sub SaveFormState(ByVal form As XtraForm)
+        If form.WindowState = FormWindowState.Minimized Then Exit Sub
+        Dim normalBounds As Rectangle = If(form.WindowState = FormWindowState.Normal, form.Bounds, form.RestoreBounds)
 
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8477), CStr(normalBounds.Width))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8482), CStr(normalBounds.Height))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8487), CStr(normalBounds.Left))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8492), CStr(normalBounds.Top))
-        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), a.Name & ResourceStrings.GetString(8497), CStr(CInt(a.WindowState)))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8477), CStr(normalBounds.Width))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8482), CStr(normalBounds.Height))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8487), CStr(normalBounds.Left))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8492), CStr(normalBounds.Top))
+        SaveSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8497), CStr(CInt(form.WindowState)))
     End Sub
     Public Shared Sub RestoreFormState(ByVal form As XtraForm)
         form.Width = CInt(GetSetting(ResourceStrings.GetString(8441), ResourceStrings.GetString(8462), form.Name & ResourceStrings.GetString(8477), CStr(form.Width)))
