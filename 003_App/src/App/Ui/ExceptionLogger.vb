@@ -45,9 +45,6 @@ Namespace App.Ui
         Public Shared Sub LogWithResult(ByVal ex As Exception, ByVal source As Object, ByVal sender As Object, ByVal e As Object, ByVal result As Object)
             Publish(ex, source, {sender, e, result})
         End Sub
-        Public Shared Sub cb22d1e4ec7396254deb959582c51080c(ByVal ex As Exception, ByVal source As Object, ByVal a As Object)
-            Publish(ex, source, {a})
-        End Sub
         Public Shared Sub clsValneLixErrLogEkle(ByVal ex As Exception, ByVal source As Object, ByVal a As Object)
             Publish(ex, source, {a})
         End Sub

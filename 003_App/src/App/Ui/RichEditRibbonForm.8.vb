@@ -9,33 +9,33 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Friend WithEvents TitleTextEdit As DevExpress.XtraEditors.TextEdit
 
     Sub RefreshLayout()
-        StaticHolder096.Run()
-        SharedHolder65.Run()
+        FormSkinsEnabler.Run()
+        BonusSkinsRegistrar.Run()
     End Sub
 
     Private Sub ApplyReadOnlyState()
         ' A nonzero lookup value reads as True and zero as False.
-        ValueHolder051.Run(skinsGalleryItem, ResourceLookup.GetValue(15952) <> 0)
+        SkinGalleryInitializer.Run(skinsGalleryItem, ResourceLookup.GetValue(15952) <> 0)
     End Sub
 
     Sub SubscribeDocumentEvents()
-        ValueHolder068.Invoke(richEditControl, New HeaderFooterEditingEventHandler(AddressOf OnHeaderFooterEditing))
-        InstanceHolder1452.Invoke(richEditControl, New EventHandler(AddressOf OnDocumentContentChanged))
-        InstanceHolder46.Invoke(richEditControl, New HeaderFooterEditingEventHandler(AddressOf OnFooterEditing))
+        AddHandler richEditControl.StartHeaderFooterEditing, AddressOf OnHeaderFooterEditing
+        AddHandler richEditControl.ContentChanged, AddressOf OnDocumentContentChanged
+        AddHandler richEditControl.FinishHeaderFooterEditing, AddressOf OnFooterEditing
     End Sub
 
     Sub OnHeaderFooterEditing(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
-        StaticHolder026.Invoke(closePageHeaderFooterItem, ResourceLookup.GetValue(15956) <> 0)
-        StaticHolder149.Invoke(spellChecker, richEditControl)
+        closePageHeaderFooterItem.Enabled = ResourceLookup.GetValue(15956) <> 0
+        spellChecker.ParentContainer = richEditControl
     End Sub
 
     Sub OnFooterEditing(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
-        StaticHolder026.Invoke(closePageHeaderFooterItem, ResourceLookup.GetValue(15960) <> 0)
+        closePageHeaderFooterItem.Enabled = ResourceLookup.GetValue(15960) <> 0
     End Sub
 
     Sub OnDocumentContentChanged(ByVal sender As Object, ByVal e As EventArgs)
-        StaticHolder026.Invoke(undoItem, SingletonHolder07.Invoke(richEditControl))
-        StaticHolder026.Invoke(redoItem, ValueHolder133.Invoke(richEditControl))
+        undoItem.Enabled = richEditControl.CanUndo
+        redoItem.Enabled = richEditControl.CanRedo
     End Sub
 
     Private Sub OnItemListSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItemListBox.SelectedIndexChanged
@@ -47,8 +47,8 @@ Partial Public NotInheritable Class RichEditRibbonForm
         listBox1 = CType(sender, ListBoxControl)
 
         ' The position is read first because the range below starts from it.
-        pos = InstanceHolder010.Invoke(SingletonHolder113.Invoke(richEditControl))
-        Dim range As DocumentRange = StaticHolder139.Invoke(SingletonHolder113.Invoke(richEditControl), pos, ValueHolder146.Invoke(InstanceHolder48.Invoke(listBox1)))
+        pos = richEditControl.Document.CaretPosition
+        Dim range As DocumentRange = richEditControl.Document.InsertText(pos, CStr(listBox1.SelectedItem))
     End Sub
 End Class
 End Namespace
