@@ -4,11 +4,11 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
     Public Sub New(ByVal c As String)
         AddHandler FormClosing, AddressOf ConfirmExit
-        AddHandler Load, AddressOf HandleProcessClick
+        AddHandler Load, AddressOf FillPlaceholders
 
-        RefreshLayout()
+        RegisterSkins()
         InitializeControls()
-        ApplyReadOnlyState()
+        InitSkinGallery()
         SubscribeDocumentEvents()
 
         spellChecker.ParentContainer = richEditControl

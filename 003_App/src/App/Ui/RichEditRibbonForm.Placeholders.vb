@@ -9,7 +9,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
 
-    Private Sub HandleProcessClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FillPlaceholders(ByVal sender As Object, ByVal e As EventArgs)
         Dim dataMap As New Dictionary(Of String, String)()
         Try
             Select Case Program.Parameters(ResourceLookup.GetInt32(15964))

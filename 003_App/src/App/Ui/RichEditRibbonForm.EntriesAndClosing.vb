@@ -16,7 +16,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         End If
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, choiceComboBox.SelectedIndexChanged
+    Private Sub LoadEntries(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, choiceComboBox.SelectedIndexChanged
         Dim firstIndex As Integer
         Dim entries As DevExpress.XtraEditors.ListBoxControl
         Dim lastIndex As Integer

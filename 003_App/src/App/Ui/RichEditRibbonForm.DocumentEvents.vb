@@ -8,28 +8,28 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
     Friend WithEvents TitleTextEdit As DevExpress.XtraEditors.TextEdit
 
-    Sub RefreshLayout()
+    Sub RegisterSkins()
         FormSkinsEnabler.Run()
         BonusSkinsRegistrar.Run()
     End Sub
 
-    Private Sub ApplyReadOnlyState()
+    Private Sub InitSkinGallery()
         ' A nonzero lookup value reads as True and zero as False.
         SkinGalleryInitializer.Run(skinsGalleryItem, ResourceLookup.GetValue(15952) <> 0)
     End Sub
 
     Sub SubscribeDocumentEvents()
-        AddHandler richEditControl.StartHeaderFooterEditing, AddressOf OnHeaderFooterEditing
+        AddHandler richEditControl.StartHeaderFooterEditing, AddressOf OnHeaderFooterEditingStarted
         AddHandler richEditControl.ContentChanged, AddressOf OnDocumentContentChanged
-        AddHandler richEditControl.FinishHeaderFooterEditing, AddressOf OnFooterEditing
+        AddHandler richEditControl.FinishHeaderFooterEditing, AddressOf OnHeaderFooterEditingFinished
     End Sub
 
-    Sub OnHeaderFooterEditing(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
+    Sub OnHeaderFooterEditingStarted(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
         closePageHeaderFooterItem.Enabled = ResourceLookup.GetValue(15956) <> 0
         spellChecker.ParentContainer = richEditControl
     End Sub
 
-    Sub OnFooterEditing(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
+    Sub OnHeaderFooterEditingFinished(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
         closePageHeaderFooterItem.Enabled = ResourceLookup.GetValue(15960) <> 0
     End Sub
 
