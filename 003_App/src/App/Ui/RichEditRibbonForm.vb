@@ -2,7 +2,7 @@ Namespace App.Ui
 Partial Public NotInheritable Class RichEditRibbonForm
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Public Sub New(ByVal c As String)
+    Public Sub New(ByVal searchText As String)
         AddHandler FormClosing, AddressOf ConfirmExit
         AddHandler Load, AddressOf FillPlaceholders
 
@@ -12,7 +12,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         SubscribeDocumentEvents()
 
         spellChecker.ParentContainer = richEditControl
-        textEdit.Text = c
+        textEdit.Text = searchText
         ' The flag is True only when the lookup returns a nonzero value.
         textEdit.Visible = ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(16372) <> 0
     End Sub

@@ -9,20 +9,20 @@ Partial Public NotInheritable Class ServerServiceClient
         MyBase.New()
     End Sub
 
-    Public Sub New(ByVal c As String)
-        MyBase.New(c)
+    Public Sub New(ByVal endpointConfigurationName As String)
+        MyBase.New(endpointConfigurationName)
     End Sub
 
-    Public Sub New(ByVal c As String, ByVal d As String)
-        MyBase.New(c, d)
+    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
+        MyBase.New(endpointConfigurationName, remoteAddress)
     End Sub
 
-    Public Sub New(ByVal c As String, ByVal d As System.ServiceModel.EndpointAddress)
-        MyBase.New(c, d)
+    Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
+        MyBase.New(endpointConfigurationName, remoteAddress)
     End Sub
 
-    Public Sub New(ByVal c As System.ServiceModel.Channels.Binding, ByVal d As System.ServiceModel.EndpointAddress)
-        MyBase.New(c, d)
+    Public Sub New(ByVal binding As System.ServiceModel.Channels.Binding, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
+        MyBase.New(binding, remoteAddress)
     End Sub
 
     Public Function FirmaDogrula(ByVal kullaniciAdi As String, ByVal sifre As String) As TalviNix.ValneLixMobilServis.Sonuc Implements TalviNix.ValneLixMobilServis.IServerService.FirmaDogrula
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.FirmaKullaniciSil(kullaniciAdi, sifre, mobilKullaniciId)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(mobilKullaniciId, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, mobilKullaniciId, Nothing)
             Throw
         End Try
     End Function
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.SantiyeSil(kullaniciAdi, sifre, id)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(id, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, id, Nothing)
             Throw
         End Try
     End Function
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.SantiyeKonumuGetir(kullaniciAdi, sifre, id)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(id, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, id, Nothing)
             Throw
         End Try
     End Function
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.ImalatSil(kullaniciAdi, sifre, id)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(id, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, id, Nothing)
             Throw
         End Try
     End Function
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.EslenmemisImalatList(kullaniciAdi, sifre, santiyeId)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(santiyeId, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, santiyeId, Nothing)
             Throw
         End Try
     End Function
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.EslenmemisImalatFotoList(kullaniciAdi, sifre, santiyeId)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(santiyeId, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, santiyeId, Nothing)
             Throw
         End Try
     End Function
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.BetonFirmaList(kullaniciAdi, sifre, ilId)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(ilId, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, ilId, Nothing)
             Throw
         End Try
     End Function
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class ServerServiceClient
         Try
             Return MyBase.Channel.LaboratuvarList(kullaniciAdi, sifre, ilId)
         Catch exception As System.Exception
-            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, CType(ilId, Object), Nothing)
+            ExceptionLogger.LogException4(exception, Me, kullaniciAdi, sifre, ilId, Nothing)
             Throw
         End Try
     End Function
