@@ -54,7 +54,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         For index = firstIndex To lastIndex Step 1
             ' Only the first key clears the list, so later keys append. For example, category 2
             ' reads keys 44 to 47 and shows at most four entries.
-            Me.FillListRange(index, Me.itemListBox, CBool(IIf(index = firstIndex, True, False)))
+            Me.FillListRange(index, Me.itemListBox, index = firstIndex)
         Next
         Select Case firstIndex
             Case 6
