@@ -16,7 +16,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         End If
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, choiceComboBox.SelectedIndexChanged
+    Private Sub LoadEntries(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load, choiceComboBox.SelectedIndexChanged
         Dim firstIndex As Integer
         Dim entries As DevExpress.XtraEditors.ListBoxControl
         Dim lastIndex As Integer
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         For index = firstIndex To lastIndex Step 1
             ' Only the first key clears the list, so later keys append. For example, category 2
             ' reads keys 44 to 47 and shows at most four entries.
-            Me.FillListRange(index, Me.itemListBox, CBool(IIf(index = firstIndex, True, False)))
+            Me.FillListRange(index, Me.itemListBox, index = firstIndex)
         Next
         Select Case firstIndex
             Case 6
