@@ -135,3 +135,25 @@ Namespace DevExpress.Utils
     End Class
 
 End Namespace
+
+' Skins: the stand-in forms have no skins, so registering them and filling a gallery with them does nothing.
+Namespace DevExpress.Skins
+    Public NotInheritable Class SkinManager
+        Public Shared Sub EnableFormSkins()
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.UserSkins
+    Public NotInheritable Class BonusSkins
+        Public Shared Sub Register()
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraBars.Helpers
+    Public NotInheritable Class SkinHelper
+        Public Shared Sub InitSkinGallery(ByVal galleryItem As Object, ByVal useDefaultCustomSkins As Boolean)
+        End Sub
+    End Class
+End Namespace

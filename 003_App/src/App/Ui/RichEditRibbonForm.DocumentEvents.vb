@@ -9,13 +9,13 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Friend WithEvents TitleTextEdit As DevExpress.XtraEditors.TextEdit
 
     Sub RegisterSkins()
-        FormSkinsEnabler.Run()
-        BonusSkinsRegistrar.Run()
+        DevExpress.Skins.SkinManager.EnableFormSkins()
+        DevExpress.UserSkins.BonusSkins.Register()
     End Sub
 
     Private Sub InitSkinGallery()
         ' A nonzero lookup value reads as True and zero as False.
-        SkinGalleryInitializer.Run(skinsGalleryItem, ResourceLookup.GetValue(15952) <> 0)
+        DevExpress.XtraBars.Helpers.SkinHelper.InitSkinGallery(skinsGalleryItem, ResourceLookup.GetValue(15952) <> 0)
     End Sub
 
     Sub SubscribeDocumentEvents()

@@ -82,7 +82,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
                     ' Jumping here skips the shape swap but still runs the closing call after the
                     ' Try.
-                    If Not Debugger.IsAttached Then GoTo Finish
+                    If Not InstanceHolder0882.Call() Then GoTo Finish
                     richEditControl.Visible = ResourceLookup.GetInt32(16084) <> 0
 
 
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
                 Case StringResources.GetString(46317)
                     choiceComboBox.SelectedIndex = ResourceLookup.GetInt32(16128)
-                    If Not Debugger.IsAttached Then GoTo Finish
+                    If Not InstanceHolder0882.Call() Then GoTo Finish
 
                     _filePath = richEditControl.Text
 
