@@ -1,41 +1,6 @@
-' Each class here stands for one spreadsheet member that the spreadsheet screen (SpreadsheetForm) and the
+' Each class here stands for one spreadsheet member that the
 ' workbook helpers (WorkbookUtilities) call through it.
 Namespace App.Ui
-
-    ''' <summary>SpreadsheetControl.Document.</summary>
-    Friend NotInheritable Class InstanceHolder0722
-        Public Shared Function GetWorkbook(control As DevExpress.XtraSpreadsheet.SpreadsheetControl) As DevExpress.Spreadsheet.IWorkbook
-            Return control.Document
-        End Function
-    End Class
-
-    ''' <summary>SpreadsheetControl.SaveDocument(fileName, format).</summary>
-    Friend NotInheritable Class InstanceHolder1203
-        Public Shared Sub Invoke(control As DevExpress.XtraSpreadsheet.SpreadsheetControl, fileName As String, format As DevExpress.Spreadsheet.DocumentFormat)
-            control.SaveDocument(fileName, format)
-        End Sub
-    End Class
-
-    ''' <summary>SpreadsheetControl.Modified.</summary>
-    Friend NotInheritable Class InstanceHolder1322
-        Public Shared Function Invoke(control As DevExpress.XtraSpreadsheet.SpreadsheetControl) As Boolean
-            Return control.Modified
-        End Function
-    End Class
-
-    ''' <summary>SpreadsheetUnhandledExceptionEventArgs.Exception.</summary>
-    Friend NotInheritable Class StaticHolder054
-        Public Shared Function Invoke(e As DevExpress.XtraSpreadsheet.SpreadsheetUnhandledExceptionEventArgs) As Exception
-            Return e.Exception
-        End Function
-    End Class
-
-    ''' <summary>SpreadsheetUnhandledExceptionEventArgs.Handled = value.</summary>
-    Friend NotInheritable Class SingletonHolder064
-        Public Shared Sub Invoke(e As DevExpress.XtraSpreadsheet.SpreadsheetUnhandledExceptionEventArgs, value As Boolean)
-            e.Handled = value
-        End Sub
-    End Class
 
     ''' <summary>IWorkbook.Worksheets.</summary>
     Friend NotInheritable Class InstanceHolder0563

@@ -331,13 +331,6 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>FormClosingEventArgs.Cancel = value.</summary>
-    Friend NotInheritable Class InstanceHolder1324
-        Public Shared Sub Invoke(target As FormClosingEventArgs, value As Boolean)
-            target.Cancel = value
-        End Sub
-    End Class
-
     ''' <summary>Control.Refresh.</summary>
     Friend NotInheritable Class InstanceHolder102
         Public Shared Sub Invoke(target As Control)

@@ -25,7 +25,7 @@ Partial Public NotInheritable Class SpreadsheetForm
 
     Private ReadOnly Property Workbook As DevExpress.Spreadsheet.IWorkbook
         Get
-            Return InstanceHolder0722.GetWorkbook(SpreadsheetControl1)
+            Return SpreadsheetControl1.Document
         End Get
     End Property
 End Class

@@ -13,19 +13,19 @@ Partial Public NotInheritable Class SpreadsheetForm
         Dim Er As DialogResult
         Try
             'Doing checks
-            If Not InstanceHolder1322.Invoke(SpreadsheetControl1) Then
+            If Not SpreadsheetControl1.Modified Then
                 ' When this check fails, no prompt is shown and the handler leaves the closing
                 ' untouched.
                 Return
             End If
             'Checks passed, doing code
 
-            Er = CType(ValueHolder028.Show(StringResources.GetString(49987), CType(ResourceLookup.GetInt32(8796), MsgBoxStyle), StringResources.GetString(50110)), DialogResult)
+            Er = CType(MsgBox(StringResources.GetString(49987), CType(ResourceLookup.GetInt32(8796), MsgBoxStyle), StringResources.GetString(50110)), DialogResult)
             If CInt(Er) = ResourceLookup.GetInt32(8800) Then
                 ' The format is passed explicitly as Xls rather than taken from _filePath.
-                InstanceHolder1203.Invoke(SpreadsheetControl1, _filePath, DevExpress.Spreadsheet.DocumentFormat.Xls)
+                SpreadsheetControl1.SaveDocument(_filePath, DevExpress.Spreadsheet.DocumentFormat.Xls)
             ElseIf CInt(Er) = ResourceLookup.GetInt32(8804) Then
-                InstanceHolder1324.Invoke(e, ResourceLookup.GetInt32(8808) <> 0)
+                e.Cancel = ResourceLookup.GetInt32(8808) <> 0
             End If
 
         Catch ex As Exception
@@ -37,8 +37,8 @@ Partial Public NotInheritable Class SpreadsheetForm
 
     Private Sub HandleUnhandledException(ByVal sender As Object, ByVal e As DevExpress.XtraSpreadsheet.SpreadsheetUnhandledExceptionEventArgs) Handles SpreadsheetControl1.UnhandledException
         Try
-            Dim result As MsgBoxResult = ValueHolder028.Show(InstanceHolder051.Invoke(StaticHolder054.Invoke(e)), CType(ResourceLookup.GetInt32(8812), MsgBoxStyle), StateHolder.SharedState)
-            SingletonHolder064.Invoke(e, ResourceLookup.GetInt32(8816) <> 0)
+            Dim result As MsgBoxResult = MsgBox(e.Exception.Message, CType(ResourceLookup.GetInt32(8812), MsgBoxStyle), StateHolder.SharedState)
+            e.Handled = ResourceLookup.GetInt32(8816) <> 0
         Catch ex As Exception
             ExceptionLogger.Log(ex, Me, sender, e)
             Throw
