@@ -16,19 +16,14 @@ Partial Public NotInheritable Class GridViewForm
             _reportTitle = BuildStatusMessage()
             ' Visual Basic evaluates the start, end and step of a For loop once, before the first
             ' pass, so the upper year bound cannot change while entries are added.
-            For year = ResourceLookup.GetInt32(19164) To SingletonHolder13.InvokeStatic(ValueHolder100.InvokeStatic()) Step ResourceLookup.GetInt32(19168)
-                InstanceHolder0802.Invoke(SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit2)), year)
+            For year = ResourceLookup.GetInt32(19164) To DateAndTime.Year(Now) Step ResourceLookup.GetInt32(19168)
+                ComboBoxEdit2.Properties.Items.Add(year)
             Next
             ' The month index is the lookup value minus a fixed offset, so the list position and
             ' the month value differ by that offset.
-            InstanceHolder028.Invoke(ComboBoxEdit1, InstanceHolder1283.InvokeStatic(ValueHolder100.InvokeStatic()) - ResourceLookup.GetInt32(19172))
-            ProtectedInstanceHolder01.Invoke( _
-                ComboBoxEdit2, _
-                SingletonHolder042.InvokeStatic( _
-                    SingletonHolder13.InvokeStatic(ValueHolder100.InvokeStatic()) _
-                ) _
-            )
-            InstanceHolder0772.Invoke(RadioGroup1, ResourceLookup.GetInt32(19176))
+            ComboBoxEdit1.SelectedIndex = Month(Now) - ResourceLookup.GetInt32(19172)
+            ComboBoxEdit2.Text = CStr(DateAndTime.Year(Now))
+            RadioGroup1.SelectedIndex = ResourceLookup.GetInt32(19176)
         Catch ex As Exception
             ExceptionLogger.LogErrorWithValue(ex, Me, sender, e, year)
             ' Throw without an argument keeps the original stack trace, so callers still see the
@@ -62,26 +57,23 @@ Partial Public NotInheritable Class GridViewForm
             Dim monthText As String = StringResources.GetString(76132)
             ' Inverse of the load step: list position plus an offset gives the month value used
             ' for the start date.
-            Dim month As Integer = StaticHolder143.Invoke(ComboBoxEdit1) + ResourceLookup.GetInt32(19180)
-            startDate = ValueHolder088.InvokeStatic( _
-                InstanceHolder34.InvokeStatic( _
-                    monthText, _
-                    SingletonHolder094.Invoke( _
-                        SingletonHolder15.InvokeStatic(month), _
-                        ResourceLookup.GetInt32(19184), _
-                        ChrW(ResourceLookup.GetInt32(19188)) _
-                    ), _
-                    StringResources.GetString(76139), _
-                    InstanceHolder062.Invoke(ComboBoxEdit2) _
-                ) _
+            Dim month As Integer = ComboBoxEdit1.SelectedIndex + ResourceLookup.GetInt32(19180)
+            startDate = CDate( _
+                monthText & _
+                month.ToString().PadLeft( _
+                    ResourceLookup.GetInt32(19184), _
+                    ChrW(ResourceLookup.GetInt32(19188)) _
+                ) & _
+                StringResources.GetString(76139) & _
+                ComboBoxEdit2.Text _
             )
             ' The end date is derived only from the start date, so it always follows the chosen
             ' month and year.
-            endDate = InstanceHolder1062.InvokeStatic( _
-                ResourceLookup.GetInt32(19192), _
+            endDate = DateAdd( _
+                CType(ResourceLookup.GetInt32(19192), DateInterval), _
                 ResourceLookup.GetDouble(19196), _
-                InstanceHolder1062.InvokeStatic( _
-                    ResourceLookup.GetInt32(19204), _
+                DateAdd( _
+                    CType(ResourceLookup.GetInt32(19204), DateInterval), _
                     ResourceLookup.GetDouble(19208), _
                     startDate _
                 ) _
@@ -90,65 +82,62 @@ Partial Public NotInheritable Class GridViewForm
             Dim values As String()
             ' Only selections 0 and 1 build a table. The result-list steps below need the table
             ' from one of these branches.
-            Select Case InstanceHolder0782.Invoke(RadioGroup1)
+            Select Case RadioGroup1.SelectedIndex
                 Case 0
                     ' Both layouts fill the same entries in the same slots. They differ only in
                     ' the first entry, the last BuildTable argument and the grid layout, so a
                     ' change to the shared entries must be made in both branches.
-                    values = StringArrayFactory.Create(ResourceLookup.GetInt32(19216))
+                    values = New String(ResourceLookup.GetInt32(19216) - 1) {}
                     values(ResourceLookup.GetInt32(19220)) = StringResources.GetString(90559)
                     ' The end date and the entry two slots later use the same format string, so
                     ' both dates appear in the same form.
-                    values(ResourceLookup.GetInt32(19224)) = SingletonHolder052.InvokeStatic(endDate, StringResources.GetString(90735))
+                    values(ResourceLookup.GetInt32(19224)) = Format(endDate, StringResources.GetString(90735))
                     values(ResourceLookup.GetInt32(19228)) = StringResources.GetString(90754)
-                    values(ResourceLookup.GetInt32(19232)) = SingletonHolder052.InvokeStatic( _
-                        ValueHolder088.InvokeStatic( _
+                    values(ResourceLookup.GetInt32(19232)) = Format( _
+                        CDate( _
                             StringResources.GetString(90769) _
                         ), _
                         StringResources.GetString(90735) _
                     )
                     values(ResourceLookup.GetInt32(19236)) = StringResources.GetString(90790)
                     table = Database.LoadTable( _
-                        ValueHolder124.InvokeStatic(values), _
-                        InstanceHolder1233.Invoke(Program.ConnectionString, StringResources.GetString(50939), StringResources.GetString(50625)), _
+                        String.Concat(values), _
+                        Program.ConnectionString.Replace(StringResources.GetString(50939), StringResources.GetString(50625)), _
                         StringResources.GetString(46411), _
                         ResourceLookup.GetInt32(19240) _
                     )
-                    InstanceHolder0693.Invoke(GridView1, StringResources.GetString(74269))
+                    GridView1.ViewCaption = StringResources.GetString(74269)
                 Case 1
-                    values = StringArrayFactory.Create(ResourceLookup.GetInt32(19244))
+                    values = New String(ResourceLookup.GetInt32(19244) - 1) {}
                     values(ResourceLookup.GetInt32(19248)) = StringResources.GetString(90819)
-                    values(ResourceLookup.GetInt32(19252)) = SingletonHolder052.InvokeStatic(endDate, StringResources.GetString(90735))
+                    values(ResourceLookup.GetInt32(19252)) = Format(endDate, StringResources.GetString(90735))
                     values(ResourceLookup.GetInt32(19256)) = StringResources.GetString(90754)
-                    values(ResourceLookup.GetInt32(19260)) = SingletonHolder052.InvokeStatic( _
-                        ValueHolder088.InvokeStatic( _
+                    values(ResourceLookup.GetInt32(19260)) = Format( _
+                        CDate( _
                             StringResources.GetString(90769) _
                         ), _
                         StringResources.GetString(90735) _
                     )
                     values(ResourceLookup.GetInt32(19264)) = StringResources.GetString(90790)
                     table = Database.LoadTable( _
-                        ValueHolder124.InvokeStatic(values), _
-                        InstanceHolder1233.Invoke(Program.ConnectionString, StringResources.GetString(50939), StringResources.GetString(50625)), _
+                        String.Concat(values), _
+                        Program.ConnectionString.Replace(StringResources.GetString(50939), StringResources.GetString(50625)), _
                         StringResources.GetString(46411), _
                         ResourceLookup.GetInt32(19268) _
                     )
-                    InstanceHolder0693.Invoke(GridView1, StringResources.GetString(90999))
+                    GridView1.ViewCaption = StringResources.GetString(90999)
             End Select
-            InstanceHolder1213.Invoke(SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit4)))
+            ComboBoxEdit4.Properties.Items.Clear()
             ' This fixed entry goes in before the row entries, so row entries start one position
             ' after it.
-            InstanceHolder0802.Invoke( _
-                SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit4)), _
+            ComboBoxEdit4.Properties.Items.Add( _
                 StringResources.GetString(73685) _
             )
             ' One entry per table row; the bounds are read once before the first pass.
-            For rowIndex = ResourceLookup.GetInt32(19272) To InstanceHolder1124.Invoke(InstanceHolder50.Invoke(table)) - ResourceLookup.GetInt32(19276) Step ResourceLookup.GetInt32(19284)
-                InstanceHolder0802.Invoke( _
-                    SingletonHolder17.Invoke(ValueHolder082.Invoke(ComboBoxEdit4)), _
-                    ValueHolder146.Invoke( _
-                        InstanceHolder59.Invoke( _
-                            InstanceHolder0552.Invoke(InstanceHolder50.Invoke(table), rowIndex), _
+            For rowIndex = ResourceLookup.GetInt32(19272) To table.Rows.Count - ResourceLookup.GetInt32(19276) Step ResourceLookup.GetInt32(19284)
+                ComboBoxEdit4.Properties.Items.Add( _
+                    CStr( _
+                        table.Rows(rowIndex)( _
                             ResourceLookup.GetInt32(19280) _
                         ) _
                     ) _
@@ -156,8 +145,8 @@ Partial Public NotInheritable Class GridViewForm
             Next
             ' This selection runs only after the list is filled, so the chosen position already
             ' exists.
-            InstanceHolder028.Invoke(ComboBoxEdit4, ResourceLookup.GetInt32(19288))
-            InstanceHolder102.Invoke(GridControl1)
+            ComboBoxEdit4.SelectedIndex = ResourceLookup.GetInt32(19288)
+            GridControl1.Refresh()
         Catch ex As Exception
             ExceptionLogger.LogErrorWithValues(ex, Me, sender, e, table, startDate, endDate, rowIndex)
             Throw
@@ -174,36 +163,34 @@ Partial Public NotInheritable Class GridViewForm
         e As CellMergeEventArgs _
     ) Handles GridView1.CellMerge
         Try
-            InstanceHolder0592.Invoke(e, ResourceLookup.GetInt32(19292) <> 0)
-            If (If(StaticHolder037.InvokeStatic( _
-                    InstanceHolder66.Invoke(ValueHolder064.Invoke(e)), _
+            e.Handled = ResourceLookup.GetInt32(19292) <> 0
+            If (If(CompilerServices.Operators.CompareString( _
+                    e.Column.FieldName, _
                     StringResources.GetString(75090), _
                     ResourceLookup.GetInt32(19296) <> 0 _
                 ) = ResourceLookup.GetInt32(19300), 1, 0) = ResourceLookup.GetInt32(19304)) And ( _
-                If(StaticHolder037.InvokeStatic( _
-                    InstanceHolder66.Invoke(ValueHolder064.Invoke(e)), _
+                If(CompilerServices.Operators.CompareString( _
+                    e.Column.FieldName, _
                     StringResources.GetString(75143), _
                     ResourceLookup.GetInt32(19308) <> 0 _
                 ) = ResourceLookup.GetInt32(19312), 1, 0) = ResourceLookup.GetInt32(19316) _
             ) Then
                 ' The decision compares the key field of the two rows, not the shown cell text:
                 ' cells merge only when their rows share that key.
-                If SingletonHolder32.InvokeStatic( _
-                            SingletonHolder04.Invoke( _
-                                GridView1, _
-                                InstanceHolder034.Invoke(e), _
+                If CompilerServices.Operators.ConditionalCompareObjectEqual( _
+                            GridView1.GetRowCellValue( _
+                                e.RowHandle1, _
                                 StringResources.GetString(46482) _
                             ), _
-                            SingletonHolder04.Invoke( _
-                                GridView1, _
-                                SingletonHolder143.Invoke(e), _
+                            GridView1.GetRowCellValue( _
+                                e.RowHandle2, _
                                 StringResources.GetString(46482) _
                             ), _
                             ResourceLookup.GetInt32(19320) <> 0 _
                         ) Then
-                    InstanceHolder108.Invoke(e, ResourceLookup.GetInt32(19324) <> 0)
+                    e.Merge = ResourceLookup.GetInt32(19324) <> 0
                 Else
-                    InstanceHolder108.Invoke(e, ResourceLookup.GetInt32(19328) <> 0)
+                    e.Merge = ResourceLookup.GetInt32(19328) <> 0
                 End If
             End If
         Catch ex As Exception
@@ -229,68 +216,68 @@ Partial Public NotInheritable Class GridViewForm
         Dim result As String
         Try
             result = Message
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(91090), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19332), ResourceLookup.GetInt32(19336), ResourceLookup.GetInt32(19340) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(51539), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19344), ResourceLookup.GetInt32(19348), ResourceLookup.GetInt32(19352) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(49306), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19356), ResourceLookup.GetInt32(19360), ResourceLookup.GetInt32(19364) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(91096), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19368), ResourceLookup.GetInt32(19372), ResourceLookup.GetInt32(19376) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(91099), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19380), ResourceLookup.GetInt32(19384), ResourceLookup.GetInt32(19388) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(76021), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19392), ResourceLookup.GetInt32(19396), ResourceLookup.GetInt32(19400) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(91102), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19404), ResourceLookup.GetInt32(19408), ResourceLookup.GetInt32(19412) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(74044), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19416), ResourceLookup.GetInt32(19420), ResourceLookup.GetInt32(19424) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(50460), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19428), ResourceLookup.GetInt32(19432), ResourceLookup.GetInt32(19436) _
             )
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(91105), _
                 StringResources.GetString(91093), _
                 ResourceLookup.GetInt32(19440), ResourceLookup.GetInt32(19444), ResourceLookup.GetInt32(19448) _
             )
             ' The last step replaces its match with an empty string, removing it from the result.
-            result = InstanceHolder007.InvokeStatic( _
+            result = Strings.Replace( _
                 result, _
                 StringResources.GetString(91108), _
                 "", _

@@ -58,13 +58,6 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>DataRow.Item(columnIndex).</summary>
-    Friend NotInheritable Class InstanceHolder59
-        Public Shared Function Invoke(row As DataRow, columnIndex As Integer) As Object
-            Return row(columnIndex)
-        End Function
-    End Class
-
     ''' <summary>Operators.CompareString(left, right, textCompare).</summary>
     Friend NotInheritable Class StaticHolder037
         Public Shared Function Invoke(left As String, right As String, textCompare As Boolean) As Integer
@@ -72,13 +65,6 @@ Namespace App.Ui
         End Function
         Public Shared Function InvokeStatic(left As String, right As String, textCompare As Boolean) As Integer
             Return Invoke(left, right, textCompare)
-        End Function
-    End Class
-
-    ''' <summary>Operators.ConditionalCompareObjectEqual(left, right, textCompare).</summary>
-    Friend NotInheritable Class SingletonHolder32
-        Public Shared Function InvokeStatic(left As Object, right As Object, textCompare As Boolean) As Boolean
-            Return CompilerServices.Operators.ConditionalCompareObjectEqual(left, right, textCompare)
         End Function
     End Class
 
@@ -161,13 +147,6 @@ Namespace App.Ui
         End Function
     End Class
 
-    ''' <summary>String.Concat of a string array.</summary>
-    Friend NotInheritable Class ValueHolder124
-        Public Shared Function InvokeStatic(values As String()) As String
-            Return String.Concat(values)
-        End Function
-    End Class
-
     ''' <summary>String.Replace(oldValue, newValue).</summary>
     Friend NotInheritable Class InstanceHolder1233
         Public Shared Function Invoke(text As String, oldValue As String, newValue As String) As String
@@ -178,13 +157,6 @@ Namespace App.Ui
         End Function
     End Class
 
-    ''' <summary>Strings.Replace(expression, find, replacement, start, count, compare).</summary>
-    Friend NotInheritable Class InstanceHolder007
-        Public Shared Function InvokeStatic(expression As String, find As String, replacement As String, start As Integer, count As Integer, compare As Integer) As String
-            Return Replace(expression, find, replacement, start, count, CType(compare, CompareMethod))
-        End Function
-    End Class
-
     ''' <summary>String.PadLeft(totalWidth, paddingChar).</summary>
     Friend NotInheritable Class SingletonHolder094
         Public Shared Function Invoke(text As String, totalWidth As Integer, paddingChar As Char) As String
@@ -192,13 +164,6 @@ Namespace App.Ui
         End Function
         Public Shared Function Run(text As String, totalWidth As Integer, paddingChar As Char) As String
             Return Invoke(text, totalWidth, paddingChar)
-        End Function
-    End Class
-
-    ''' <summary>Strings.Format(expression, style).</summary>
-    Friend NotInheritable Class SingletonHolder052
-        Public Shared Function InvokeStatic(expression As Object, style As String) As String
-            Return Format(expression, style)
         End Function
     End Class
 
@@ -223,20 +188,6 @@ Namespace App.Ui
     Friend NotInheritable Class InstanceHolder059
         Public Shared Function Invoke(value As Date) As Date
             Return value.Date
-        End Function
-    End Class
-
-    ''' <summary>DateAndTime.Year.</summary>
-    Friend NotInheritable Class SingletonHolder13
-        Public Shared Function InvokeStatic(value As Date) As Integer
-            Return Year(value)
-        End Function
-    End Class
-
-    ''' <summary>DateAndTime.Month.</summary>
-    Friend NotInheritable Class InstanceHolder1283
-        Public Shared Function InvokeStatic(value As Date) As Integer
-            Return Month(value)
         End Function
     End Class
 

@@ -331,13 +331,6 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>Control.Refresh.</summary>
-    Friend NotInheritable Class InstanceHolder102
-        Public Shared Sub Invoke(target As Control)
-            target.Refresh()
-        End Sub
-    End Class
-
     ''' <summary>GridControl.MainView = value.</summary>
     Friend NotInheritable Class StaticHolder147
         Public Shared Sub Invoke(target As DevExpress.XtraGrid.GridControl, value As DevExpress.XtraGrid.Views.Base.BaseView)
@@ -613,48 +606,6 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>GridView.GetRowCellValue(rowHandle, fieldName).</summary>
-    Friend NotInheritable Class SingletonHolder04
-        Public Shared Function Invoke(target As DevExpress.XtraGrid.Views.Grid.GridView, rowHandle As Integer, fieldName As String) As Object
-            Return target.GetRowCellValue(rowHandle, fieldName)
-        End Function
-    End Class
-
-    ''' <summary>CellMergeEventArgs.Column.</summary>
-    Friend NotInheritable Class ValueHolder064
-        Public Shared Function Invoke(target As DevExpress.XtraGrid.Views.Grid.CellMergeEventArgs) As DevExpress.XtraGrid.Columns.GridColumn
-            Return target.Column
-        End Function
-    End Class
-
-    ''' <summary>CellMergeEventArgs.RowHandle1.</summary>
-    Friend NotInheritable Class InstanceHolder034
-        Public Shared Function Invoke(target As DevExpress.XtraGrid.Views.Grid.CellMergeEventArgs) As Integer
-            Return target.RowHandle1
-        End Function
-    End Class
-
-    ''' <summary>CellMergeEventArgs.RowHandle2.</summary>
-    Friend NotInheritable Class SingletonHolder143
-        Public Shared Function Invoke(target As DevExpress.XtraGrid.Views.Grid.CellMergeEventArgs) As Integer
-            Return target.RowHandle2
-        End Function
-    End Class
-
-    ''' <summary>CellMergeEventArgs.Handled = value.</summary>
-    Friend NotInheritable Class InstanceHolder0592
-        Public Shared Sub Invoke(target As DevExpress.XtraGrid.Views.Grid.CellMergeEventArgs, value As Boolean)
-            target.Handled = value
-        End Sub
-    End Class
-
-    ''' <summary>CellMergeEventArgs.Merge = value.</summary>
-    Friend NotInheritable Class InstanceHolder108
-        Public Shared Sub Invoke(target As DevExpress.XtraGrid.Views.Grid.CellMergeEventArgs, value As Boolean)
-            target.Merge = value
-        End Sub
-    End Class
-
     ''' <summary>GridColumn.AppearanceCell.</summary>
     Friend NotInheritable Class ValueHolder025
         Public Shared Function Invoke(target As DevExpress.XtraGrid.Columns.GridColumn) As DevExpress.Utils.AppearanceObject
@@ -691,13 +642,6 @@ Namespace App.Ui
         Public Shared Sub Invoke(target As DevExpress.XtraGrid.Columns.GridColumn, value As String)
             target.FieldName = value
         End Sub
-    End Class
-
-    ''' <summary>GridColumn.FieldName.</summary>
-    Friend NotInheritable Class InstanceHolder66
-        Public Shared Function Invoke(target As DevExpress.XtraGrid.Columns.GridColumn) As String
-            Return target.FieldName
-        End Function
     End Class
 
     ''' <summary>GridColumn.Name = value.</summary>
@@ -874,13 +818,6 @@ Namespace App.Ui
         End Function
     End Class
 
-    ''' <summary>RadioGroup.SelectedIndex = value.</summary>
-    Friend NotInheritable Class InstanceHolder0772
-        Public Shared Sub Invoke(target As DevExpress.XtraEditors.RadioGroup, value As Integer)
-            target.SelectedIndex = value
-        End Sub
-    End Class
-
     ''' <summary>RepositoryItem.Appearance.</summary>
     Friend NotInheritable Class StaticHolder032
         Public Shared Function Invoke(target As DevExpress.XtraEditors.Repository.RepositoryItem) As DevExpress.Utils.AppearanceObject
@@ -986,20 +923,6 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>ComboBox items: Add.</summary>
-    Friend NotInheritable Class InstanceHolder0802
-        Public Shared Function Invoke(target As ComboBox.ObjectCollection, item As Object) As Integer
-            Return target.Add(item)
-        End Function
-    End Class
-
-    ''' <summary>ComboBox items: Clear.</summary>
-    Friend NotInheritable Class InstanceHolder1213
-        Public Shared Sub Invoke(target As ComboBox.ObjectCollection)
-            target.Clear()
-        End Sub
-    End Class
-
     ''' <summary>RepositoryItemComboBox.TextEditStyle = value.</summary>
     Friend NotInheritable Class StaticHolder035
         Public Shared Sub Invoke(target As DevExpress.XtraEditors.Repository.RepositoryItemComboBox, value As DevExpress.XtraEditors.Controls.TextEditStyles)
@@ -1022,13 +945,6 @@ Namespace App.Ui
         Public Shared Function Run(target As Control) As String
             Return Invoke(target)
         End Function
-    End Class
-
-    ''' <summary>Control.Text = value.</summary>
-    Friend NotInheritable Class ProtectedInstanceHolder01
-        Public Shared Sub Invoke(target As Control, value As String)
-            target.Text = value
-        End Sub
     End Class
 
     ''' <summary>ComboBox.SelectedIndex.</summary>
