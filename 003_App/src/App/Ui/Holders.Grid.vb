@@ -58,13 +58,6 @@ Namespace App.Ui
         End Function
     End Class
 
-    ''' <summary>New array of String of the given length.</summary>
-    Friend NotInheritable Class StringArrayFactory
-        Public Shared Function Create(length As Integer) As String()
-            Return New String(length - 1) {}
-        End Function
-    End Class
-
     ''' <summary>New GridControl().</summary>
     Friend NotInheritable Class InstanceHolder1492
         Public Shared Function Create() As DevExpress.XtraGrid.GridControl
