@@ -51,13 +51,6 @@ Namespace App.Ui
         End Function
     End Class
 
-    ''' <summary>DataRow.Item(columnName) = value.</summary>
-    Friend NotInheritable Class SingletonHolder152
-        Public Shared Sub Run(row As DataRow, columnName As String, value As Object)
-            row(columnName) = value
-        End Sub
-    End Class
-
     ''' <summary>Operators.CompareString(left, right, textCompare).</summary>
     Friend NotInheritable Class StaticHolder037
         Public Shared Function Invoke(left As String, right As String, textCompare As Boolean) As Integer
@@ -65,44 +58,6 @@ Namespace App.Ui
         End Function
         Public Shared Function InvokeStatic(left As String, right As String, textCompare As Boolean) As Integer
             Return Invoke(left, right, textCompare)
-        End Function
-    End Class
-
-    ''' <summary>Operators.ConditionalCompareObjectNotEqual(left, right, textCompare).</summary>
-    Friend NotInheritable Class InstanceHolder1382
-        Public Shared Function Invoke(left As Object, right As Object, textCompare As Boolean) As Boolean
-            Return CompilerServices.Operators.ConditionalCompareObjectNotEqual(left, right, textCompare)
-        End Function
-    End Class
-
-    ''' <summary>Operators.ConcatenateObject(left, right).</summary>
-    Friend NotInheritable Class ValueHolder014
-        Public Shared Function Invoke(left As Object, right As Object) As Object
-            Return CompilerServices.Operators.ConcatenateObject(left, right)
-        End Function
-    End Class
-
-    ''' <summary>IIf(condition, truePart, falsePart).</summary>
-    Friend NotInheritable Class SharedHolder43
-        Public Shared Function Invoke(condition As Boolean, truePart As Object, falsePart As Object) As Object
-            Return IIf(condition, truePart, falsePart)
-        End Function
-    End Class
-
-    ''' <summary>CStr of an Object.</summary>
-    Friend NotInheritable Class SingletonHolder078
-        Public Shared Function Invoke(value As Object) As String
-            Return CStr(value)
-        End Function
-    End Class
-
-    ''' <summary>Integer.ToString.</summary>
-    Friend NotInheritable Class SingletonHolder15
-        Public Shared Function Invoke(value As Integer) As String
-            Return value.ToString()
-        End Function
-        Public Shared Function InvokeStatic(value As Integer) As String
-            Return Invoke(value)
         End Function
     End Class
 
@@ -137,43 +92,6 @@ Namespace App.Ui
         End Function
     End Class
 
-    ''' <summary>String.Concat of four strings.</summary>
-    Friend NotInheritable Class InstanceHolder34
-        Public Shared Function Invoke(a As String, b As String, c As String, d As String) As String
-            Return String.Concat(a, b, c, d)
-        End Function
-        Public Shared Function InvokeStatic(a As String, b As String, c As String, d As String) As String
-            Return Invoke(a, b, c, d)
-        End Function
-    End Class
-
-    ''' <summary>String.Replace(oldValue, newValue).</summary>
-    Friend NotInheritable Class InstanceHolder1233
-        Public Shared Function Invoke(text As String, oldValue As String, newValue As String) As String
-            Return text.Replace(oldValue, newValue)
-        End Function
-        Public Shared Function Run(text As String, oldValue As String, newValue As String) As String
-            Return Invoke(text, oldValue, newValue)
-        End Function
-    End Class
-
-    ''' <summary>String.PadLeft(totalWidth, paddingChar).</summary>
-    Friend NotInheritable Class SingletonHolder094
-        Public Shared Function Invoke(text As String, totalWidth As Integer, paddingChar As Char) As String
-            Return text.PadLeft(totalWidth, paddingChar)
-        End Function
-        Public Shared Function Run(text As String, totalWidth As Integer, paddingChar As Char) As String
-            Return Invoke(text, totalWidth, paddingChar)
-        End Function
-    End Class
-
-    ''' <summary>Date.ToShortDateString.</summary>
-    Friend NotInheritable Class InstanceHolder0033
-        Public Shared Function Invoke(value As Date) As String
-            Return value.ToShortDateString()
-        End Function
-    End Class
-
     ''' <summary>DateAndTime.Now.</summary>
     Friend NotInheritable Class ValueHolder100
         Public Shared Function Invoke() As Date
@@ -188,16 +106,6 @@ Namespace App.Ui
     Friend NotInheritable Class InstanceHolder059
         Public Shared Function Invoke(value As Date) As Date
             Return value.Date
-        End Function
-    End Class
-
-    ''' <summary>DateAndTime.DateAdd(interval, number, dateValue).</summary>
-    Friend NotInheritable Class InstanceHolder1062
-        Public Shared Function Invoke(interval As DateInterval, number As Double, dateValue As Date) As Date
-            Return DateAdd(interval, number, dateValue)
-        End Function
-        Public Shared Function InvokeStatic(interval As DateInterval, number As Double, dateValue As Date) As Date
-            Return Invoke(interval, number, dateValue)
         End Function
     End Class
 

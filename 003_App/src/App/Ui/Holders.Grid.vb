@@ -359,16 +359,6 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>GridControl.DataSource = value.</summary>
-    Friend NotInheritable Class InstanceHolder0212
-        Public Shared Sub Invoke(target As DevExpress.XtraGrid.GridControl, value As Object)
-            target.DataSource = value
-        End Sub
-        Public Shared Sub Run(target As DevExpress.XtraGrid.GridControl, value As Object)
-            Invoke(target, value)
-        End Sub
-    End Class
-
     ''' <summary>GridView.Appearance.</summary>
     Friend NotInheritable Class InstanceHolder031
         Public Shared Function Invoke(target As DevExpress.XtraGrid.Views.Grid.GridView) As DevExpress.XtraGrid.Views.Grid.GridViewAppearances
@@ -412,13 +402,6 @@ Namespace App.Ui
         Public Shared Sub Invoke(target As DevExpress.XtraGrid.Columns.GridColumnCollection, columns As DevExpress.XtraGrid.Columns.GridColumn())
             target.AddRange(columns)
         End Sub
-    End Class
-
-    ''' <summary>GridColumnCollection.Item(fieldName): the column bound to the field.</summary>
-    Friend NotInheritable Class ValueHolder060
-        Public Shared Function Run(target As DevExpress.XtraGrid.Columns.GridColumnCollection, fieldName As String) As DevExpress.XtraGrid.Columns.GridColumn
-            Return target.ColumnByFieldName(fieldName)
-        End Function
     End Class
 
     ''' <summary>GridView.CustomizationFormBounds = value.</summary>
@@ -801,16 +784,6 @@ Namespace App.Ui
         End Sub
     End Class
 
-    ''' <summary>RadioGroup.SelectedIndex.</summary>
-    Friend NotInheritable Class InstanceHolder0782
-        Public Shared Function Invoke(target As DevExpress.XtraEditors.RadioGroup) As Integer
-            Return target.SelectedIndex
-        End Function
-        Public Shared Function Run(target As DevExpress.XtraEditors.RadioGroup) As Integer
-            Return Invoke(target)
-        End Function
-    End Class
-
     ''' <summary>RepositoryItem.Appearance.</summary>
     Friend NotInheritable Class StaticHolder032
         Public Shared Function Invoke(target As DevExpress.XtraEditors.Repository.RepositoryItem) As DevExpress.Utils.AppearanceObject
@@ -928,26 +901,6 @@ Namespace App.Ui
         Public Shared Sub Invoke(target As DevExpress.XtraEditors.ComboBoxEdit, value As Object)
             target.EditValue = value
         End Sub
-    End Class
-
-    ''' <summary>Control.Text.</summary>
-    Friend NotInheritable Class InstanceHolder062
-        Public Shared Function Invoke(target As Control) As String
-            Return target.Text
-        End Function
-        Public Shared Function Run(target As Control) As String
-            Return Invoke(target)
-        End Function
-    End Class
-
-    ''' <summary>ComboBox.SelectedIndex.</summary>
-    Friend NotInheritable Class StaticHolder143
-        Public Shared Function Invoke(target As ComboBox) As Integer
-            Return target.SelectedIndex
-        End Function
-        Public Shared Function Run(target As ComboBox) As Integer
-            Return Invoke(target)
-        End Function
     End Class
 
     ''' <summary>CheckEdit.Properties.</summary>
