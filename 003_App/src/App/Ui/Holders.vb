@@ -1,5 +1,5 @@
 ' Each class here stands for one .NET or VB-runtime member that the library calls through it. This file holds
-' those that several screens share.
+' those that the document editor (RichEditRibbonForm) calls.
 Namespace App.Ui
 
     ''' <summary>GetSetting(appName, section, key, default).</summary>
@@ -51,18 +51,12 @@ Namespace App.Ui
         Public Shared Function Invoke(ByVal value As String) As String
             Return Trim(value)
         End Function
-        Public Shared Function Execute(ByVal value As String) As String
-            Return Invoke(value)
-        End Function
     End Class
 
     ''' <summary>CStr of an Integer.</summary>
     Friend NotInheritable Class SingletonHolder042
         Public Shared Function Invoke(ByVal value As Integer) As String
             Return CStr(value)
-        End Function
-        Public Shared Function InvokeStatic(ByVal value As Integer) As String
-            Return Invoke(value)
         End Function
         Public Shared Function [Call](ByVal value As Integer) As String
             Return Invoke(value)
@@ -73,9 +67,6 @@ Namespace App.Ui
     Friend NotInheritable Class ValueHolder028
         Public Shared Function Invoke(ByVal prompt As Object, ByVal buttons As MsgBoxStyle, ByVal title As Object) As MsgBoxResult
             Return MsgBox(prompt, buttons, title)
-        End Function
-        Public Shared Function Show(ByVal prompt As Object, ByVal buttons As MsgBoxStyle, ByVal title As Object) As MsgBoxResult
-            Return Invoke(prompt, buttons, title)
         End Function
         Public Shared Function [Call](ByVal prompt As Object, ByVal buttons As MsgBoxStyle, ByVal title As Object) As MsgBoxResult
             Return Invoke(prompt, buttons, title)
@@ -96,9 +87,6 @@ Namespace App.Ui
     Friend NotInheritable Class ValueHolder146
         Public Shared Function Invoke(ByVal value As Object) As String
             Return CStr(value)
-        End Function
-        Public Shared Function Execute(ByVal value As Object) As String
-            Return Invoke(value)
         End Function
     End Class
 
