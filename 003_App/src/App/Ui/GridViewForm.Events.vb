@@ -85,7 +85,7 @@ Partial Public NotInheritable Class GridViewForm
             Select Case RadioGroup1.SelectedIndex
                 Case 0
                     ' Both layouts fill the same entries in the same slots. They differ only in
-                    ' the first entry, the last BuildTable argument and the grid layout, so a
+                    ' the first entry, the last LoadTable argument and the grid layout, so a
                     ' change to the shared entries must be made in both branches.
                     values = New String(ResourceLookup.GetInt32(19216) - 1) {}
                     values(ResourceLookup.GetInt32(19220)) = StringResources.GetString(90559)
