@@ -8,8 +8,7 @@ Public NotInheritable Class NumberToTextFunction
     Private Shared sharedText As String
     Private ReadOnly parameterInfos As DevExpress.Spreadsheet.Functions.ParameterInfo()
     Public Sub New()
-        Dim infos As DevExpress.Spreadsheet.Functions.ParameterInfo() = New DevExpress.Spreadsheet.Functions.ParameterInfo() {New DevExpress.Spreadsheet.Functions.ParameterInfo(CType(ResourceLookup.GetInt32(12416), DevExpress.Spreadsheet.Functions.ParameterType), CType(ResourceLookup.GetInt32(12420), DevExpress.Spreadsheet.Functions.ParameterAttributes))}
-        parameterInfos = infos
+        parameterInfos = New DevExpress.Spreadsheet.Functions.ParameterInfo() {New DevExpress.Spreadsheet.Functions.ParameterInfo(CType(ResourceLookup.GetInt32(12416), DevExpress.Spreadsheet.Functions.ParameterType), CType(ResourceLookup.GetInt32(12420), DevExpress.Spreadsheet.Functions.ParameterAttributes))}
     End Sub
 
     Public ReadOnly Property Name() As String Implements DevExpress.Spreadsheet.Functions.IFunction.Name
@@ -18,25 +17,25 @@ Public NotInheritable Class NumberToTextFunction
         End Get
     End Property
 
-    Private ReadOnly Property Name_IFunction_Parameters() As DevExpress.Spreadsheet.Functions.ParameterInfo() Implements DevExpress.Spreadsheet.Functions.IFunction.Parameters
+    Private ReadOnly Property Parameters() As DevExpress.Spreadsheet.Functions.ParameterInfo() Implements DevExpress.Spreadsheet.Functions.IFunction.Parameters
         Get
             Return parameterInfos
         End Get
     End Property
 
-    Private ReadOnly Property Name_IFunction_ReturnType() As DevExpress.Spreadsheet.Functions.ParameterType Implements DevExpress.Spreadsheet.Functions.IFunction.ReturnType
+    Private ReadOnly Property ReturnType() As DevExpress.Spreadsheet.Functions.ParameterType Implements DevExpress.Spreadsheet.Functions.IFunction.ReturnType
         Get
             Return CType(ResourceLookup.GetInt32(12032), DevExpress.Spreadsheet.Functions.ParameterType)
         End Get
     End Property
 
-    Private ReadOnly Property Name_IFunction_Volatile() As Boolean Implements DevExpress.Spreadsheet.Functions.IFunction.Volatile
+    Private ReadOnly Property Volatile() As Boolean Implements DevExpress.Spreadsheet.Functions.IFunction.Volatile
         Get
             Return ResourceLookup.GetInt32(12036) <> 0
         End Get
     End Property
 
-    Private Function Name_IFunction_Evaluate(ByVal parameters As IList(Of DevExpress.Spreadsheet.Functions.ParameterValue), ByVal context As DevExpress.Spreadsheet.Functions.EvaluationContext) As DevExpress.Spreadsheet.Functions.ParameterValue Implements DevExpress.Spreadsheet.Functions.IFunction.Evaluate
+    Private Function Evaluate(ByVal parameters As IList(Of DevExpress.Spreadsheet.Functions.ParameterValue), ByVal context As DevExpress.Spreadsheet.Functions.EvaluationContext) As DevExpress.Spreadsheet.Functions.ParameterValue Implements DevExpress.Spreadsheet.Functions.IFunction.Evaluate
         Dim scaleWords As String() = Nothing
         Dim unitWords As String() = Nothing
         Dim tripleText As String = Nothing
@@ -116,7 +115,7 @@ Public NotInheritable Class NumberToTextFunction
         Return result
     End Function
 
-    Private Function Name_IFunction_GetName(ByVal culture As System.Globalization.CultureInfo) As String Implements DevExpress.Spreadsheet.Functions.IFunction.GetName
+    Private Function GetName(ByVal culture As System.Globalization.CultureInfo) As String Implements DevExpress.Spreadsheet.Functions.IFunction.GetName
         Return StringResources.GetString(55562)
     End Function
 End Class
