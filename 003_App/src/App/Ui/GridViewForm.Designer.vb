@@ -158,7 +158,7 @@ Namespace App.Ui
                 '
                 'GridColumn1
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn1)), ResourceLookup.GetInt32(16608) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn1)), ResourceLookup.GetInt32(16608) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn1)), CType(ResourceLookup.GetInt32(16612), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn1)), CType(ResourceLookup.GetInt32(16616), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn1)), CType(ResourceLookup.GetInt32(16620), DevExpress.Utils.WordWrap))
@@ -177,7 +177,7 @@ Namespace App.Ui
                 '
                 'GridColumn2
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn2)), ResourceLookup.GetInt32(16660) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn2)), ResourceLookup.GetInt32(16660) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn2)), CType(ResourceLookup.GetInt32(16664), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn2)), CType(ResourceLookup.GetInt32(16668), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn2)), CType(ResourceLookup.GetInt32(16672), DevExpress.Utils.WordWrap))
@@ -193,7 +193,7 @@ Namespace App.Ui
                 '
                 'GridColumn3
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn3)), ResourceLookup.GetInt32(16700) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn3)), ResourceLookup.GetInt32(16700) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn3)), CType(ResourceLookup.GetInt32(16704), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn3)), CType(ResourceLookup.GetInt32(16708), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn3)), CType(ResourceLookup.GetInt32(16712), DevExpress.Utils.WordWrap))
@@ -250,7 +250,7 @@ Namespace App.Ui
                 '
                 'GridColumn9
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn9)), ResourceLookup.GetInt32(16784) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn9)), ResourceLookup.GetInt32(16784) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn9)), CType(ResourceLookup.GetInt32(16788), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn9)), CType(ResourceLookup.GetInt32(16792), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn9)), CType(ResourceLookup.GetInt32(16796), DevExpress.Utils.WordWrap))
@@ -266,7 +266,7 @@ Namespace App.Ui
                 '
                 'GridColumn10
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn10)), ResourceLookup.GetInt32(16824) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn10)), ResourceLookup.GetInt32(16824) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn10)), CType(ResourceLookup.GetInt32(16828), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn10)), CType(ResourceLookup.GetInt32(16832), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn10)), CType(ResourceLookup.GetInt32(16836), DevExpress.Utils.WordWrap))
@@ -282,7 +282,7 @@ Namespace App.Ui
                 '
                 'GridColumn11
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn11)), ResourceLookup.GetInt32(16864) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn11)), ResourceLookup.GetInt32(16864) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn11)), CType(ResourceLookup.GetInt32(16868), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn11)), CType(ResourceLookup.GetInt32(16872), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn11)), CType(ResourceLookup.GetInt32(16876), DevExpress.Utils.WordWrap))
@@ -298,7 +298,7 @@ Namespace App.Ui
                 '
                 'GridColumn12
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn12)), ResourceLookup.GetInt32(16904) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn12)), ResourceLookup.GetInt32(16904) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn12)), CType(ResourceLookup.GetInt32(16908), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn12)), CType(ResourceLookup.GetInt32(16912), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn12)), CType(ResourceLookup.GetInt32(16916), DevExpress.Utils.WordWrap))
@@ -313,7 +313,7 @@ Namespace App.Ui
                 '
                 'GridColumn13
                 '
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn13)), ResourceLookup.GetInt32(16940) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn13)), ResourceLookup.GetInt32(16940) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn13)), CType(ResourceLookup.GetInt32(16944), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn13)), CType(ResourceLookup.GetInt32(16948), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn13)), CType(ResourceLookup.GetInt32(16952), DevExpress.Utils.WordWrap))
@@ -328,8 +328,8 @@ Namespace App.Ui
                 '
                 'GridColumn14
                 '
-                UseFontSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn14)), ResourceLookup.GetInt32(16976) <> 0)
-                UseTextOptionsSetter.Invoke(CellAppearanceOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn14)), ResourceLookup.GetInt32(16980) <> 0)
+                UseFontSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn14)), ResourceLookup.GetInt32(16976) <> 0)
+                UseTextOptionsSetter.Invoke(AppearanceObjectOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn14)), ResourceLookup.GetInt32(16980) <> 0)
                 HAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn14)), CType(ResourceLookup.GetInt32(16984), DevExpress.Utils.HorzAlignment))
                 VAlignmentSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn14)), CType(ResourceLookup.GetInt32(16988), DevExpress.Utils.VertAlignment))
                 WordWrapSetter.Invoke(AppearanceTextOptions.Invoke(ColumnAppearanceCell.Invoke(Me.GridColumn14)), CType(ResourceLookup.GetInt32(16992), DevExpress.Utils.WordWrap))

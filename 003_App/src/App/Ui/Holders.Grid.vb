@@ -688,13 +688,6 @@ Namespace App.Ui
         End Function
     End Class
 
-    ''' <summary>AppearanceObject.Options (of a cell appearance).</summary>
-    Friend NotInheritable Class CellAppearanceOptions
-        Public Shared Function Invoke(target As DevExpress.Utils.AppearanceObject) As DevExpress.Utils.AppearanceOptions
-            Return target.Options
-        End Function
-    End Class
-
     ''' <summary>AppearanceOptions.UseTextOptions = value.</summary>
     Friend NotInheritable Class UseTextOptionsSetter
         Public Shared Sub Invoke(target As DevExpress.Utils.AppearanceOptions, value As Boolean)
