@@ -17,15 +17,6 @@ Namespace App.Ui
         Public Shared Function GetInt32(ByVal id As Integer) As Integer
             Return 0
         End Function
-        Public Shared Function GetInt(ByVal id As Integer) As Integer
-            Return 0
-        End Function
-        Public Shared Function GetValue(ByVal id As Integer) As Integer
-            Return 0
-        End Function
-        Public Shared Function c16bdfdfdf537497971ad4aa4c6c334df(ByVal id As Integer) As Integer
-            Return 0
-        End Function
         Public Shared Function GetSingle(ByVal id As Integer) As Single
             Return 0
         End Function

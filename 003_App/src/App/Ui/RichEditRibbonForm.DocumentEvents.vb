@@ -15,7 +15,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
     Private Sub InitSkinGallery()
         ' A nonzero lookup value reads as True and zero as False.
-        DevExpress.XtraBars.Helpers.SkinHelper.InitSkinGallery(skinsGalleryItem, ResourceLookup.GetValue(15952) <> 0)
+        DevExpress.XtraBars.Helpers.SkinHelper.InitSkinGallery(skinsGalleryItem, ResourceLookup.GetInt32(15952) <> 0)
     End Sub
 
     Sub SubscribeDocumentEvents()
@@ -25,12 +25,12 @@ Partial Public NotInheritable Class RichEditRibbonForm
     End Sub
 
     Sub OnHeaderFooterEditingStarted(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
-        closePageHeaderFooterItem.Enabled = ResourceLookup.GetValue(15956) <> 0
+        closePageHeaderFooterItem.Enabled = ResourceLookup.GetInt32(15956) <> 0
         spellChecker.ParentContainer = richEditControl
     End Sub
 
     Sub OnHeaderFooterEditingFinished(ByVal sender As Object, ByVal e As HeaderFooterEditingEventArgs)
-        closePageHeaderFooterItem.Enabled = ResourceLookup.GetValue(15960) <> 0
+        closePageHeaderFooterItem.Enabled = ResourceLookup.GetInt32(15960) <> 0
     End Sub
 
     Sub OnDocumentContentChanged(ByVal sender As Object, ByVal e As EventArgs)

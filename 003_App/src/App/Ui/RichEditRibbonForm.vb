@@ -14,7 +14,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         spellChecker.ParentContainer = richEditControl
         textEdit.Text = searchText
         ' The flag is True only when the lookup returns a nonzero value.
-        textEdit.Visible = ResourceLookup.c16bdfdfdf537497971ad4aa4c6c334df(16372) <> 0
+        textEdit.Visible = ResourceLookup.GetInt32(16372) <> 0
     End Sub
 
     'Form overrides dispose to clean up the component list.
