@@ -110,7 +110,7 @@ Partial Class BuildingRightsForm
 
             Return EmbeddedDataReader.ReadInt32(1316) <> 0
         Catch ex As Exception
-            MsgBox(ex.Message, EmbeddedDataReader.ReadInt32(1320), MessageBoxTitle.Payload)
+            MsgBox(ex.Message, EmbeddedDataReader.ReadInt32(1320), MessageBoxTitle.Value)
         End Try
     End Function
 

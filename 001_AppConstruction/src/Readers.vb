@@ -22,7 +22,7 @@ End Class
 ''' Stand-in for the hidden message-box title: its data is not in this repository, so it reads as empty.
 ''' </summary>
 Friend NotInheritable Class MessageBoxTitle
-    Public Shared ReadOnly Property Payload As Object
+    Public Shared ReadOnly Property Value As Object
         Get
             Return String.Empty
         End Get

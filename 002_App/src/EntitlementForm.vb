@@ -167,7 +167,7 @@ Public Class EntitlementForm
             End If
             Return True
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MessageBoxTitle.Value)
         End Try
     End Function
 
@@ -211,7 +211,7 @@ Public Class EntitlementForm
         satir_sayisi = EntitlementView.RowCount
         secili_satir = EntitlementView.FocusedRowHandle
         silinen = 0
-        If MsgBox("", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ObjectHolder.Value) = MsgBoxResult.No Then Exit Sub
+        If MsgBox("", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MessageBoxTitle.Value) = MsgBoxResult.No Then Exit Sub
         If secili_satir < satir_sayisi - 2 And secili_satir = 0 Then
             oran = CSng(EntitlementView.GetRowCellValue(secili_satir + 1, CompletionRateColumn))
             sonrakiTarih = CDate(EntitlementView.GetRowCellValue(secili_satir + 1, EntitlementDateColumn))

@@ -49,13 +49,13 @@ Public Class Program
 
             If Not InstanceHolder119.Invoke() Then
                 If Parameters(5) = "" Then
-                    Dim uyari = MsgBox(ResourceStrings.GetString(7991), MsgBoxStyle.Critical, ObjectHolder.Value)
+                    Dim uyari = MsgBox(ResourceStrings.GetString(7991), MsgBoxStyle.Critical, MessageBoxTitle.Value)
                     End
                 End If
 
                 dt = LoadTable(ResourceStrings.GetString(8032) & Parameters(5) & ResourceStrings.GetString(1805), ResourceStrings.GetString(8202)) 'Veritabanından Oku
                 If dt.Rows.Count = 0 Then
-                    Dim uyari2 = MsgBox(Parameters(5) & ResourceStrings.GetString(8213), MsgBoxStyle.Critical, ObjectHolder.Value)
+                    Dim uyari2 = MsgBox(Parameters(5) & ResourceStrings.GetString(8213), MsgBoxStyle.Critical, MessageBoxTitle.Value)
                     End
                 End If
                 PrimaryValue = CStr(dt.Rows(0)(ResourceStrings.GetString(8242)))
@@ -76,7 +76,7 @@ Public Class Program
 
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MessageBoxTitle.Value)
 
             UnhandledErrorHandler.HandleException(ex)
         End Try
@@ -94,7 +94,7 @@ Public Class Program
             End If
             cevap = Database.LoadTable(sql, sorgu, ResourceStrings.GetString(8267), 60)
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MessageBoxTitle.Value)
 
             cevap = New DataTable()
         End Try
@@ -114,7 +114,7 @@ Public Class Program
             End If
             cevap = Database.ExecuteCount(sql, sorgu, ResourceStrings.GetString(8272))
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MessageBoxTitle.Value)
             cevap = -1
         End Try
 
@@ -129,7 +129,7 @@ Public Class Program
     Private Shared Sub OnThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         UnhandledErrorHandler.HandleException(e.Exception)
 
-        MsgBox(ResourceStrings.GetString(8277) & Environment.NewLine & e.Exception.Message, MsgBoxStyle.Critical, ObjectHolder.Value)
+        MsgBox(ResourceStrings.GetString(8277) & Environment.NewLine & e.Exception.Message, MsgBoxStyle.Critical, MessageBoxTitle.Value)
     End Sub
     ''' <summary>
     ''' Uygulamada takılan veya raporlanmayan hatalar saptamak için kullanılır

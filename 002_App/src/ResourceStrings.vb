@@ -11,7 +11,7 @@ End Class
 ''' <summary>
 ''' Stand-in for the hidden message-box title: its data is not in this repository, so it reads as empty.
 ''' </summary>
-Public NotInheritable Class ObjectHolder
+Public NotInheritable Class MessageBoxTitle
     Public Shared ReadOnly Property Value As Object
         Get
             Return String.Empty

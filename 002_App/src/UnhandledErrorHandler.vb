@@ -14,7 +14,7 @@ Public Class UnhandledErrorHandler
         Catch handlerError As Exception
             ' Any failure while recording details or publishing lands here. The handler's own
             ' error, not the original one, is shown in an OK-only message box.
-            MsgBox(handlerError.Message, MsgBoxStyle.OkOnly, ObjectHolder.Value)
+            MsgBox(handlerError.Message, MsgBoxStyle.OkOnly, MessageBoxTitle.Value)
         End Try
     End Sub
 

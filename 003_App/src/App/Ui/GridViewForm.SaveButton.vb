@@ -20,13 +20,13 @@ Partial Public NotInheritable Class GridViewForm
         Try
             MacroHost.Run(fName)
         Catch ex As Exception
-            Dim MB As MsgBoxResult = MsgBox(ex.Message & StringResources.GetString(76024) & fName, CType(ResourceLookup.GetInt32(17532), MsgBoxStyle), StateHolder.SharedState)
+            Dim MB As MsgBoxResult = MsgBox(ex.Message & StringResources.GetString(76024) & fName, CType(ResourceLookup.GetInt32(17532), MsgBoxStyle), MessageBoxTitle.Value)
         End Try
 
         If IO.File.Exists(fName) Then
             Dim processId As Integer = Shell(ViewerPath() & StringResources.GetString(76029) & Replace(fName, StringResources.GetString(50460), StringResources.GetString(76084), ResourceLookup.GetInt32(17536), ResourceLookup.GetInt32(17540), CType(ResourceLookup.GetInt32(17544), CompareMethod)), CType(CShort(ResourceLookup.GetInt32(17548)), AppWinStyle), ResourceLookup.GetInt32(17552) <> 0, ResourceLookup.GetInt32(17556))
         Else
-            Dim MB As MsgBoxResult = MsgBox(fName & StringResources.GetString(76087), CType(ResourceLookup.GetInt32(17560), MsgBoxStyle), StateHolder.SharedState)
+            Dim MB As MsgBoxResult = MsgBox(fName & StringResources.GetString(76087), CType(ResourceLookup.GetInt32(17560), MsgBoxStyle), MessageBoxTitle.Value)
         End If
     End Sub
 

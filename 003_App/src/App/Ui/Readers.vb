@@ -28,8 +28,8 @@ Namespace App.Ui
     ''' <summary>
     ''' Stand-in for the hidden message-box title: its data is not in this repository, so it reads as empty.
     ''' </summary>
-    Friend NotInheritable Class StateHolder
-        Public Shared ReadOnly Property SharedState As Object
+    Friend NotInheritable Class MessageBoxTitle
+        Public Shared ReadOnly Property Value As Object
             Get
                 Return String.Empty
             End Get

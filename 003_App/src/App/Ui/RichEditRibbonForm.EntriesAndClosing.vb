@@ -94,7 +94,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         If Me.richEditControl.Modified Then
 
             ' Yes saves and lets the form close, while No cancels closing.
-            answer = CType(MsgBox(StringResources.GetString(49987), MsgBoxStyle.YesNo, StateHolder.SharedState), DialogResult)
+            answer = CType(MsgBox(StringResources.GetString(49987), MsgBoxStyle.YesNo, MessageBoxTitle.Value), DialogResult)
             If answer = DialogResult.Yes Then
                 Me.richEditControl.SaveDocument()
             ElseIf answer = DialogResult.No Then
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
 
     Private Sub HandleRichEditError(ByVal sender As Object, ByVal e As DevExpress.XtraRichEdit.RichEditUnhandledExceptionEventArgs) Handles richEditControl.UnhandledException
         Dim answer As MsgBoxResult
-        answer = MsgBox(e.Exception.Message, MsgBoxStyle.YesNo, StateHolder.SharedState)
+        answer = MsgBox(e.Exception.Message, MsgBoxStyle.YesNo, MessageBoxTitle.Value)
         e.Handled = (answer = vbYes)
     End Sub
 

@@ -142,7 +142,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         Catch ex As Exception
             ' The exception is handled here and not rethrown, so execution falls through to the
             ' label.
-            Dim answer As MsgBoxResult = MsgBox(String.Concat(StringResources.GetString(74081), ex.Message), ResourceLookup.GetInt32(16136), StateHolder.SharedState)
+            Dim answer As MsgBoxResult = MsgBox(String.Concat(StringResources.GetString(74081), ex.Message), ResourceLookup.GetInt32(16136), MessageBoxTitle.Value)
         End Try
 
 Finish:

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class SpreadsheetForm
 
     Private Sub HandleUnhandledException(ByVal sender As Object, ByVal e As DevExpress.XtraSpreadsheet.SpreadsheetUnhandledExceptionEventArgs) Handles SpreadsheetControl1.UnhandledException
         Try
-            Dim result As MsgBoxResult = MsgBox(e.Exception.Message, CType(ResourceLookup.GetInt32(8812), MsgBoxStyle), StateHolder.SharedState)
+            Dim result As MsgBoxResult = MsgBox(e.Exception.Message, CType(ResourceLookup.GetInt32(8812), MsgBoxStyle), MessageBoxTitle.Value)
             e.Handled = ResourceLookup.GetInt32(8816) <> 0
         Catch ex As Exception
             ExceptionLogger.Log(ex, Me, sender, e)

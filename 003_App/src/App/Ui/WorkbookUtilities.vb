@@ -40,7 +40,7 @@ Public NotInheritable Class WorkbookUtilities
             ' at once. The defaultRate and dayValue overrides below never run on this path, so a
             ' caller's defaultRate is not applied.
             If table.Rows.Count <> ResourceLookup.GetInt32(8868) Then
-                Dim answer As MsgBoxResult = MsgBox(StringResources.GetString(50381), CType(ResourceLookup.GetInt32(8872), MsgBoxStyle), StateHolder.SharedState)
+                Dim answer As MsgBoxResult = MsgBox(StringResources.GetString(50381), CType(ResourceLookup.GetInt32(8872), MsgBoxStyle), MessageBoxTitle.Value)
                 Return ResourceLookup.GetSingle(8876)
             End If
             ' Rate is taken from the first row only when that field passes the empty-string
